@@ -481,6 +481,23 @@ Partial Public Class dsTmpTraIva
             End Set 
         End Property 
 
+        Public Property X802_O36Rev2() As String
+            Get
+                Try 
+                    Return CType(Me(Me.dtX802Dat.X802_O36Rev2Column),String)
+                Catch e As InvalidCastException
+                    Return ""
+                End Try
+            End Get
+            Set 
+                If value = "" Then 
+                    Me(Me.dtX802Dat.X802_O36Rev2Column) = System.Convert.DBNull
+                Else 
+                    Me(Me.dtX802Dat.X802_O36Rev2Column) = Left(value, 1)
+                End If 
+            End Set 
+        End Property 
+
         ''' <summary>
         ''' Only True is ever written to the column. False clears it to DBNull, so a row set to
         ''' False and a row never set both read back as False.

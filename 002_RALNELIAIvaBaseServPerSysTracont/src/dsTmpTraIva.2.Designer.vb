@@ -1041,6 +1041,12 @@ Partial Public Class dsTmpTraIva
             End Get
         End Property
         
+        Public ReadOnly Property X801_DatIniAttColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.dcX801_DatIniAtt
+            End Get
+        End Property
+        
         Public ReadOnly Property Count() As Integer
             Get
                 Return Me.Rows.Count

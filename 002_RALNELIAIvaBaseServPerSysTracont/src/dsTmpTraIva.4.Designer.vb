@@ -56,6 +56,22 @@ Partial Public Class dsTmpTraIva
                 End If
             End Set
         End Property
+        Public Property X801_DatIniAtt() As Date
+            Get
+                Try
+                    Return CType(Me(Me.dtX801Anagra.X801_DatIniAttColumn), Date)
+                Catch e As Global.System.InvalidCastException
+                    Return New Date(0)
+                End Try
+            End Get
+            Set(ByVal value As Date)
+                If value = Nothing Then
+                    Me(Me.dtX801Anagra.X801_DatIniAttColumn) = Global.System.Convert.DBNull
+                Else
+                    Me(Me.dtX801Anagra.X801_DatIniAttColumn) = value
+                End If
+            End Set
+        End Property
 
 #End Region
 

@@ -1420,6 +1420,8 @@ Partial Public Class dsTmpTraIva
         
         Private dcX802_O36Opz1 As Global.System.Data.DataColumn
         
+        Private dcX802_O36Rev2 As Global.System.Data.DataColumn
+        
         Private dcX802_VersAccTrasf As Global.System.Data.DataColumn
         
         Private dcX802_X4ImpArt17ter_daCont As Global.System.Data.DataColumn

@@ -762,6 +762,7 @@ Partial Public Class dsTmpTraIva
             Me.dcX802_O16OpzHR = MyBase.Columns("X802_O16OpzHR")
             Me.dcX802_O26Rev2 = MyBase.Columns("X802_O26Rev2")
             Me.dcX802_O36Opz1 = MyBase.Columns("X802_O36Opz1")
+            Me.dcX802_O36Rev2 = MyBase.Columns("X802_O36Rev2")
             Me.dcX802_VersAccTrasf = MyBase.Columns("X802_VersAccTrasf")
             Me.dcX802_X4ImpArt17ter_daCont = MyBase.Columns("X802_X4ImpArt17ter_daCont")
             Me.dcX802_CalSez10 = MyBase.Columns("X802_CalSez10")

@@ -1114,6 +1114,12 @@ Partial Public Class dsTmpTraIva
             End Get
         End Property
         
+        Public ReadOnly Property X802_O36Rev2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.dcX802_O36Rev2
+            End Get
+        End Property
+        
         Public ReadOnly Property X802_VersAccTrasfColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.dcX802_VersAccTrasf

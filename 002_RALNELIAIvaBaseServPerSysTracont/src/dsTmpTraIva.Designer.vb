@@ -1539,6 +1539,16 @@ Partial Public Class dsTmpTraIva
             dcX801_TelefonoInc5.ExtendedProperties.Add("ExtDescrizioneOrg", "NUMERO TELEFONICO")
             MyBase.Columns.Add(dcX801_TelefonoInc5)
 
+            ' The record has no room for this date (the widths above fill RetLenTab), so it is
+            ' not read from the file.
+            dcX801_DatIniAtt = New System.Data.DataColumn("X801_DatIniAtt", GetType(System.DateTime), Nothing, System.Data.MappingType.Element)
+            dcX801_DatIniAtt.ExtendedProperties.Add("ExtTipoCampoOrg", 2)
+            dcX801_DatIniAtt.ExtendedProperties.Add("ExtLenCampoOrg", 0)
+            dcX801_DatIniAtt.ExtendedProperties.Add("ExtLenDec", 2)
+            dcX801_DatIniAtt.ExtendedProperties.Add("ExtTipoValidita", 0)
+            dcX801_DatIniAtt.ExtendedProperties.Add("ExtDescrizioneOrg", "DATA INIZIO ATTIVITA' (ggmmaaaa)")
+            MyBase.Columns.Add(dcX801_DatIniAtt)
+
         End Sub
 
 #End Region

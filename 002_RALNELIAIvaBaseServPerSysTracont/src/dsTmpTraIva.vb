@@ -441,6 +441,7 @@ Partial Public Class dsTmpTraIva
         Private dcX801_TelefonoInc3 As DataColumn
         Private dcX801_TelefonoInc4 As DataColumn
         Private dcX801_TelefonoInc5 As DataColumn
+        Private dcX801_DatIniAtt As DataColumn
 
         ''' <summary>
         ''' The table name passed here must stay "X801Anagra". The data set finds this table by that
@@ -643,6 +644,7 @@ Partial Public Class dsTmpTraIva
             Me.dcX801_TelefonoInc3 = MyBase.Columns("X801_TelefonoInc3")
             Me.dcX801_TelefonoInc4 = MyBase.Columns("X801_TelefonoInc4")
             Me.dcX801_TelefonoInc5 = MyBase.Columns("X801_TelefonoInc5")
+            Me.dcX801_DatIniAtt = MyBase.Columns("X801_DatIniAtt")
         End Sub
 
     End Class
