@@ -5,10 +5,8 @@ using System.Data;
 using Rac = Bridator.Framework.Base.Acda_Accesso;
 using Bridator.Framework.Base.Serv_DefBase;
 using RALNELIA.Iva.Base.Serv_PerSysTracont;
-using RALNELIA.Iva.Base.Doap_HelperDB;
 using Bridator.Iva.Base.Serv_Persistenza;
 using Bridator.Framework.Base.Acda_AccessoBase;
-using Bridator.Iva.Base.Pres_Interfaccia;
 
 namespace RALNELIA.Iva.Base.Doap_TraIva
 {

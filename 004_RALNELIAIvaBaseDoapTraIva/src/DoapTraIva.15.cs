@@ -8,31 +8,12 @@ using Opr = Bridator.Framework.Base.Acda_Accesso;
 using Ope = Bridator.Framework.Base.Acda_AccessoBase;
 using System.Data.OleDb;
 using Bridator.Iva.Base.Serv_Persistenza;
-using Bridator.Iva.Base.Serv_DefBase;
 using Sw = Bridator.Framework.Base.Serv_Utility;
 using RALNELIA.Iva.Base.Serv_PerSysTracont;
 using Bridator.Framework.Base.Serv_DefBase;
-using Bridator.Fisconline.Base.Serv_DefBase;
-using RALNELIA.Fisconline.Base.Serv_Persistenza;
-using RALNELIA.Fisconline.Base.Serv_Persistenza.Gestione;
-using RALNELIA.Fisconline.Base.Serv_Persistenza.XmlCodici;
-using RALNELIA.Framework.CS.Base.Serv_Utility_v3.UserController;
-using RALNELIA.Iva.Base.Serv_PerSysTracont.UserController;
 using System.Windows.Forms;
 
-using Bridator.Framework.Base.Serv_Utility.ManagerSmistaControlli;
-using Bridator.Framework.Base.Serv_DefBase.Pdf;
-using Bridator.Framework.Base.Serv_Persistenza;
-using RALNELIA.Fisconline.Base.Serv_Persistenza.Attepro;
-using ICSharpCode.SharpZipLib.Zip;
 using Bridator.Framework.Base.Pres_Utenti;
-using IvaLibreria.PresComuni;
-using RALNELIA.Fisconline.Base.Serv_Persistenza.UserController;
-using RALNELIA.Iva.Base.Serv_PerSysTracont.Gestione;
-using Bridator.Iva.Base.Serv_Persistenza.ValidazioneXSD;
-using RALNELIA.Iva.Base.Serv_PerSysTracont.OpGov;
-using RALNELIA.Ficord.Base.Serv_DefBase;
-using Bridator.Fisconline.Base.Serv_Persistenza.DOCFA;
 using Bridator.Framework.Base.Serv_Utility;
 
 namespace RALNELIA.Iva.Base.Doap_TraIva

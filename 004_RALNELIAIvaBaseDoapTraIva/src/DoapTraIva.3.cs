@@ -1,4 +1,3 @@
-using RALNELIA.Iva.Base.Doap_TraIva.Classi;
 using RALNELIA.Framework.CS.Base.Serv_Utility_v3;
 using RALNELIA.Framework.CS.Base.Serv_Utility_v3.Classes;
 using System;

@@ -14,7 +14,6 @@ namespace RALNELIA.Iva.Base.Doap_TraIva
     public partial class DoapTraIva
     {
 
-        System.IO.StreamWriter _swFileLogJaltevia = null;
 
 
         /// <summary>

@@ -4,7 +4,6 @@ using System.Data;
 using Bridator.Iva.Base.Serv_Persistenza;
 using RALNELIA.Iva.Base.Serv_PerSysTracont;
 using RALNELIA.Framework.CS.Base.Serv_Utility_v3;
-using RALNELIA.Iva.Base.Serv_PerSysTracont.LoginInfocamere;
 using Bridator.Framework.Base.Serv_Utility;
 
 

@@ -35,14 +35,14 @@ namespace RALNELIA.Iva.Base.Doap_TraIva
         private short _shrFormCount = 0;
         public bool Eseguito = false;
         public short Tentativo = 0;
-        private object _objProgram;
+        private dynamic _objProgram;
         private DataSetBase _dsResult_ExtCercaCTB = null;
         private DataSetBase _dsResult_ControlloAziendaCTB = null;
         private DbConfig _objDbConfig;
         private Configuration _objConf = null;
         private dsTmpTraIva _dsTmpTraIva;
         private string _strAzienda;
-        private object _clsNet = null;
+        private dynamic _clsNet = null;
         private int _FormHwnd = 0;
         private bool _bolOpenCont = false;
         private StreamWriter _swFileLogCont = null;
@@ -59,12 +59,6 @@ namespace RALNELIA.Iva.Base.Doap_TraIva
         private int _intFlagQuadroChiuso = 0;
         private List<string> _lstDichDelete = new List<string>();
         private Dictionary<string, string> _dctPronStaDatIva = new Dictionary<string, string>();
-        enum Provenienza
-        {
-            SeFinCtb = 1,
-            Voci = 2
-        }
-
         private Provenienza _eProvenienza;
         private static Profile _objProfile;
 
