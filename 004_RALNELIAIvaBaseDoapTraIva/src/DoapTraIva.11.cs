@@ -18,7 +18,7 @@ namespace RALNELIA.Iva.Base.Doap_TraIva
     {
         private void _CheckFile(string strDCon, string strPCon, string strNomeFile, long lngLenRec, ref int intErrore)
         {
-            string strCompletePath = strDCon + ":" + strPCon + @"\";
+            string strCompletePath = (strDCon + ":" + strPCon + @"\").Replace('\\', Path.DirectorySeparatorChar);
             string strBaseFileName = strNomeFile + ".*";
             // The search is made in the drive root folder built from the drive letter and path.
             string[] strRetVal = Directory.GetFiles(strCompletePath, strBaseFileName);
@@ -100,7 +100,7 @@ namespace RALNELIA.Iva.Base.Doap_TraIva
             if (out_bolRetVal)
             {
                 // When FLAGCONV.TXT is present in the archive folder, conversion may not start.
-                if (File.Exists((string)(((dynamic)_objProgram).ArchiveDrive + CommonLibrary.Path.Tab + "\\FLAGCONV.TXT")))
+                if (File.Exists(((string)(((dynamic)_objProgram).ArchiveDrive + CommonLibrary.Path.Tab + "\\FLAGCONV.TXT")).Replace('\\', Path.DirectorySeparatorChar)))
                 {
                     out_bolRetVal = false;
                 }
@@ -120,7 +120,7 @@ namespace RALNELIA.Iva.Base.Doap_TraIva
                 if (objInfo.External)
                 {
                 }
-                else if (!File.Exists((string)(objInfo.Drive + objInfo.CompletePath + "\\" + objInfo.FileName)))
+                else if (!File.Exists(((string)(objInfo.Drive + objInfo.CompletePath + "\\" + objInfo.FileName)).Replace('\\', Path.DirectorySeparatorChar)))
                 {
                     out_bolRetVal = false;
                 }

@@ -281,8 +281,9 @@ namespace RALNELIA.Iva.Base.Doap_TraIva
             // is limited to rows under this parent.
             _PrepareConditionSon(dsIVA_053._IVA_053.TableName, objdsIVA_018._IVA_018.TableName, out condition, out chiaveCustom, shrNumInterc);
             dsIVA_053 = (dsIVA_053)_objDsContanier.Load(dsIVA_053, dsIVA_053._IVA_053.TableName, condition, chiaveCustom, out DataRow[] dr3, false);
-            // The child key uses code "053", e.g. return 7 gives "0530007".
-            strChiaveCustom = "053" + shrNumInterc.ToString().PadLeft(4, '0');
+            // The child key is the section code "053" alone (the column holds three characters),
+            // the key that _AzzeraQua("P") deletes before the rows are written again.
+            strChiaveCustom = "053";
             if (dr3 != null) dr053 = (dsIVA_053._IVA_053Row)dr3.ToList().Find(x => x[dsIVA_053._IVA_053.ChiaveCustomColumn.ColumnName].ToString() == strChiaveCustom);
             // From here on dr053 is a new detached row, whatever the search above returned.
             dr053 = dsIVA_053._IVA_053.New_IVA_053Row();

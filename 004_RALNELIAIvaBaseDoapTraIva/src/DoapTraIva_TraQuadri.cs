@@ -765,9 +765,9 @@ namespace RALNELIA.Iva.Base.Doap_TraIva
                             var strFileName8 = strCodFisKeyDic + ".XML";
                             strFileName8 = strFileName8.Replace(' ', '_');
 
-                            var strFileName9 = _strDCon + ":" + _strPCon + @"\" + strFileName8;
+                            var strFileName9 = (_strDCon + ":" + _strPCon + @"\" + strFileName8).Replace('\\', Path.DirectorySeparatorChar);
 
-                            var strFileName10 = Utils.PathArchivi(_strNumArcIva) + @"\" + strFileName8;
+                            var strFileName10 = (Utils.PathArchivi(_strNumArcIva) + @"\" + strFileName8).Replace('\\', Path.DirectorySeparatorChar);
 
                             if (System.IO.File.Exists(strFileName9))
                                 System.IO.File.Copy(strFileName9, strFileName10, true);

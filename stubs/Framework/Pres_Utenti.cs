@@ -17,12 +17,14 @@ namespace Bridator.Framework.Base.Pres_Utenti
     {
         internal string Root, Drive;
         internal XElement Xml;
+        /// <summary>The root's folder: the drive letter is a folder of the working directory.</summary>
+        internal string Dir => Utils.Fs(Drive + @"\" + Root);
 
         internal GestoreUtenti(string strRoot, string strDrive)
         {
             Root = strRoot;
             Drive = strDrive;
-            Xml = XDocument.Load(Path.Combine(strRoot, "UTENTI.XML")).Root;
+            Xml = XDocument.Load(Path.Combine(Dir, "UTENTI.XML")).Root;
         }
 
         internal SHRGestioneUtenti.Utente Utente(int intNumero)
@@ -80,15 +82,15 @@ namespace Bridator.Framework.Base.Pres_Utenti
         private static readonly List<string> _lstLock = new List<string>();
 
         /// <summary>
-        /// The setup root as a full path: the TRAIVA_SETUP environment variable, or else the folder
-        /// "setup" of the working directory; "" when that folder is missing. The drive is not used:
-        /// the root is the same whatever drive letter the command line names.
+        /// The setup root's folder name on drive strDrive: the TRAIVA_SETUP environment variable, or
+        /// else "TRAIVA"; "" when the drive has no such folder. On Linux the drive letter is a folder
+        /// of the working directory, so "C:" with root TRAIVA is the folder "C:/TRAIVA".
         /// </summary>
         public static string GetPathRootSetup(string strDrive)
         {
             string strRoot = Environment.GetEnvironmentVariable("TRAIVA_SETUP");
-            strRoot = Path.GetFullPath(string.IsNullOrEmpty(strRoot) ? "setup" : strRoot);
-            return Directory.Exists(strRoot) ? strRoot : "";
+            if (string.IsNullOrEmpty(strRoot)) strRoot = "TRAIVA";
+            return Directory.Exists(Utils.Fs(strDrive + @"\" + strRoot)) ? strRoot : "";
         }
 
         private static GestoreUtenti Gestore(string strDrive)
@@ -162,7 +164,7 @@ namespace Bridator.Framework.Base.Pres_Utenti
 
         private static string FileLock(string strKey, int intTipo, string strArea, string strNumArc)
         {
-            string dir = Path.Combine(UtentiInterface?.Root ?? GetPathRootSetup(""), "LOCK");
+            string dir = Path.Combine(UtentiInterface.Dir, "LOCK");
             Directory.CreateDirectory(dir);
             return Path.Combine(dir, strArea + "_" + strNumArc + "_" + intTipo + "_" + strKey + ".LCK");
         }
