@@ -11,27 +11,6 @@ namespace CsTests
 {
     public class TraIvaTests
     {
-        // Closes every message box the job opens on this thread and returns their texts
-        // (Mono keeps the text of its message box form in the field msgbox_text).
-        private static List<string> RunClosingMessageBoxes(Action job)
-        {
-            var texts = new List<string>();
-            var timer = new Timer { Interval = 100 };
-            timer.Tick += (s, e) =>
-            {
-                foreach (Form f in Application.OpenForms.Cast<Form>().ToList())
-                {
-                    var field = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic | BindingFlags.Instance);
-                    texts.Add(field == null ? f.Text : (string)field.GetValue(f));
-                    f.Close();
-                }
-            };
-            timer.Start();
-            try { job(); }
-            finally { timer.Stop(); timer.Dispose(); }
-            return texts;
-        }
-
         [Fact]
         public void TooFewArgumentsEndTheRunBeforeAnythingIsRead()
         {
@@ -45,7 +24,7 @@ namespace CsTests
                 Environment.CurrentDirectory = dir;
                 // As Program.Main passes it: the executable path first, then only 7 of the 8 required arguments.
                 string[] args = { "TraIva.exe", "C", "C", "D\\EXPORT", "1", "0", "0", "1" };
-                texts = RunClosingMessageBoxes(() => result = new DoapTraIva().TraIva(args));
+                texts = Ambiente.RispondiAiMessaggi(() => result = new DoapTraIva().TraIva(args));
             }
             finally { Environment.CurrentDirectory = cwd; }
 
