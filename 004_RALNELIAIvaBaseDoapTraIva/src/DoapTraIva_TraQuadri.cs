@@ -668,15 +668,15 @@ namespace RALNELIA.Iva.Base.Doap_TraIva
                                             }
                                             else
                                             {
-                                                _Message(_strCurrDichIva, 4, strTipoRecord, strCodFisKeyDic, 0, "");
+                                                _Message(_strCurrDichIva, 104, strTipoRecord, strCodFisKeyDic, 0, "");
                                             }
                                             break;
                                         case "IVA_VL":
                                             var drX806VL = (dsTmpTraIva.X806VLRow)drDatIva;
                                             // Ledger totals are blocked by either a completed
                                             // return or an "X" stored by IVADAT. A blocked record
-                                            // is reported with code 104, while the P path uses
-                                            // code 4.
+                                            // is reported with code 4 in the accounting log, while
+                                            // the P path uses code 104 in the anti-avoidance log.
                                             if (_drQuadriCompilatiIva.PronSta != "X" && strChiave != "X")
                                             {
                                                 _objTrasferimentiEventHandler.create_ColorId("CTB", SHRGestioneUtenti.Procedure.DichiarazioneIva, SHRGestioneUtenti.ProcedureAnno.DichiarazioneIva, _strNumArcIva, _strCurrDichIva, _dsCodCampiPrincipale);
@@ -712,7 +712,7 @@ namespace RALNELIA.Iva.Base.Doap_TraIva
                                             }
                                             else
                                             {
-                                                _Message(_strCurrDichIva, 104, strTipoRecord, strCodFisKeyDic, 0, "");
+                                                _Message(_strCurrDichIva, 4, strTipoRecord, strCodFisKeyDic, 0, "");
                                             }
                                             break;
                                     }

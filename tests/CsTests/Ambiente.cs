@@ -22,6 +22,7 @@ namespace CsTests
     {
         public static readonly string Repo = TrovaRepo();
         private static MySqlConnection _blocco;
+        private static string _ultima;
         public const string Connessione = "Server=127.0.0.1;Port=3306;User ID=traiva;Password=traiva;Database=traiva";
 
         private static string TrovaRepo()
@@ -46,6 +47,9 @@ namespace CsTests
             Copia(Path.Combine(Repo, "setup"), Path.Combine(dir, "C:", "TRAIVA"));
             Copia(Path.Combine(Repo, "samples", "EXPORT"), Path.Combine(dir, "D:", "EXPORT"));
             Environment.CurrentDirectory = dir;
+            // The previous test's folder is not needed any more.
+            if (_ultima != null) Directory.Delete(_ultima, true);
+            _ultima = dir;
             Esegui(File.ReadAllText(Path.Combine(Repo, "samples", "sample.sql")));
             return dir;
         }
