@@ -63,11 +63,13 @@ namespace CsTests
             foreach (string d in Directory.GetDirectories(da)) Copia(d, Path.Combine(a, Path.GetFileName(d)));
         }
 
-        public static void Esegui(string sql)
+        /// <summary>Runs the statements, with the values as parameters @p0, @p1, ...</summary>
+        public static void Esegui(string sql, params object[] valori)
         {
             using (var cn = new MySqlConnection(Connessione))
             using (var cmd = new MySqlCommand(sql, cn))
             {
+                for (int i = 0; i < valori.Length; i++) cmd.Parameters.AddWithValue("@p" + i, valori[i]);
                 cn.Open();
                 cmd.ExecuteNonQuery();
             }

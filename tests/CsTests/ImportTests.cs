@@ -67,17 +67,6 @@ namespace CsTests
         private static DataRow Leggi(string tab, string strKeyDic, string strCustom = null) =>
             Righe(Ambiente.Leggi("SELECT * FROM IVA_" + tab), strKeyDic, strCustom).SingleOrDefault();
 
-        private static void Esegui(string sql, params object[] valori)
-        {
-            using (var cn = new MySqlConnection(Ambiente.Connessione))
-            using (var cmd = new MySqlCommand(sql, cn))
-            {
-                for (int i = 0; i < valori.Length; i++) cmd.Parameters.AddWithValue("@p" + i, valori[i]);
-                cn.Open();
-                cmd.ExecuteNonQuery();
-            }
-        }
-
         private static string[] Righe(string log) => (log ?? "").Split('\n').Select(r => r.TrimEnd('\r')).Where(r => r.StartsWith("| ") && !r.StartsWith("| IVA")).ToArray();
 
         private static readonly string[] Sample = { "C", "C", @"D\EXPORT", "001", "0", "0", "0", "1", "1" };
@@ -190,7 +179,7 @@ namespace CsTests
         public void EmptyArchiveStopsTheRun()
         {
             Ambiente.Prepara();
-            Esegui("DELETE FROM IVA_001 WHERE Sys_NumArc = @p0", "001");
+            Ambiente.Esegui("DELETE FROM IVA_001 WHERE Sys_NumArc = @p0", "001");
             Assert.Equal(new[] { "Archivio vuoto: nessuna dichiarazione IVA 2023 presente" }, Importa(Sample));
             Assert.Null(Leggi("001", "0002"));
             Assert.Null(Testo("ARCHIVI/LOG/IMPOR001.TXT"));
@@ -210,7 +199,7 @@ namespace CsTests
         public void ClosedReturnIsLoggedWithMessage4AndLeftAsItIs()
         {
             Ambiente.Prepara();
-            Esegui("UPDATE IVA_088 SET PronSta = @p0 WHERE Sys_NumArc = @p1 AND ChiavePadre = @p2", "X", "001", "0001");
+            Ambiente.Esegui("UPDATE IVA_088 SET PronSta = @p0 WHERE Sys_NumArc = @p1 AND ChiavePadre = @p2", "X", "001", "0001");
             Assert.Empty(Importa(Sample));
             Assert.Equal(new[] { "0001 A", "0001 Q", "0001 L" }, Righe(Testo("ARCHIVI/LOG/IMPOR001.TXT")).Where(r => r.Contains("|Dichiarazione chiusa")).Select(r => r.Substring(2, 4) + " " + r[30]));
             Assert.Equal(new[] { "0001 E", "0001 P" }, Righe(Testo("ARCHIVI/LOG/IMPANT001.TXT")).Where(r => r.Contains("|Dichiarazione chiusa")).Select(r => r.Substring(2, 4) + " " + r[30]));
