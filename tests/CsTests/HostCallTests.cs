@@ -28,7 +28,7 @@ namespace CsTests
 
         public void Dispose()
         {
-            Ambiente.Esegui("DELETE FROM T001Aziende WHERE PK_CodiceAzienda = 2");
+            Ambiente.Esegui("DELETE FROM T001Aziende WHERE PK_CodiceAzienda = @p0", 2);
             SHRGestioneUtenti.EndProgram("", null);
         }
 
@@ -75,11 +75,11 @@ namespace CsTests
         }
 
         [Theory]
-        [InlineData("DELETE FROM A001DatiAnagrafica WHERE PK_NumIdAna = 1", "Azienda presente FALLITO")]
-        [InlineData("INSERT INTO T001Aziende (PK_CodiceAzienda, T001_NumIdAna) VALUES (2, 1)", "Test una sola azienda FALLITO")]
+        [InlineData("DELETE FROM A001DatiAnagrafica WHERE PK_NumIdAna = @p1", "Azienda presente FALLITO")]
+        [InlineData("INSERT INTO T001Aziende (PK_CodiceAzienda, T001_NumIdAna) VALUES (@p0, @p1)", "Test una sola azienda FALLITO")]
         public void CompanyMissingOrFoundTwiceFails(string sql, string riga)
         {
-            Ambiente.Esegui(sql);
+            Ambiente.Esegui(sql, 2, 1);
             DoapTraIva t = Dichiarazione();
             bool ok = true;
             Assert.Empty(Ambiente.RispondiAiMessaggi(() => ok = t.ControlliPreventivi()));
