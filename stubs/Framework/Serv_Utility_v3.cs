@@ -125,15 +125,12 @@ namespace RALNELIA.Framework.CS.Base.Serv_Utility_v3
 
         /// <summary>
         /// A path written Windows-style ("C:\X\Y") as this system takes it: on Linux the
-        /// backslashes become '/', a drive letter stays a folder of the working directory
-        /// ("C:/X/Y"), and a drive followed by an absolute path ("C:\/srv/setup") is that path.
+        /// backslashes become '/' and a drive letter stays a folder of the working directory
+        /// ("C:/X/Y").
         /// </summary>
         internal static string Fs(string strPath)
         {
-            if (strPath == null || System.IO.Path.DirectorySeparatorChar == '\\') return strPath;
-            string p = strPath.Replace('\\', '/');
-            Match m = Regex.Match(p, "^[A-Za-z]:/+(/.*)$");
-            return m.Success ? m.Groups[1].Value : p;
+            return strPath?.Replace('\\', System.IO.Path.DirectorySeparatorChar);
         }
 
         /// <summary>Takes the archive drive and, when ARCHIVI is there, makes its LOG, ELAB, TMP, CFG folders.</summary>
