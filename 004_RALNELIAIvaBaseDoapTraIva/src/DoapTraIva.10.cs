@@ -384,6 +384,7 @@ namespace RALNELIA.Iva.Base.Doap_TraIva
                             }
                         }
                         //==================================================
+                        bolReturn = true;
                     }
                     catch (Exception ex)
                     {
@@ -423,7 +424,7 @@ namespace RALNELIA.Iva.Base.Doap_TraIva
 
             _objProfile.EndTime_Net("Tempo Totale TRACONT");
 
-            // bolReturn is never set, so this method returns false on every path.
+            // bolReturn is true only when the transfer and the writing of the data completed.
             return bolReturn;
         }                             
 
