@@ -305,10 +305,10 @@ namespace RALNELIA.Iva.Base.Doap_TraIva
 
                     if (bolSomma)
                     {
-                        // The conditional binds before the +: if a stored value exists, it is kept
-                        // unchanged; otherwise Value is used. For example, stored 10 and Value 5
-                        // gives 10, and no stored value with Value 5 gives 5.
-                        dr[strNomeCampo] = (((DataRow)dr)[strNomeCampo] != DBNull.Value) ? (decimal)((DataRow)dr)[strNomeCampo] : decimal.Zero + (decimal)Value;
+                        // If a stored value exists, Value is added to it; otherwise Value is used.
+                        // For example, stored 10 and Value 5 gives 15, and no stored value with
+                        // Value 5 gives 5.
+                        dr[strNomeCampo] = ((((DataRow)dr)[strNomeCampo] != DBNull.Value) ? (decimal)((DataRow)dr)[strNomeCampo] : decimal.Zero) + (decimal)Value;
                     }
                     else
                     {
@@ -321,7 +321,7 @@ namespace RALNELIA.Iva.Base.Doap_TraIva
 
                     if (bolSomma)
                     {
-                        dr[strNomeCampo] = (((DataRow)dr)[strNomeCampo] != DBNull.Value ? (short)((DataRow)dr)[strNomeCampo] : (short)Value);
+                        dr[strNomeCampo] = (short)((((DataRow)dr)[strNomeCampo] != DBNull.Value ? (short)((DataRow)dr)[strNomeCampo] : (short)0) + (short)Value);
                     }
                     else
                     {
@@ -334,7 +334,7 @@ namespace RALNELIA.Iva.Base.Doap_TraIva
 
                     if (bolSomma)
                     {
-                        dr[strNomeCampo] = (((DataRow)dr)[strNomeCampo] != DBNull.Value ? (int)((DataRow)dr)[strNomeCampo] : (int)Value);
+                        dr[strNomeCampo] = (((DataRow)dr)[strNomeCampo] != DBNull.Value ? (int)((DataRow)dr)[strNomeCampo] : 0) + (int)Value;
                     }
                     else
                     {
@@ -347,7 +347,7 @@ namespace RALNELIA.Iva.Base.Doap_TraIva
 
                     if (bolSomma)
                     {
-                        dr[strNomeCampo] = (((DataRow)dr)[strNomeCampo] != DBNull.Value ? (long)((DataRow)dr)[strNomeCampo] : (long)Value);
+                        dr[strNomeCampo] = (((DataRow)dr)[strNomeCampo] != DBNull.Value ? (long)((DataRow)dr)[strNomeCampo] : 0L) + (long)Value;
                     }
                     else
                     {
