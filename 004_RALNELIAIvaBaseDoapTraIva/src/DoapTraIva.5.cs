@@ -321,9 +321,9 @@ namespace RALNELIA.Iva.Base.Doap_TraIva
             string strSimulazione = " ";
             string strTipoDich = " ";
 
-            // Pads the return number on the right with '0' to at least 4 characters, so "12"
-            // becomes "1200". A longer value is not cut, and it shifts the columns after it.
-            strWDich = strWDich.PadRight(4, '0');
+            // Pads the return number on the left with '0' to at least 4 characters, so "12"
+            // becomes "0012". A longer value is not cut, and it shifts the columns after it.
+            strWDich = strWDich.PadLeft(4, '0');
             // An empty simulation flag becomes a single space, which keeps the S column one
             // character wide.
             strSimulazione = _strSimulazione.Trim().PadRight(1, ' ');
