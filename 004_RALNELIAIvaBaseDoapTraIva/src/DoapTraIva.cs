@@ -383,8 +383,10 @@ namespace RALNELIA.Iva.Base.Doap_TraIva
                 dr018.AreaUpd = false;
             }
 
-            // IVA_018 gets no handler registration, unlike the other sections. Only the
+            // IVA_018 gets the same handler registration as the other sections. Only the
             // Provenienza value is transferred to it.
+            _objTrasferimentiEventHandler.ColorId.AddEventHandler(dr018);
+
             dr018.Provenienza = Tracont.OkBarr(dr805.X805_Provenienza);
 
             if (dr018.AreaUpd)
@@ -395,6 +397,8 @@ namespace RALNELIA.Iva.Base.Doap_TraIva
                 // Marks section H, the same flag as IVA_023, and not a flag of bridator own.
                 _drQuadriCompilatiIva.RichH = "X";
             }
+
+            _objTrasferimentiEventHandler.ColorId.RemoveEventHandler(dr018);
 
             // This runs whether or not IVA_018 was committed. An "X" origin (after OkBarr) clears
             // the VP periodic-settlement section.
