@@ -8,6 +8,7 @@ using Bridator.Framework.Base.Pres_Utenti;
 using MySqlConnector;
 using RALNELIA.Framework.CS.Base.Serv_Utility;
 using RALNELIA.Iva.Base.Doap_TraIva;
+using RALNELIA.Iva.Base.Serv_PerSysTracont;
 using Xunit;
 
 namespace CsTests
@@ -206,6 +207,27 @@ namespace CsTests
             Assert.Equal("VIA MANZONI 1", Leggi("001", "0001")["IndFis"]);
             foreach (string t in new[] { "011", "019", "023", "024", "053" }) Assert.Null(Leggi(t, "0001"));
             Assert.NotNull(Leggi("011", "0003", "0110001"));
+        }
+
+        /// <summary>Writes strValore over column strColonna of the input file's first record, at the column's place in the record.</summary>
+        private static void Sovrascrivi(string dir, string strFile, DataTable t, string strColonna, string strValore)
+        {
+            string file = Path.Combine(dir, "D:", "EXPORT", strFile);
+            int pos = t.Columns.Cast<DataColumn>().TakeWhile(c => c.ColumnName != strColonna).Sum(c => Convert.ToInt32(c.ExtendedProperties["ExtLenCampoOrg"]));
+            string s = File.ReadAllText(file, Encoding.GetEncoding(1252));
+            File.WriteAllText(file, s.Substring(0, pos) + strValore + s.Substring(pos + strValore.Length), Encoding.GetEncoding(1252));
+        }
+
+        [Fact]
+        public void FirstPeriodAddsSectionLToTheStoredAmounts()
+        {
+            string dir = Ambiente.Prepara();
+            Sovrascrivi(dir, "IVADAT", new dsTmpTraIva().X802Dat, "X802_L24", "000000000700");
+            Ambiente.Esegui("INSERT INTO IVA_019 (ChiavePadre, ChiaveCustom, Sys_NumArc, Sys_NumDic, L20, L24) VALUES (@p0, @p1, @p2, 1, 100, 1000)", "0001", "0190000", "001");
+            // Argument 6 = 1: the first period.
+            Assert.Empty(Importa(Sample.Take(5).Concat(new[] { "1" }).Concat(Sample.Skip(6)).ToArray()));
+            DataRow r = Leggi("019", "0001", "0190000");
+            Assert.Equal(new[] { 15100L, 1700L }, new[] { r["L20"], r["L24"] }.Select(Convert.ToInt64));
         }
 
         [Fact]
