@@ -231,6 +231,26 @@ namespace CsTests
         }
 
         [Fact]
+        public void EachIvaVpRecordOfAReturnAddsItsOwnRow()
+        {
+            string dir = Ambiente.Prepara();
+            string vp = Path.Combine(dir, "D:", "EXPORT", "IVA_VP");
+            File.AppendAllText(vp, File.ReadAllText(vp));
+            Sovrascrivi(dir, "IVA_VP", new dsTmpTraIva().X807VP, "X807_LiPe1Mese", "02");
+            Assert.Empty(Importa(Sample));
+            Assert.Equal(new[] { "01", "02" }, Righe(Ambiente.Leggi("SELECT * FROM IVA_053"), "0001", "053").Select(r => (string)r["LiPe1Mese"]).OrderBy(m => m));
+        }
+
+        [Fact]
+        public void IvaVlWithoutIvadatWrites024()
+        {
+            string dir = Ambiente.Prepara();
+            File.Delete(Path.Combine(dir, "D:", "EXPORT", "IVADAT"));
+            Assert.Empty(Importa(Sample));
+            Assert.Equal(4300m, Convert.ToDecimal(Leggi("024", "0001", "0240000")["IvaPerDovuta_F24"]));
+        }
+
+        [Fact]
         public void WrongTaxCodeIsLoggedWithMessage10()
         {
             string dir = Ambiente.Prepara();
