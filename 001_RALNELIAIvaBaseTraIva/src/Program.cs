@@ -13,7 +13,7 @@ namespace RALNELIA.Iva.Base.TraIva
             {
               
                 // Both years must be set before the transfer object is created, because the
-                // transfer reads the previous year as bridator source and the current year as bridator
+                // transfer reads the previous year as its source and the current year as its
                 // target.
                 CommonLibrary.Ambient.Anno_Corr = "2023";
                 CommonLibrary.Ambient.Anno_Prec = "2022";

@@ -31,7 +31,7 @@ Partial Public Class dsTmpTraIva
                     Exit Property
                 End If
                 ' Left returns the whole string when it is shorter than the width, so only
-                ' overlong input changes: a 35-character value keeps bridator first 28 characters.
+                ' overlong input changes: a 35-character value keeps its first 28 characters.
                 ' Nothing is trimmed, so a value of spaces is not equal to "" and is stored rather
                 ' than nulled.
                 Me(Me.dtX801Anagra.X801_ComResInc4Column) = Left(value, 28)
@@ -69,7 +69,7 @@ Partial Public Class dsTmpTraIva
                     Exit Property
                 End If
                 ' Width of five. The value stays text, so leading zeros are kept, and a longer
-                ' input keeps bridator first five characters.
+                ' input keeps its first five characters.
                 Me(Me.dtX801Anagra.X801_CapResInc4Column) = Left(value, 5)
             End Set
         End Property
@@ -215,7 +215,7 @@ Partial Public Class dsTmpTraIva
         End Property
 
         ''' <summary>
-        ''' Only the first character is kept. A longer input such as a whole word is stored as bridator
+        ''' Only the first character is kept. A longer input such as a whole word is stored as its
         ''' initial letter.
         ''' </summary>
         Public Property X801_SessoInc5() As String
@@ -415,7 +415,7 @@ Partial Public Class dsTmpTraIva
         End Property
 
         ''' <summary>
-        ''' Cut to 30 characters, so a longer address loses bridator tail without notice.
+        ''' Cut to 30 characters, so a longer address loses its tail without notice.
         ''' </summary>
         Public Property X801_IndResInc5() As String
             Get
@@ -556,7 +556,7 @@ Partial Public Class dsTmpTraIva
         End Property
 
         ''' <summary>
-        ''' Phone and fax fields are all cut to 14 characters. A 16-digit number keeps bridator first 14
+        ''' Phone and fax fields are all cut to 14 characters. A 16-digit number keeps its first 14
         ''' and the rest is lost without notice. Separators and spaces count toward the width.
         ''' </summary>
         Public Property X801_Telefono() As String

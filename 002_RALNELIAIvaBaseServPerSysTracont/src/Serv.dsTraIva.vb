@@ -6,7 +6,7 @@ Partial Public Class dsTmpTraIva
 
         ''' <summary>
         ''' One-character field: setting "" or Nothing clears it to a database null, any longer
-        ''' value keeps only bridator first character, and a null column reads back as "".
+        ''' value keeps only its first character, and a null column reads back as "".
         ''' </summary>
         Public Property X802_O11RevHR() As String
             Get

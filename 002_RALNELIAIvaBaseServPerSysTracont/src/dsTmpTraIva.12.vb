@@ -263,7 +263,7 @@ Partial Public Class dsTmpTraIva
                     Me(Me.dtX802Dat.X802_K1ParIvaColumn) = Convert.DBNull
                 Else
                     ' Longer input is cut silently rather than rejected. A 13-character value
-                    ' keeps bridator first 11 characters, and shorter values are stored whole.
+                    ' keeps its first 11 characters, and shorter values are stored whole.
                     Me(Me.dtX802Dat.X802_K1ParIvaColumn) = Left(value, 11)
                 End If
             End Set

@@ -40,7 +40,7 @@ Partial Public Class dsTmpTraIva
         End Property
 
         ''' <summary>
-        ''' Same zero-as-DBNull rule as X802_G1_3Cos, applied to bridator own column only.
+        ''' Same zero-as-DBNull rule as X802_G1_3Cos, applied to its own column only.
         ''' </summary>
         Public Property X802_G1_4DiCui As Decimal
             Get

@@ -229,7 +229,7 @@ Partial Public Class dsTmpTraIva
         End Property
         
         ''' <summary>
-        ''' Same zero-as-empty rule as X802_X2c2. This property has bridator own column, separate from
+        ''' Same zero-as-empty rule as X802_X2c2. This property has its own column, separate from
         ''' X802_G2D_2, and nothing here keeps the two in step.
         ''' </summary>
         Public Property X802_G2D_2_DiCui() As Decimal

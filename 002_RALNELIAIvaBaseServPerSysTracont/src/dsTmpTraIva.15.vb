@@ -365,7 +365,7 @@ Partial Public Class dsTmpTraIva
         End Property
 
         ''' <summary>
-        ''' This option code is stored as bridator first character or as a database null. Reading a null
+        ''' This option code is stored as its first character or as a database null. Reading a null
         ''' cell returns "" rather than Nothing, so callers can compare the result to "" without a
         ''' Nothing check.
         ''' </summary>
@@ -374,7 +374,7 @@ Partial Public Class dsTmpTraIva
                 Try
                     ' The VB conversion of DBNull to String throws InvalidCastException, so this
                     ' cast fails for every unset code and the handler supplies "". A non-string
-                    ' cell, such as a number, comes back as bridator text.
+                    ' cell, such as a number, comes back as its text.
                     Return CType(Me(Me.dtX802Dat.X802_O1Opz1Column), String)
                 Catch e As InvalidCastException
                     Return CType("", String)

@@ -10,7 +10,7 @@ Partial Public Class dsTmpTraIva
         
         ''' <summary>
         ''' Single-character option flag. Every String property in this row keeps the same rules: ""
-        ''' or Nothing is stored as DBNull, other input is cut to bridator first character, and a null
+        ''' or Nothing is stored as DBNull, other input is cut to its first character, and a null
         ''' column reads back as "".
         ''' </summary>
         Public Property X802_O10OpzSi() As String
@@ -29,7 +29,7 @@ Partial Public Class dsTmpTraIva
             Set
                 ' VB string equality treats Nothing as equal to "", so both Nothing and "" clear
                 ' the column to DBNull instead of storing an empty string. Whitespace such as " "
-                ' is not empty, so bridator first character is stored.
+                ' is not empty, so its first character is stored.
                 If (value = "") Then
                     ' If the column is set to disallow nulls, ADO.NET throws
                     ' NoNullAllowedException here instead of clearing the value.

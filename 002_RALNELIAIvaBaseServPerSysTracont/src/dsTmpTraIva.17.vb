@@ -42,7 +42,7 @@ Partial Public Class dsTmpTraIva
         
         ''' <summary>
         ''' Follows the same rules as X802_O34Opz1, as do the four flag properties after it. A null
-        ''' reads as "", assigning "" or Nothing stores null, and any other value is cut to bridator
+        ''' reads as "", assigning "" or Nothing stores null, and any other value is cut to its
         ''' first character.
         ''' </summary>
         Public Property X802_O34Rev2() As String

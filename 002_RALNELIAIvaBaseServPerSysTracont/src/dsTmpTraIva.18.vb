@@ -10,7 +10,7 @@ Partial Public Class dsTmpTraIva
 
         ''' <summary>
         ''' Pattern shared by all the text properties below: a null column reads as "", writing ""
-        ''' or Nothing stores DBNull, and any other text is cut to bridator first character before
+        ''' or Nothing stores DBNull, and any other text is cut to its first character before
         ''' storing.
         ''' </summary>
         Public Property X802_O16OpzIe() As String
@@ -100,7 +100,7 @@ Partial Public Class dsTmpTraIva
 
         ''' <summary>
         ''' This filler column follows the same rules as the option fields: "" is stored as DBNull,
-        ''' and longer text keeps only bridator first character.
+        ''' and longer text keeps only its first character.
         ''' </summary>
         Public Property X802_Filler15() As String
             Get
@@ -441,7 +441,7 @@ Partial Public Class dsTmpTraIva
 
         ''' <summary>
         ''' This single-character field has the same rules: "" becomes DBNull, and longer text keeps
-        ''' only bridator first character.
+        ''' only its first character.
         ''' </summary>
         Public Property X802_O26Rev2() As String
             Get
@@ -462,7 +462,7 @@ Partial Public Class dsTmpTraIva
 
         ''' <summary>
         ''' This single-character field has the same rules: "" becomes DBNull, and longer text keeps
-        ''' only bridator first character.
+        ''' only its first character.
         ''' </summary>
         Public Property X802_O36Opz1() As String
             Get
@@ -628,7 +628,7 @@ Partial Public Class dsTmpTraIva
         End Property 
 
         ''' <summary>
-        ''' Writing "" clears the column, and longer text is cut to bridator first character.
+        ''' Writing "" clears the column, and longer text is cut to its first character.
         ''' </summary>
         Public Property X802_O17RevDe() As String
             Get

@@ -555,7 +555,7 @@ Partial Public Class dsTmpTraIva
         Private dcX803_DesRapp As System.Data.DataColumn
 
         ''' <summary>
-        ''' Builds the table under the name "X803VB" and creates bridator columns through InitClass.
+        ''' Builds the table under the name "X803VB" and creates its columns through InitClass.
         ''' </summary>
         Friend Sub New()
             MyBase.New("X803VB")
@@ -579,7 +579,7 @@ Partial Public Class dsTmpTraIva
 
         ''' <summary>
         ''' Looks up each column by name. The DataColumnCollection indexer returns Nothing for a
-        ''' name it doesn't hold, so a missing column leaves bridator field Nothing without raising
+        ''' name it doesn't hold, so a missing column leaves its field Nothing without raising
         ''' an error. The call must come after the columns have been added.
         ''' </summary>
         Friend Sub InitVars()

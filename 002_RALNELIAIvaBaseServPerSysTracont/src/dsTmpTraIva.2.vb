@@ -90,7 +90,7 @@ Partial Public Class dsTmpTraIva
                     Me(Me.dtX801Anagra.X801_ParIvaColumn) = System.Convert.DBNull
                 Else
                     ' Left returns at most 11 characters and leaves shorter strings whole. A
-                    ' 15-character value keeps bridator first 11, and a 9-character value is stored
+                    ' 15-character value keeps its first 11, and a 9-character value is stored
                     ' unchanged. The getter does not cut, so a longer value put in the row by
                     ' other means reads back at full length.
                     Me(Me.dtX801Anagra.X801_ParIvaColumn) = Left(value, 11)
@@ -161,7 +161,7 @@ Partial Public Class dsTmpTraIva
             End Get
             Set
                 ' Date equality compares ticks only, so any value at tick 0 is stored as null
-                ' whatever bridator Kind. A genuine date of midnight 1 January 0001 cannot be kept in
+                ' whatever its Kind. A genuine date of midnight 1 January 0001 cannot be kept in
                 ' this column.
                 If (value = New Date(0)) Then
                     Me(Me.dtX801Anagra.X801_DataCesColumn) = System.Convert.DBNull
@@ -184,7 +184,7 @@ Partial Public Class dsTmpTraIva
                     Me(Me.dtX801Anagra.X801_EMailColumn) = System.Convert.DBNull
                 Else
                     ' Text past 50 characters is dropped with no error, so a 60-character value is
-                    ' stored as bridator first 50.
+                    ' stored as its first 50.
                     Me(Me.dtX801Anagra.X801_EMailColumn) = Left(value, 50)
                 End If
             End Set
@@ -273,7 +273,7 @@ Partial Public Class dsTmpTraIva
                 If (value = "") Then
                     Me(Me.dtX801Anagra.X801_CognomeColumn) = System.Convert.DBNull
                 Else
-                    ' A 30-character value keeps bridator first 24. The widths differ from column to
+                    ' A 30-character value keeps its first 24. The widths differ from column to
                     ' column, so copying a value between text properties can shorten it.
                     Me(Me.dtX801Anagra.X801_CognomeColumn) = Left(value, 24)
                 End If
@@ -436,7 +436,7 @@ Partial Public Class dsTmpTraIva
                     Me(Me.dtX801Anagra.X801_ComFisFColumn) = System.Convert.DBNull
                 Else
                     ' Cut to 28 characters, the same as X801_ComFor. The matching X801_ComNas
-                    ' allows 40, so a value copied from there can lose bridator last 12 characters.
+                    ' allows 40, so a value copied from there can lose its last 12 characters.
                     Me(Me.dtX801Anagra.X801_ComFisFColumn) = Left(value, 28)
                 End If
             End Set

@@ -231,7 +231,7 @@ Partial Public Class dsTmpTraIva
 #Region " New, Init, Clone, Add, GetEnumerator "
 
         ''' <summary>
-        ''' InitVars runs on the copy so that bridator column fields point to the copy's own columns.
+        ''' InitVars runs on the copy so that its column fields point to the copy's own columns.
         ''' Without it, the fields would not match the columns the clone actually holds.
         ''' </summary>
         Public Overrides Function Clone() As DataTable
@@ -319,7 +319,7 @@ Partial Public Class dsTmpTraIva
 
         ''' <summary>
         ''' Always 180, the sum of ExtLenCampoOrg over the twelve columns: 0 + 1 + 2 + 16 + 1 + 1 +
-        ''' 1 + 16 + 20 + 60 + 2 + 60 = 180. If a column is added or bridator ExtLenCampoOrg changes,
+        ''' 1 + 16 + 20 + 60 + 2 + 60 = 180. If a column is added or its ExtLenCampoOrg changes,
         ''' this constant must be updated to match.
         ''' </summary>
         Public ReadOnly Property RetLenTab() As Integer
@@ -364,7 +364,7 @@ Partial Public Class dsTmpTraIva
         Friend Sub New(ByVal rb As DataRowBuilder)
             MyBase.New(rb)
 
-            ' The typed table is cached once here, so each property can reach bridator column without
+            ' The typed table is cached once here, so each property can reach its column without
             ' casting Me.Table again.
             Me.dtX803VB = CType(Me.Table, X803VBDataTable)
         End Sub
@@ -673,7 +673,7 @@ Partial Public Class dsTmpTraIva
 #Region " Costruttori "
 
         ''' <summary>
-        ''' Only this overload calls InitClass, so a table created this way has all bridator columns.
+        ''' Only this overload calls InitClass, so a table created this way has all its columns.
         ''' </summary>
         Friend Sub New()
             MyBase.New("X805AE")
@@ -685,7 +685,7 @@ Partial Public Class dsTmpTraIva
 
         ''' <summary>
         ''' This overload takes only the table name and does not call InitClass. It adds no columns
-        ''' of bridator own.
+        ''' of its own.
         ''' </summary>
         Friend Sub New(ByVal table As DataTable)
             MyBase.New(table.TableName)

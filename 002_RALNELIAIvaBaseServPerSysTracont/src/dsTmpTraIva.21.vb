@@ -7,13 +7,13 @@ Partial Public Class dsTmpTraIva
         Implements System.Collections.IEnumerable
         
         ''' <summary>
-        ''' Caches a reference to each column by bridator name so the rest of the table can reach it
+        ''' Caches a reference to each column by its name so the rest of the table can reach it
         ''' without a lookup each time. The fields keep the column objects found at the moment of
-        ''' the call. If the Columns collection is later rebuilt or bridator columns replaced, run this
+        ''' the call. If the Columns collection is later rebuilt or its columns replaced, run this
         ''' again or the fields will still point at the old objects.
         ''' </summary>
         Friend Sub InitVars()
-            ' Each string must match bridator column's name exactly as the column was added to the
+            ' Each string must match its column's name exactly as the column was added to the
             ' table. Renaming a column without changing the string here breaks the link between
             ' the field and that column.
             Me.dcX805_DBIVA2023TCO = MyBase.Columns("X805_DBIVA2023TCO")

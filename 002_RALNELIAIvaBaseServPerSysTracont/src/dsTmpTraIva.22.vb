@@ -48,7 +48,7 @@ Partial Public Class dsTmpTraIva
         Private Sub InitClass()
 
             ' This is the only string column without a MaxLength, so the table enforces no length
-            ' on it. Bridator ExtLenCampoOrg of 0 matches that. It is also the only column whose
+            ' on it. Its ExtLenCampoOrg of 0 matches that. It is also the only column whose
             ' ExtTipoCampoOrg is 0.
             dcX805_DBIVA2023TCO = New System.Data.DataColumn("X805_DBIVA2023TCO", GetType(String), Nothing, System.Data.MappingType.Element)
             ' ExtendedProperties is a Hashtable-based PropertyCollection, so adding the same key
@@ -96,7 +96,7 @@ Partial Public Class dsTmpTraIva
             dcX805_CodFis.ExtendedProperties.Add("ExtDescrizioneOrg", "CODICE FISCALE         ( CHIAVE )")
             MyBase.Columns.Add(dcX805_CodFis)
 
-            ' Second key part by bridator description. It is one character wide and enforced by
+            ' Second key part by its description. It is one character wide and enforced by
             ' MaxLength.
             dcX805_SubIns = New System.Data.DataColumn("X805_SubIns", GetType(String), Nothing, System.Data.MappingType.Element)
             dcX805_SubIns.MaxLength = 1
@@ -626,7 +626,7 @@ Partial Public Class dsTmpTraIva
             dcX805_L21.ExtendedProperties.Add("ExtDescrizioneOrg", "VL21 Ammontare crediti")
             MyBase.Columns.Add(dcX805_L21)
 
-            ' Paired with X805_L21 and sharing bridator 12-position metadata. Like the period columns,
+            ' Paired with X805_L21 and sharing its 12-position metadata. Like the period columns,
             ' the two are not linked by any expression.
             dcX805_L31 = New System.Data.DataColumn("X805_L31", GetType(Decimal), Nothing, System.Data.MappingType.Element)
             dcX805_L31.ExtendedProperties.Add("ExtTipoCampoOrg", 2)
@@ -636,7 +636,7 @@ Partial Public Class dsTmpTraIva
             dcX805_L31.ExtendedProperties.Add("ExtDescrizioneOrg", "VL31 Ammontare debiti")
             MyBase.Columns.Add(dcX805_L31)
 
-            ' One-character string with bridator length enforced by MaxLength. It sits between X805_L31
+            ' One-character string with its length enforced by MaxLength. It sits between X805_L31
             ' and X805_L23, so ordinal access to the summary amounts cannot assume they are
             ' contiguous.
             dcX805_Provenienza = New System.Data.DataColumn("X805_Provenienza", GetType(String), Nothing, System.Data.MappingType.Element)

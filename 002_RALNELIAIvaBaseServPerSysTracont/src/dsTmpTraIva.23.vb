@@ -194,7 +194,7 @@ Partial Public Class dsTmpTraIva
         End Sub
 
         ''' <summary>
-        ''' Columns are looked up by name, and a name not present leaves bridator field Nothing. The
+        ''' Columns are looked up by name, and a name not present leaves its field Nothing. The
         ''' names must match those used in InitClass.
         ''' </summary>
         Friend Sub InitVars()
@@ -447,7 +447,7 @@ Partial Public Class dsTmpTraIva
         Private dtX806VL As X806VLDataTable
 
         ''' <summary>
-        ''' Caches the owning table with bridator typed column properties. The cast succeeds only for
+        ''' Caches the owning table with its typed column properties. The cast succeeds only for
         ''' rows built by X806VLDataTable through NewRowFromBuilder.
         ''' </summary>
         Friend Sub New(ByVal rb As DataRowBuilder)
@@ -520,7 +520,7 @@ Partial Public Class dsTmpTraIva
                     Me(Me.dtX806VL.X806_CodFisColumn) = System.Convert.DBNull
                 Else
                     ' Truncating to 16 keeps the value within MaxLength, since the column rejects
-                    ' longer strings with an exception. A 20-character input keeps bridator first 16
+                    ' longer strings with an exception. A 20-character input keeps its first 16
                     ' characters.
                     Me(Me.dtX806VL.X806_CodFisColumn) = Left(Value, 16)
                 End If
@@ -642,7 +642,7 @@ Partial Public Class dsTmpTraIva
 
         ''' <summary>
         ''' Rebinds all twenty-two cached column fields by name. A name missing from Columns leaves
-        ''' bridator field Nothing, and the typed properties then return Nothing for that column.
+        ''' its field Nothing, and the typed properties then return Nothing for that column.
         ''' </summary>
         Friend Sub InitVars()
             Me.dcX807_DBIVA2023TCO = Me.Columns("X807_DBIVA2023TCO")

@@ -43,7 +43,7 @@ Partial Public Class dsTmpTraIva
                 If Value = "" Then
                     Me(Me.dtX801Anagra.X801_Filler06Column) = System.Convert.DBNull
                 Else
-                    ' Width 10: a 12-character value keeps bridator first 10 characters and drops the
+                    ' Width 10: a 12-character value keeps its first 10 characters and drops the
                     ' last 2.
                     Me(Me.dtX801Anagra.X801_Filler06Column) = Left(Value, 10)
                 End If
@@ -86,7 +86,7 @@ Partial Public Class dsTmpTraIva
                     Me(Me.dtX801Anagra.X801_CodFisIncColumn) = System.Convert.DBNull
                 Else
                     ' A longer value is cut silently, with no error raised. A 20-character input
-                    ' keeps bridator first 16 characters, so the caller must check the length if it
+                    ' keeps its first 16 characters, so the caller must check the length if it
                     ' matters.
                     Me(Me.dtX801Anagra.X801_CodFisIncColumn) = Left(Value, 16)
                 End If
@@ -105,7 +105,7 @@ Partial Public Class dsTmpTraIva
                 If Value = "" Then
                     Me(Me.dtX801Anagra.X801_CognomeIncColumn) = System.Convert.DBNull
                 Else
-                    ' Width 38: a 45-character value keeps bridator first 38 characters.
+                    ' Width 38: a 45-character value keeps its first 38 characters.
                     Me(Me.dtX801Anagra.X801_CognomeIncColumn) = Left(Value, 38)
                 End If
             End Set
@@ -123,7 +123,7 @@ Partial Public Class dsTmpTraIva
                 If Value = "" Then
                     Me(Me.dtX801Anagra.X801_NomeIncColumn) = System.Convert.DBNull
                 Else
-                    ' Width 20: a 25-character value keeps bridator first 20 characters.
+                    ' Width 20: a 25-character value keeps its first 20 characters.
                     Me(Me.dtX801Anagra.X801_NomeIncColumn) = Left(Value, 20)
                 End If
             End Set
@@ -141,7 +141,7 @@ Partial Public Class dsTmpTraIva
                 If Value = "" Then
                     Me(Me.dtX801Anagra.X801_SessoIncColumn) = System.Convert.DBNull
                 Else
-                    ' Only the first character is kept, so a longer input is reduced to bridator first
+                    ' Only the first character is kept, so a longer input is reduced to its first
                     ' letter.
                     Me(Me.dtX801Anagra.X801_SessoIncColumn) = Left(Value, 1)
                 End If
@@ -160,7 +160,7 @@ Partial Public Class dsTmpTraIva
             End Get
             Set
                 ' Value = Nothing holds only for Date.MinValue, so that date alone is stored as
-                ' null. Any other Date is stored unchanged, including bridator time of day.
+                ' null. Any other Date is stored unchanged, including its time of day.
                 If Value = Nothing Then
                     Me(Me.dtX801Anagra.X801_DatNasIncColumn) = System.Convert.DBNull
                 Else
@@ -327,7 +327,7 @@ Partial Public Class dsTmpTraIva
                     Me(Me.dtX801Anagra.X801_IndResIncColumn) = System.Convert.DBNull
                 Else
                     ' Width 30, the widest text column after the 38-character ones. A 35-character
-                    ' value keeps bridator first 30 characters.
+                    ' value keeps its first 30 characters.
                     Me(Me.dtX801Anagra.X801_IndResIncColumn) = Left(Value, 30)
                 End If
             End Set

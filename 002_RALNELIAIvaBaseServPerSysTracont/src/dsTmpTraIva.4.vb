@@ -27,7 +27,7 @@ Partial Public Class dsTmpTraIva
                     Me(Me.dtX801Anagra.X801_CapResInc2Column) = System.Convert.DBNull
                 Else
                     ' Left keeps at most the field width and returns shorter text whole. A
-                    ' 7-character value is stored as bridator first 5 characters, and "123" stays
+                    ' 7-character value is stored as its first 5 characters, and "123" stays
                     ' "123". Over-long text is cut without any error, so length checks have to
                     ' happen before assignment.
                     Me(Me.dtX801Anagra.X801_CapResInc2Column) = Left(value, 5)
@@ -120,7 +120,7 @@ Partial Public Class dsTmpTraIva
                 If value = "" Then
                     Me(Me.dtX801Anagra.X801_CodFisInc3Column) = System.Convert.DBNull
                 Else
-                    ' The width is 16, so a 17-character value loses bridator last character with no
+                    ' The width is 16, so a 17-character value loses its last character with no
                     ' error.
                     Me(Me.dtX801Anagra.X801_CodFisInc3Column) = Left(value, 16)
                 End If
@@ -240,7 +240,7 @@ Partial Public Class dsTmpTraIva
                 If value = "" Then
                     Me(Me.dtX801Anagra.X801_ProNasInc3Column) = System.Convert.DBNull
                 Else
-                    ' A longer value keeps only bridator first two characters instead of being
+                    ' A longer value keeps only its first two characters instead of being
                     ' rejected.
                     Me(Me.dtX801Anagra.X801_ProNasInc3Column) = Left(value, 2)
                 End If

@@ -11,7 +11,7 @@ Partial Public Class dsTmpTraIva
         Implements System.Collections.IEnumerable
 
         ''' <summary>
-        ''' Builds the table under the fixed name X802Dat, with bridator columns.
+        ''' Builds the table under the fixed name X802Dat, with its columns.
         ''' </summary>
         Friend Sub New()
             MyBase.New("X802Dat")

@@ -7,7 +7,7 @@ Partial Public Class dsTmpTraIva
         
         ''' <summary>
         ''' Binds each column field to the column of this table with the same name, so each field
-        ''' must be named dc followed by bridator column name. Each assignment is bridator own lookup by name,
+        ''' must be named dc followed by its column name. Each assignment is its own lookup by name,
         ''' so reordering the lines does not change the result. The fields keep the column objects
         ''' found at the time of the call. If columns are later removed, replaced or the collection
         ''' is rebuilt, this method has to run again, or the fields keep pointing at columns that
@@ -16,7 +16,7 @@ Partial Public Class dsTmpTraIva
         Friend Sub InitVars()
             ' With the ADO.NET column collection, a name that is not found gives Nothing instead
             ' of raising an error. A misspelt or missing column therefore shows up only later,
-            ' when bridator field is first used. The lookup prefers a match with exactly the same case
+            ' when its field is first used. The lookup prefers a match with exactly the same case
             ' and otherwise takes the single column whose name differs only in case. If two
             ' columns differ only in case and neither matches exactly, the lookup throws.
             Me.dcX802_DBIVA2023TCO = MyBase.Columns("X802_DBIVA2023TCO")
@@ -48,7 +48,7 @@ Partial Public Class dsTmpTraIva
             Me.dcX802_A5Serc2 = MyBase.Columns("X802_A5Serc2")
             Me.dcX802_A10 = MyBase.Columns("X802_A10")
             ' Filler01 to Filler23 are bound like every other column and are spread across the
-            ' sections. Dropping one from the table leaves bridator field Nothing rather than failing
+            ' sections. Dropping one from the table leaves its field Nothing rather than failing
             ' here.
             Me.dcX802_Filler07 = MyBase.Columns("X802_Filler07")
             Me.dcX802_Filler08 = MyBase.Columns("X802_Filler08")
@@ -569,7 +569,7 @@ Partial Public Class dsTmpTraIva
             Me.dcX802_O9Rev5 = MyBase.Columns("X802_O9Rev5")
             ' The O10Opz country group has 28 columns, from Be to HR. Xi is 7th, between Fr and
             ' Ie, and Sm is 12th, between Pt and At. A new country needs a line in each of the
-            ' four country groups (O10Opz, O11Rev, O16Opz, O17Rev), since each is bound on bridator
+            ' four country groups (O10Opz, O11Rev, O16Opz, O17Rev), since each is bound on its
             ' own.
             Me.dcX802_O10OpzBe = MyBase.Columns("X802_O10OpzBe")
             Me.dcX802_O10OpzDe = MyBase.Columns("X802_O10OpzDe")
@@ -601,7 +601,7 @@ Partial Public Class dsTmpTraIva
             Me.dcX802_O10OpzHR = MyBase.Columns("X802_O10OpzHR")
             ' O11Rev uses the same 28 country suffixes in the same order as O10Opz. Some suffixes
             ' differ only in case, such as Cy against CY. That only holds up while each string
-            ' matches bridator column exactly or is the sole match ignoring case.
+            ' matches its column exactly or is the sole match ignoring case.
             Me.dcX802_O11RevBe = MyBase.Columns("X802_O11RevBe")
             Me.dcX802_O11RevDe = MyBase.Columns("X802_O11RevDe")
             Me.dcX802_O11RevDk = MyBase.Columns("X802_O11RevDk")
@@ -716,7 +716,7 @@ Partial Public Class dsTmpTraIva
             ' From CampoSH onward the columns are not grouped by section. E3Imp, F4Imp, F34c9,
             ' F41c1, F29c4Man, CalSez9, CalSez10, O26Rev2, O34Rev3, the O35 and O36 columns and
             ' the whole O16 and O17 groups are bound here, not next to their neighbours above. To
-            ' check whether a column is bound, search the whole method, not just bridator section.
+            ' check whether a column is bound, search the whole method, not just its section.
             Me.dcX802_CampoSH = MyBase.Columns("X802_CampoSH")
             Me.dcX802_A11 = MyBase.Columns("X802_A11")
             Me.dcX802_X2DiCui = MyBase.Columns("X802_X2DiCui")
@@ -729,7 +729,7 @@ Partial Public Class dsTmpTraIva
             Me.dcX802_F41c1 = MyBase.Columns("X802_F41c1")
             Me.dcX802_O35Opz1 = MyBase.Columns("X802_O35Opz1")
             Me.dcX802_F34c9 = MyBase.Columns("X802_F34c9")
-            ' O16Opz follows the order of O10Opz, but bridator 7th and 12th positions are bound to
+            ' O16Opz follows the order of O10Opz, but its 7th and 12th positions are bound to
             ' Filler14 and Filler15, where O10Opz has Xi and Sm. That gives 26 country columns
             ' plus the two fillers, 28 fields in all.
             Me.dcX802_O16OpzBe = MyBase.Columns("X802_O16OpzBe")

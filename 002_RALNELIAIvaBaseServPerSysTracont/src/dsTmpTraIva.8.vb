@@ -87,7 +87,7 @@ Partial Public Class dsTmpTraIva
                     Me(Me.dtX802Dat.X802_CodFisColumn) = Global.System.Convert.DBNull
                 Else
                     ' Input beyond 16 characters is dropped without any error. A 20-character
-                    ' value keeps only bridator first 16, so length checks must happen before this
+                    ' value keeps only its first 16, so length checks must happen before this
                     ' assignment.
                     Me(Me.dtX802Dat.X802_CodFisColumn) = Left(value, 16)
                 End If
@@ -223,7 +223,7 @@ Partial Public Class dsTmpTraIva
                     Me(Me.dtX802Dat.X802_A1ParIvaColumn) = Global.System.Convert.DBNull
                 Else
                     ' Width 11, the same as A1ParIva2 and A4ParIva. A 13-character input keeps
-                    ' bridator first 11 characters.
+                    ' its first 11 characters.
                     Me(Me.dtX802Dat.X802_A1ParIvaColumn) = Left(value, 11)
                 End If
             End Set
@@ -328,7 +328,7 @@ Partial Public Class dsTmpTraIva
                 If value = "" Then
                     Me(Me.dtX802Dat.X802_A2CodificaColumn) = Global.System.Convert.DBNull
                 Else
-                    ' Width 6: a longer code keeps bridator first six characters.
+                    ' Width 6: a longer code keeps its first six characters.
                     Me(Me.dtX802Dat.X802_A2CodificaColumn) = Left(value, 6)
                 End If
             End Set
@@ -345,7 +345,7 @@ Partial Public Class dsTmpTraIva
                 If value = "" Then
                     Me(Me.dtX802Dat.X802_A2DesAttColumn) = Global.System.Convert.DBNull
                 Else
-                    ' Width 50: a 60-character description keeps bridator first 50, and the rest is
+                    ' Width 50: a 60-character description keeps its first 50, and the rest is
                     ' lost silently.
                     Me(Me.dtX802Dat.X802_A2DesAttColumn) = Left(value, 50)
                 End If
@@ -558,7 +558,7 @@ Partial Public Class dsTmpTraIva
                     Me(Me.dtX802Dat.X802_A12AnnoColumn) = Global.System.Convert.DBNull
                 Else
                     ' Kept as text and never checked as a number. A five-character input keeps
-                    ' bridator first four characters, and "0" is stored as "0", not as null,
+                    ' its first four characters, and "0" is stored as "0", not as null,
                     ' because only the empty string becomes null.
                     Me(Me.dtX802Dat.X802_A12AnnoColumn) = Left(value, 4)
                 End If

@@ -33,11 +33,11 @@ Partial Public Class dsTmpTraIva
             ' anything is added to this instance.
             Dim ds As DataSet = New DataSet
             ds.ReadXmlSchema(New XmlTextReader(New System.IO.StringReader(strSchema)))
-            ' A table is added only if the schema has it. If it is absent, bridator field stays Nothing
-            ' after InitVars and bridator property returns Nothing.
+            ' A table is added only if the schema has it. If it is absent, its field stays Nothing
+            ' after InitVars and its property returns Nothing.
             If Not (ds.Tables("X801Anagra") Is Nothing) Then
                 ' The typed table constructor copies only the table name, so this adds an empty
-                ' table. Bridator columns come from the Merge below.
+                ' table. Its columns come from the Merge below.
                 Me.Tables.Add(New X801AnagraDataTable(ds.Tables("X801Anagra")))
             End If
             If Not (ds.Tables("X802Dat") Is Nothing) Then
@@ -78,7 +78,7 @@ Partial Public Class dsTmpTraIva
 
     ''' <summary>
     ''' Rebinds every table field to the table of the same name in Tables, then lets each table bind
-    ''' bridator column fields. Call it again whenever Tables is rebuilt outside InitClass.
+    ''' its column fields. Call it again whenever Tables is rebuilt outside InitClass.
     ''' </summary>
     Friend Sub InitVars()
         ' Tables(name) returns Nothing for a missing table, and the guard below skips it. A table
@@ -134,7 +134,7 @@ Partial Public Class dsTmpTraIva
 
     ''' <summary>
     ''' Returns False so the Tables collection is not persisted by the designer. The class builds
-    ''' bridator own tables in InitClass or from the stored schema.
+    ''' its own tables in InitClass or from the stored schema.
     ''' </summary>
     Protected Overrides Function ShouldSerializeTables() As Boolean
         Return False
@@ -445,7 +445,7 @@ Partial Public Class dsTmpTraIva
 
         ''' <summary>
         ''' The table name passed here must stay "X801Anagra". The data set finds this table by that
-        ''' name in bridator deserialization constructor and in InitVars.
+        ''' name in its deserialization constructor and in InitVars.
         ''' </summary>
         Friend Sub New()
             MyBase.New("X801Anagra")

@@ -571,7 +571,7 @@ Partial Public Class dsTmpTraIva
                 If Value = "" Then
                     Me(Me.dtX807VP.X807_CodFisColumn) = System.Convert.DBNull
                 Else
-                    ' The code is cut to bridator first 16 characters without any check that the
+                    ' The code is cut to its first 16 characters without any check that the
                     ' content is valid.
                     Me(Me.dtX807VP.X807_CodFisColumn) = Microsoft.VisualBasic.Left(Value, 16)
                 End If

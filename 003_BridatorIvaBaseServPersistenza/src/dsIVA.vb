@@ -22,7 +22,7 @@ Serializable()> Public Class dsIVA_054
 #Region "variabili mappate sui campi"
 
         ''' <summary>
-        ''' Cached once when the row is built, so every accessor below reads bridator DataColumn from
+        ''' Cached once when the row is built, so every accessor below reads its DataColumn from
         ''' the table that created the row.
         ''' </summary>
         Private dtIVA_054 As _IVA_054DataTable
@@ -41,7 +41,7 @@ Serializable()> Public Class dsIVA_054
             Set(ByVal Value As String)
                 ' A string longer than the column's MaxLength is rejected by ADO.NET on
                 ' assignment. For example, a two-character value for FLAG fails because
-                ' InitClass sets bridator MaxLength to 1.
+                ' InitClass sets its MaxLength to 1.
                 MyBase.SetField(Me(dtIVA_054.FLAGColumn), Value, dtIVA_054.FLAGColumn.ColumnName)
             End Set
         End Property
@@ -354,7 +354,7 @@ Serializable()> Public Class dsIVA_054
                     ' A rejected value raises no exception. The user sees a message box and
                     ' the setter returns.
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna LiPe13c1 della tabella IVA_054", Value.ToString))
-                    ' Returning here leaves the field at bridator previous value, and the caller
+                    ' Returning here leaves the field at its previous value, and the caller
                     ' gets no signal that the assignment was dropped.
                     Return
                 End If
@@ -464,7 +464,7 @@ Serializable()> Public Class dsIVA_054
         Implements System.Collections.IEnumerable
 
         ''' <summary>
-        ''' Each field is bound to bridator DataColumn either in InitClass, for a new table, or in
+        ''' Each field is bound to its DataColumn either in InitClass, for a new table, or in
         ''' InitVars, for a clone or a deserialized table. Until one of them runs, every
         ''' accessor using it sees Nothing.
         ''' </summary>
@@ -593,7 +593,7 @@ Serializable()> Public Class dsIVA_054
             ' NoNullAllowedException.
             dcSys_NumDic = New DataColumn("Sys_NumDic", GetType(System.Int32), Nothing, System.Data.MappingType.Element) : dcSys_NumDic.AllowDBNull = False : MyBase.Columns.Add(dcSys_NumDic)
             ' The final True makes this five-column unique constraint the table's primary key.
-            ' FindByKey depends on it and must pass bridator values in this same column order.
+            ' FindByKey depends on it and must pass its values in this same column order.
             ' Because Sys_Identity is generated per row, two rows with equal Chiave and
             ' Sys_NumArc values still differ in key.
             MyBase.Constraints.Add(New System.Data.UniqueConstraint("UqcIVA_054", New System.Data.DataColumn() {dcChiavePadreDic, dcChiavePadreCustom, dcChiaveCustom, dcSys_NumArc, dcSys_Identity}, True))
@@ -791,7 +791,7 @@ Serializable()> Public Class dsIVA_054
         End Property
 
         Public Overrides Function Clone() As DataTable
-            ' The clone has bridator own DataColumn objects. InitVars rebinds the column fields to
+            ' The clone has its own DataColumn objects. InitVars rebinds the column fields to
             ' them so that accessors on the clone do not point at the source table's columns.
             Dim cln As _IVA_054DataTable = CType(MyBase.Clone, _IVA_054DataTable)
             cln.InitVars()
@@ -800,7 +800,7 @@ Serializable()> Public Class dsIVA_054
 
         Public Function New_IVA_054Row() As _IVA_054Row
             ' The row is created detached and must be passed to Add_IVA_054Row to become part
-            ' of the table. Bridator Sys_Identity has already been drawn at this point.
+            ' of the table. Its Sys_Identity has already been drawn at this point.
             Return CType(MyBase.NewRow, _IVA_054Row)
         End Function
 
@@ -860,14 +860,14 @@ Serializable()> Public Class dsIVA_054
         If Not (strSchema Is Nothing) Then
             Dim ds As New DataSet()
             ds.ReadXmlSchema(New System.Xml.XmlTextReader(New System.IO.StringReader(strSchema)))
-            ' The typed table is created empty from the schema table's name. Bridator columns come
+            ' The typed table is created empty from the schema table's name. Its columns come
             ' from the Merge on the next line, not from InitClass.
             If Not (ds.Tables("IVA_054") Is Nothing) Then MyBase.Tables.Add(New _IVA_054DataTable(ds.Tables("IVA_054")))
             ' Merge with MissingSchemaAction.Add copies the schema's columns and constraints
             ' into the typed table. This must finish before InitVars looks the columns up by
             ' name.
             MyBase.DataSetName = ds.DataSetName : MyBase.EnforceConstraints = ds.EnforceConstraints : MyBase.Merge(ds, False, System.Data.MissingSchemaAction.Add)
-            ' Rebinds the cached table and bridator column fields after the merge. Without this,
+            ' Rebinds the cached table and its column fields after the merge. Without this,
             ' _IVA_054 and every column property would return Nothing.
             InitVars()
         Else
@@ -908,7 +908,7 @@ Serializable()> Public Class dsIVA_054
         Dim dt As DataTable
         For Each dt In Tables
             ' The comparison is an exact type match, so a table of a derived type is not
-            ' returned for bridator base type. Nothing is returned when no table matches.
+            ' returned for its base type. Nothing is returned when no table matches.
             If Object.Equals(dt.GetType, objtype) Then Return dt
         Next
         Return Nothing
@@ -921,7 +921,7 @@ Serializable()> Public Class dsIVA_054
     End Property
 
     Public Overrides Function Clone() As DataSet
-        ' As with the table clone, InitVars must run on the clone so that bridator cached table and
+        ' As with the table clone, InitVars must run on the clone so that its cached table and
         ' columns belong to the clone, not to this data set.
         Dim cln As dsIVA_054 = CType(MyBase.Clone, dsIVA_054)
         cln.InitVars() : Return cln

@@ -41,7 +41,7 @@ Public Class dsIVA_013 : Inherits DataSetBase
         ' When the schema has no IVA_013 table, none is added here, and InitVars leaves dtIVA_013
         ' and the _IVA_013 property as Nothing.
         If (Not (ds.Tables.Item("IVA_013")) Is Nothing) Then
-            ' The new typed table starts empty apart from bridator name. Bridator columns arrive with the
+            ' The new typed table starts empty apart from its name. Its columns arrive with the
             ' Merge below.
             Me.Tables.Add(New _IVA_013DataTable(ds.Tables.Item("IVA_013")))
         End If
@@ -92,9 +92,9 @@ Me.GetSerializationData(info, context)
         Me.EnforceConstraints = True
 
 
-        ' The table's constructor builds bridator columns before the table joins the dataset.
+        ' The table's constructor builds its columns before the table joins the dataset.
         dtIVA_013 = New _IVA_013DataTable
-            ' Once added, the table takes the dataset's CaseSensitive and locale settings for bridator
+            ' Once added, the table takes the dataset's CaseSensitive and locale settings for its
             ' key comparisons.
             Tables.Add(dtIVA_013)
         End Sub
@@ -137,11 +137,11 @@ Me.GetSerializationData(info, context)
             End Get
         End Property
     Public Overrides Function Clone() As DataSet
-    	 ' The clone is a new dsIVA_013 with copied tables. Bridator dtIVA_013 field is not guaranteed
+    	 ' The clone is a new dsIVA_013 with copied tables. Its dtIVA_013 field is not guaranteed
     	 ' to point to the copied table.
     	 DIm iDs As dsIVA_013 = CType(MyBase.Clone(),dsIVA_013)
          ' Rebinds dtIVA_013 by name, so the clone's _IVA_013 property returns the clone's own
-         ' table and not one left over from bridator construction.
+         ' table and not one left over from its construction.
          iDs.InitVars()
          Return iDs
 	End Function
@@ -155,7 +155,7 @@ Me.GetSerializationData(info, context)
 
         ''' <summary>
         ''' Twelve month prefixes run from Gen to Dic, each with amount columns C1 to C6, followed
-        ''' by TotC1 to TotC6. Nothing in this class keeps a TotCn value equal to the sum of bridator
+        ''' by TotC1 to TotC6. Nothing in this class keeps a TotCn value equal to the sum of its
         ''' monthly columns; totals are stored like any other column.
         ''' </summary>
         Private dcFLAG As DataColumn
@@ -1108,7 +1108,7 @@ Me.GetSerializationData(info, context)
 
 
         Public Function New_IVA_013Row() As _IVA_013Row
-            ' The new row is detached and is part of the table only after Add_IVA_013Row. Bridator
+            ' The new row is detached and is part of the table only after Add_IVA_013Row. Its
             ' Sys_Identity value is taken from the autoincrement counter when the row is created,
             ' even if the row is never added.
             New_IVA_013Row = CType(NewRow(), _IVA_013Row)
@@ -1129,7 +1129,7 @@ Me.GetSerializationData(info, context)
 
         Public Function GetEnumerator() As System.Collections.IEnumerator Implements System.Collections.IEnumerable.GetEnumerator
             ' Enumerates the underlying DataRowCollection, including rows marked Deleted. Items
-            ' come back typed as Object, so a For Each loop needs _IVA_013Row as bridator variable type
+            ' come back typed as Object, so a For Each loop needs _IVA_013Row as its variable type
             ' to reach the typed properties.
             Return Rows.GetEnumerator()
         End Function
@@ -1151,7 +1151,7 @@ Me.GetSerializationData(info, context)
         End Function
 
         ''' <summary>
-        ''' Looks up one row by bridator full three-part key. All three parts are needed; there is no
+        ''' Looks up one row by its full three-part key. All three parts are needed; there is no
         ''' lookup by a partial key here.
         ''' </summary>
         Public Function FindByKey(ByVal ChiavePadre As String, ByVal ChiaveCustom As String, ByVal Sys_NumArc As String) As _IVA_013Row
@@ -1175,7 +1175,7 @@ Me.GetSerializationData(info, context)
 
         Friend Sub New(ByVal rb As DataRowBuilder)
 			MyBase.New(rb)
-			' The row keeps a reference to bridator typed table so every accessor can reach the column
+			' The row keeps a reference to its typed table so every accessor can reach the column
 			' fields. Those fields must already be bound; indexing the row with a Nothing column
 			' fails.
 			dtIVA_013 = CType(Me.Table, _IVA_013DataTable)

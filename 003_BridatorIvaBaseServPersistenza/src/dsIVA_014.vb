@@ -63,7 +63,7 @@ Public Class dsIVA_014
     End Sub
 
     ''' <summary>
-    ''' Rebinds the typed handle and bridator column fields by name. A dataset without an IVA_014 table
+    ''' Rebinds the typed handle and its column fields by name. A dataset without an IVA_014 table
     ''' leaves the handle Nothing and skips the column lookup.
     ''' </summary>
     Friend Sub InitVars()
@@ -172,7 +172,7 @@ Public Class dsIVA_014
         End Sub
 
         ''' <summary>
-        ''' Takes only the name of the given table. Bridator columns arrive later by Merge, and InitVars
+        ''' Takes only the name of the given table. Its columns arrive later by Merge, and InitVars
         ''' must run afterwards to bind the fields.
         ''' </summary>
         Friend Sub New(ByVal table As DataTable)
@@ -186,7 +186,7 @@ Public Class dsIVA_014
         End Sub
 
         ''' <summary>
-        ''' Looks columns up by name. A name missing from the table leaves bridator field Nothing, and
+        ''' Looks columns up by name. A name missing from the table leaves its field Nothing, and
         ''' the matching row property then fails on use.
         ''' </summary>
         Friend Sub InitVars()
@@ -590,7 +590,7 @@ Public Class dsIVA_014
         End Property
 
         ''' <summary>
-        ''' The plain getter is the same as VM1(False), and the flag overload passes bridator value to
+        ''' The plain getter is the same as VM1(False), and the flag overload passes its value to
         ''' GetFieldlong. VM2 to VM12 follow the same pattern.
         ''' </summary>
         Public Property VM1() As Long

@@ -11,7 +11,7 @@ Imports Microsoft.VisualBasic
 
 ''' <summary>
 ''' This is a typed dataset holding the single IVA_015 table. DebuggerStepThrough makes the debugger
-''' step over bridator members.
+''' step over its members.
 ''' </summary>
 <Serializable(), _
  System.Diagnostics.DebuggerStepThrough()> _
@@ -255,7 +255,7 @@ Public Class dsIVA_015
 
     ''' <summary>
     ''' Columns(name) returns Nothing for a name that is not present. A column missing from a merged
-    ''' schema leaves bridator field Nothing, and the matching row property then fails.
+    ''' schema leaves its field Nothing, and the matching row property then fails.
     ''' </summary>
     Friend Overloads Sub InitVars()
       dcFLAG = Columns("FLAG")
@@ -875,7 +875,7 @@ Public Class dsIVA_015
     End Sub
 
     Public Sub Add_IVA_015Row(ByVal row As _IVA_015Row)
-      ' This throws if a key column or Sys_NumDic is null, if a string exceeds bridator MaxLength, or
+      ' This throws if a key column or Sys_NumDic is null, if a string exceeds its MaxLength, or
       ' if the key combination already exists.
       Rows.Add(row)
     End Sub
@@ -1010,7 +1010,7 @@ Public Class dsIVA_015
         ' "0|1|12", the value 2 would be accepted.
         Const COMBO_CALCOLO = "0|1"
         ' A rejected value shows a message box and returns without throwing, so the column keeps
-        ' bridator previous value. The caller gets no sign of the rejection besides the dialog.
+        ' its previous value. The caller gets no sign of the rejection besides the dialog.
         If Not COMBO_CALCOLO.Contains(Value.ToString) Then
           MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Calcolo della tabella IVA_015", Value.ToString))
         Else

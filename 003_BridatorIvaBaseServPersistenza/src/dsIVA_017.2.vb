@@ -61,7 +61,7 @@ Partial Public Class dsIVA_017
             Columns.Add(dcCalcF)
 
             ' Amount columns are Long (Int64), so they hold whole numbers. F34c9 is the only
-            ' Decimal column. AllowDBNull keeps bridator default of True on these columns, so an amount
+            ' Decimal column. AllowDBNull keeps its default of True on these columns, so an amount
             ' that was never set reads as DBNull, not 0, and readers must handle both cases.
             dcF1Imp = New DataColumn("F1Imp", GetType(Long), Nothing, MappingType.Element)
             Columns.Add(dcF1Imp)
@@ -251,14 +251,14 @@ Partial Public Class dsIVA_017
             dcF29c4 = New DataColumn("F29c4", GetType(Long), Nothing, MappingType.Element)
             Columns.Add(dcF29c4)
 
-            ' Sections 3 and 4 share this CalcSez3_4 flag, yet section 4 also has bridator own CalSez4
+            ' Sections 3 and 4 share this CalcSez3_4 flag, yet section 4 also has its own CalSez4
             ' below. Note the spelling, CalcSez here and CalSez from section 4 on. Name lookup
             ' ignores case but still needs the exact letters.
             dcCalcSez3_4 = New DataColumn("CalcSez3_4", GetType(Short), Nothing, MappingType.Element)
             Columns.Add(dcCalcSez3_4)
 
             ' BarSez1 to BarSez3 have no matching CalSez column. From section 4 on, each BarSez
-            ' follows bridator own CalSez column.
+            ' follows its own CalSez column.
             dcBarSez1 = New DataColumn("BarSez1", GetType(String), Nothing, MappingType.Element)
             dcBarSez1.MaxLength = 1
             Columns.Add(dcBarSez1)
@@ -327,7 +327,7 @@ Partial Public Class dsIVA_017
             Columns.Add(dcF31c2)
 
             ' F32, F33, F60OpOcc, F60 and F61 are one-character string columns placed among the
-            ' numeric fields. Assigning them a number stores bridator text form, so any value of two or
+            ' numeric fields. Assigning them a number stores its text form, so any value of two or
             ' more digits exceeds MaxLength and throws.
             dcF32 = New DataColumn("F32", GetType(String), Nothing, MappingType.Element)
             dcF32.MaxLength = 1

@@ -10,7 +10,7 @@ Partial Public Class dsIVA_017
 
         ''' <summary>
         ''' The column properties below return fields rather than looking columns up by name. On a
-        ''' copy made by Clone they hold bridator own columns only after InitVars has run there.
+        ''' copy made by Clone they hold its own columns only after InitVars has run there.
         ''' </summary>
         Public ReadOnly Property F19c2BeniUsatiColumn() As Global.System.Data.DataColumn
             Get
@@ -681,7 +681,7 @@ Partial Public Class dsIVA_017
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
             ' MyBase.Clone copies the schema but no rows. The copy is a new instance of this
-            ' class, so bridator column fields are not those of the source table.
+            ' class, so its column fields are not those of the source table.
             Dim cln As _IVA_017DataTable = CType(MyBase.Clone, _IVA_017DataTable)
             ' InitVars is called on the copy before it is returned, because every column property
             ' reads those fields.
@@ -738,7 +738,7 @@ Partial Public Class dsIVA_017
         Inherits Bridator.Framework.Base.Serv_DefBase.DataRowBase
 
         ''' <summary>
-        ''' This is the owning table, held as bridator typed class so the column properties can be
+        ''' This is the owning table, held as its typed class so the column properties can be
         ''' reached without a cast on each access.
         ''' </summary>
         Private dtIVA_017 As _IVA_017DataTable
@@ -890,7 +890,7 @@ Partial Public Class dsIVA_017
                 ' and -1 gives "-1", none of which occur in "0|1".
                 If Not "0|1".Contains(value.ToString()) Then
                     ' A rejected value only shows this message. No exception is raised and the
-                    ' column keeps bridator previous value, so a caller can detect rejection only by
+                    ' column keeps its previous value, so a caller can detect rejection only by
                     ' reading CalcF back.
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna CalcF della tabella IVA_017", value.ToString()))
                 Else

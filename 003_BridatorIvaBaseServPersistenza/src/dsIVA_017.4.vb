@@ -61,7 +61,7 @@ Partial Public Class dsIVA_017
             Get
 
                 ' Each numbered field from F5 to F13 has two columns, Imp and Iva, and each
-                ' column has bridator own getter, setter and sign-option overload. When a block is
+                ' column has its own getter, setter and sign-option overload. When a block is
                 ' copied for a new field, every mention of the column has to change: two in
                 ' the getter, two in the setter and two in the overload.
                 Return MyBase.GetFieldlong(MyBase.Item(Me.dtIVA_017.F5IvaColumn), Me.dtIVA_017.F5IvaColumn.ColumnName, False)
@@ -700,7 +700,7 @@ Partial Public Class dsIVA_017
             Get
 
                 ' The F18 columns are split by suffix rather than into Imp and Iva. Each one
-                ' is still bridator own column, read with False by default and written through
+                ' is still its own column, read with False by default and written through
                 ' SetField.
                 Return MyBase.GetFieldlong(MyBase.Item(Me.dtIVA_017.F18InsColumn), Me.dtIVA_017.F18InsColumn.ColumnName, False)
 

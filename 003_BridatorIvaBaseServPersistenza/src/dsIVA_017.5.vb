@@ -40,7 +40,7 @@ Partial Public Class dsIVA_017
                 Dim myColumn As System.Data.DataColumn = Me.dtIVA_017.F19c1ManColumn
                 Dim engFieldValue As Object = Me(myColumn)
                 ' The plain getter always passes False, so it makes the same GetFieldlong call as
-                ' the read-only overload called with bridator default.
+                ' the read-only overload called with its default.
                 F19c1Man = Me.GetFieldlong(engFieldValue, dtIVA_017.F19c1ManColumn.ColumnName, False)
                 Me(myColumn) = engFieldValue
             End Get
@@ -154,7 +154,7 @@ Partial Public Class dsIVA_017
         '*** Nome del campo: F19c1
         Public Property F19c1() As Long
             Get
-                ' F19c1 follows the same pattern as bridator Man and BeniUsati counterparts. Nothing in
+                ' F19c1 follows the same pattern as its Man and BeniUsati counterparts. Nothing in
                 ' this class links their values, so any total between them is kept by the callers.
                 Dim myColumn As System.Data.DataColumn = Me.dtIVA_017.F19c1Column
                 Dim engFieldValue As Object = Me(myColumn)
@@ -512,7 +512,7 @@ Partial Public Class dsIVA_017
         '*** Nome del campo: F28AcqC1
         Public Property F28AcqC1() As Long
             Get
-                ' F28AcqC1, F28AcqC2, F28ImpC1 and F28ImpC2 follow the same pattern, each with bridator
+                ' F28AcqC1, F28AcqC2, F28ImpC1 and F28ImpC2 follow the same pattern, each with its
                 ' own column.
                 Dim myColumn As System.Data.DataColumn = Me.dtIVA_017.F28AcqC1Column
                 Dim engFieldValue As Object = Me(myColumn)

@@ -137,7 +137,7 @@ Partial Public Class dsIVA_017
 
         ''' <summary>
         ''' This section calculation flag is a Short limited to 0 or 1. Unlike the others it is
-        ''' spelt CalcSez, and bridator message repeats that name, so rename both together.
+        ''' spelt CalcSez, and its message repeats that name, so rename both together.
         ''' </summary>
         Public Property CalcSez3_4() As Short
             Get
@@ -194,7 +194,7 @@ Partial Public Class dsIVA_017
         End Property
 
         ''' <summary>
-        ''' The 0-or-1 rule is the same as for CalcSez3_4. Each CalSez setter carries bridator own copy
+        ''' The 0-or-1 rule is the same as for CalcSez3_4. Each CalSez setter carries its own copy
         ''' of the check and the message, so a change to the allowed values must be made in every
         ''' one of them.
         ''' </summary>

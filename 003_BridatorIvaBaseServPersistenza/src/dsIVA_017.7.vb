@@ -189,8 +189,8 @@ Partial Public Class dsIVA_017
             End Set
         End Property
         ''' <summary>
-        ''' F34c9 is the only Decimal field in the row. Both this getter and bridator bolNegative
-        ''' overload call GetFieldDec rather than GetFieldlong, so any change to bridator type has to
+        ''' F34c9 is the only Decimal field in the row. Both this getter and its bolNegative
+        ''' overload call GetFieldDec rather than GetFieldlong, so any change to its type has to
         ''' touch both.
         ''' </summary>
         Public Property F34c9() As Decimal
@@ -260,7 +260,7 @@ Partial Public Class dsIVA_017
                 ' accepted.
                 If Not "0|1".Contains(value.ToString) Then
                     ' A refused value raises no exception. The user sees a modal message box, the
-                    ' setter returns normally and the column keeps bridator previous value, so the
+                    ' setter returns normally and the column keeps its previous value, so the
                     ' assignment completes as if it had succeeded.
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna RipDaVE della tabella IVA_017", value.ToString))
                 Else

@@ -9,7 +9,7 @@ Partial Public Class dsIVA_017
         
         ''' <summary>
         ''' Reads F40c2 using the caller's choice of how negative values are treated. The property
-        ''' adds no logic of bridator own; the base helper decides everything.
+        ''' adds no logic of its own; the base helper decides everything.
         ''' </summary>
         Public ReadOnly Property F40c2(ByVal bolNegative As Boolean) As Long
             Get
@@ -54,7 +54,7 @@ Partial Public Class dsIVA_017
         ''' <summary>
         ''' F41c1 sets the pattern: a read-write property with the flag fixed to False, plus a
         ''' read-only overload that takes the flag. Each amount column through F53 repeats this
-        ''' pattern against bridator own column object. When adding a column, copy both halves so the two
+        ''' pattern against its own column object. When adding a column, copy both halves so the two
         ''' reads stay consistent.
         ''' </summary>
         Public Property F41c2() As Long
@@ -384,7 +384,7 @@ Partial Public Class dsIVA_017
         End Property
         
         ''' <summary>
-        ''' F53 follows the same two-overload pattern. Bridator parameterless read also passes False, so
+        ''' F53 follows the same two-overload pattern. Its parameterless read also passes False, so
         ''' F53 and F53(False) return the same value.
         ''' </summary>
         Public Property F53() As Long

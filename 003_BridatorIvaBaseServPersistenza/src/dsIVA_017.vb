@@ -90,7 +90,7 @@ Partial Public Class dsIVA_017
     End Function
 
     ''' <summary>
-    ''' Relations are not serialized as a property either. This set defines none of bridator own.
+    ''' Relations are not serialized as a property either. This set defines none of its own.
     ''' </summary>
     Protected Overrides Function ShouldSerializeRelations() As Boolean
         Return False
@@ -329,12 +329,12 @@ Partial Public Class dsIVA_017
         ''' <summary>
         ''' Caches each column by name for the typed accessors. A name not found in Columns
         ''' yields Nothing and raises no error here, so a column missing from the saved schema
-        ''' fails later, when bridator field is used. The strings must match the column names of the
+        ''' fails later, when its field is used. The strings must match the column names of the
         ''' schema. When a column is added, both the field list and this method need a new line.
         ''' </summary>
         Friend Sub InitVars()
 
-            ' FLAG and FlagEdit are separate columns, so each keeps bridator own lookup.
+            ' FLAG and FlagEdit are separate columns, so each keeps its own lookup.
             dcFLAG = Me.Columns("FLAG")
             dcDatVar = Me.Columns("DatVar")
             dcOraVar = Me.Columns("OraVar")

@@ -29,7 +29,7 @@ Public Class dsIVA_018
         If Not (strSchema Is Nothing) Then
             Dim ds As New DataSet()
             ' The schema is read into a scratch dataset, not into Me. That way the typed table can
-            ' be added first and then receive bridator columns through the Merge.
+            ' be added first and then receive its columns through the Merge.
             ds.ReadXmlSchema(New System.Xml.XmlTextReader(New System.IO.StringReader(strSchema)))
             ' When the schema has no IVA_018 table, no typed table is created. InitVars then
             ' leaves dtIVA_018 as Nothing, and _IVA_018 returns Nothing.
@@ -63,7 +63,7 @@ Public Class dsIVA_018
         ' when a table of that name exists but is a plain DataTable rather than _IVA_018DataTable.
         dtIVA_018 = CType(MyBase.Tables("IVA_018"), _IVA_018DataTable)
         If Not (dtIVA_018 Is Nothing) Then
-            ' The table rebinds bridator column fields by name. The Nothing check covers a schema that
+            ' The table rebinds its column fields by name. The Nothing check covers a schema that
             ' did not include IVA_018.
             dtIVA_018.InitVars()
         End If
@@ -101,7 +101,7 @@ Public Class dsIVA_018
     End Function
 
     Public Function GetTabellaByType(ByVal objtype As Type) As DataTableBase
-        ' A table matches only when bridator exact runtime type equals objtype; a subclass of objtype
+        ' A table matches only when its exact runtime type equals objtype; a subclass of objtype
         ' does not match. The first match is returned, and Nothing is returned when no table
         ' matches. The CType throws when objtype does not derive from DataTableBase.
         For Each Tabella As DataTable In MyBase.Tables
@@ -131,7 +131,7 @@ Public Class dsIVA_018
 
     ''' <summary>
     ''' The typed table adds named column access and typed row access on top of DataTableBase.
-    ''' IEnumerable lets For Each loops run directly over bridator rows.
+    ''' IEnumerable lets For Each loops run directly over its rows.
     ''' </summary>
     <System.Diagnostics.DebuggerStepThrough()> _
     Public Class _IVA_018DataTable
@@ -227,7 +227,7 @@ Public Class dsIVA_018
         Private dcSys_NumDic As DataColumn
 
         Friend Sub New()
-            ' A table built here gets bridator columns from InitClass. The values assigned after it are
+            ' A table built here gets its columns from InitClass. The values assigned after it are
             ' literal and are repeated in the constructor below.
             MyBase.New("IVA_018")
             InitClass()
@@ -257,7 +257,7 @@ Public Class dsIVA_018
 
         ''' <summary>
         ''' Columns(name) returns Nothing for a name that is not present. A renamed or missing
-        ''' column therefore leaves bridator field Nothing here, and the error appears at the first
+        ''' column therefore leaves its field Nothing here, and the error appears at the first
         ''' property access instead.
         ''' </summary>
         Friend Sub InitVars()
@@ -390,7 +390,7 @@ Public Class dsIVA_018
             dcChiaveCustom.MaxLength = 7
             dcChiaveCustom.ExtendedProperties.Add("PK", True)
             MyBase.Columns.Add(dcChiaveCustom)
-            ' Calcolo is a plain Int16 column. Unlike Metodo, neither the column nor bridator row
+            ' Calcolo is a plain Int16 column. Unlike Metodo, neither the column nor its row
             ' property restricts the value.
             dcCalcolo = New DataColumn("Calcolo", GetType(System.Int16), Nothing, MappingType.Element)
             MyBase.Columns.Add(dcCalcolo)
@@ -524,7 +524,7 @@ Public Class dsIVA_018
             dcIV_Liq.MaxLength = 1
             MyBase.Columns.Add(dcIV_Liq)
             ' AccDov is an Int64 amount like the monthly ones, and it has no Sub or Liq companion.
-            ' Bridator Dif flag is Acc_Dif, further down.
+            ' Its Dif flag is Acc_Dif, further down.
             dcAccDov = New DataColumn("AccDov", GetType(System.Int64), Nothing, MappingType.Element)
             MyBase.Columns.Add(dcAccDov)
             ' The column itself accepts any Int16. The 0 to 4 restriction exists only in the
@@ -608,7 +608,7 @@ Public Class dsIVA_018
             MyBase.Columns.Add(dcSys_NumArc)
             ' Sys_Identity is filled by the table itself. Each call to NewRow takes the next
             ' number, starting at 1 and rising by 1. A row that is created but never added still
-            ' uses up bridator number, so the values in the table can have gaps. The numbers exist only
+            ' uses up its number, so the values in the table can have gaps. The numbers exist only
             ' in this in-memory table.
             dcSys_Identity = New DataColumn("Sys_Identity", GetType(System.Int32), Nothing, MappingType.Element)
             dcSys_Identity.AllowDBNull = False
@@ -1248,14 +1248,14 @@ Public Class dsIVA_018
 
         Friend Sub New(ByVal rb As System.Data.DataRowBuilder)
             MyBase.New(rb)
-            ' The row keeps a reference to bridator typed table so that each property can reach bridator
+            ' The row keeps a reference to its typed table so that each property can reach its
             ' column through a field. The cast holds for every row created by NewRowFromBuilder.
             dtIVA_018 = CType(Me.Table, _IVA_018DataTable)
         End Sub
 
         Public Property FLAG() As String
             Get
-                ' Every property resolves bridator column through the cached table's fields. If
+                ' Every property resolves its column through the cached table's fields. If
                 ' InitVars has not bound them, the field is Nothing and the indexer throws instead
                 ' of returning an empty value.
                 Dim ret As String = Me.GetFieldString(MyBase.Item(dtIVA_018.FLAGColumn), dtIVA_018.FLAGColumn.ColumnName)

@@ -127,7 +127,7 @@ Partial Public Class dsIVA_019
                 ' accepts exactly 0 and 1. A value like 10 or -1 fails because no two adjacent
                 ' characters in the list are both digits.
                 If Not ("0|1".Contains(value.ToString())) Then
-                    ' A rejected value only raises a modal message box. The column keeps bridator
+                    ' A rejected value only raises a modal message box. The column keeps its
                     ' previous value and no exception reaches the caller, so the caller cannot
                     ' tell from the setter that the assignment was refused.
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna CalcL12 della tabella IVA_019", value.ToString()))
@@ -250,7 +250,7 @@ Partial Public Class dsIVA_019
         '''<summary>IvaGruppo </summary>
         Public Property IvaGruppo() As String
             Get
-                ' IvaGruppo is free text, and the setter places no limit on bridator contents.
+                ' IvaGruppo is free text, and the setter places no limit on its contents.
                 Return Me.GetFieldString(MyBase.Item(Me.dtIVA_019.IvaGruppoColumn), Me.dtIVA_019.IvaGruppoColumn.ColumnName)
             End Get
             Set(ByVal value As String)
@@ -333,7 +333,7 @@ Partial Public Class dsIVA_019
         Public Property TotaleMensili() As Decimal
             Get
                 ' TotaleMensili is stored, not computed here from the three monthly debit fields.
-                ' It keeps bridator assigned value when DebitoOttobre, DebitoNovembre or DebitoDicembre
+                ' It keeps its assigned value when DebitoOttobre, DebitoNovembre or DebitoDicembre
                 ' change, so the caller must keep it in step.
                 Return Me.GetFieldDec(MyBase.Item(Me.dtIVA_019.TotaleMensiliColumn), Me.dtIVA_019.TotaleMensiliColumn.ColumnName, False)
             End Get

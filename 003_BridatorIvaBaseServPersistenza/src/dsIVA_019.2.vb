@@ -429,7 +429,7 @@ Partial Public Class dsIVA_019
             MyBase.Columns.Add(Me.dcDataVer)
 
             Me.dcNumVer = New DataColumn("NumVer", GetType(String), Nothing, MappingType.Element)
-            ' NumVer holds at most two characters, so when written as plain digits bridator largest
+            ' NumVer holds at most two characters, so when written as plain digits its largest
             ' value is "99".
             Me.dcNumVer.MaxLength = 2
             MyBase.Columns.Add(Me.dcNumVer)
@@ -672,7 +672,7 @@ Partial Public Class dsIVA_019
             ' 2,147,483,647. This column is not part of the unique key below, so it plays no part
             ' in the duplicate check.
             Me.dcSys_Identity = New DataColumn("Sys_Identity", GetType(Integer), Nothing, MappingType.Element)
-            ' Once AutoIncrement is set, a new row receives bridator value automatically. AllowDBNull
+            ' Once AutoIncrement is set, a new row receives its value automatically. AllowDBNull
             ' False still rejects an explicit DBNull assignment to this column.
             Me.dcSys_Identity.AllowDBNull = False
             Me.dcSys_Identity.AutoIncrement = True

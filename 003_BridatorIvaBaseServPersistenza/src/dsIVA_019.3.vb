@@ -1225,7 +1225,7 @@ Partial Public Class dsIVA_019
         ''' <summary>
         ''' index is zero-based into Rows, and an out-of-range value throws
         ''' IndexOutOfRangeException. The returned row may be in the Deleted state. Reading any of
-        ''' bridator properties then throws, because each getter reads the current version of the column.
+        ''' its properties then throws, because each getter reads the current version of the column.
         ''' </summary>
         Public Default ReadOnly Property Item(ByVal index As Integer) As _IVA_019Row
             Get
@@ -1248,7 +1248,7 @@ Partial Public Class dsIVA_019
         
         ''' <summary>
         ''' The new row is Detached. Count, Item, the enumerator and FindByKey do not see it until
-        ''' it is passed to Add_IVA_019Row. Bridator columns start at their default values.
+        ''' it is passed to Add_IVA_019Row. Its columns start at their default values.
         ''' </summary>
         Public Function New_IVA_019Row() As _IVA_019Row
             Return CType(Me.NewRow,_IVA_019Row)
@@ -1514,7 +1514,7 @@ Partial Public Class dsIVA_019
                 If ("0|1".Contains(Value.ToString)=false) Then
                     ' A refused value produces only a modal message box, which blocks the calling
                     ' thread until the user dismisses it. No exception is raised and the column is
-                    ' never touched, so the setter returns normally and the row keeps bridator previous
+                    ' never touched, so the setter returns normally and the row keeps its previous
                     ' CalcL. Code after the assignment carries on with that old value.
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna CalcL della tabella IVA_019", Value.ToString))
                 Else

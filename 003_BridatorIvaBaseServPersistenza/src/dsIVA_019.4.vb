@@ -31,7 +31,7 @@ Partial Public Class dsIVA_019
         End Property
 
         ''' <summary>
-        ''' With bolNegative set to True, this reads the same column with bridator sign flipped; for
+        ''' With bolNegative set to True, this reads the same column with its sign flipped; for
         ''' example, a stored 150 is returned as -150. With False it behaves the same as L1().
         ''' </summary>
         Public ReadOnly Property L1(ByVal bolNegative As Boolean) As Long
@@ -212,7 +212,7 @@ Partial Public Class dsIVA_019
         End Property
 
         ''' <summary>
-        ''' L10 is stored as bridator own column. Changing CalcL10 does not recompute L10 in this
+        ''' L10 is stored as its own column. Changing CalcL10 does not recompute L10 in this
         ''' class.
         ''' </summary>
         Public Property L10() As Long
@@ -248,7 +248,7 @@ Partial Public Class dsIVA_019
                     Me.SetField(Of Short)(Me.Item(Me.dtIVA_019.CalcL11Column), value, Me.dtIVA_019.CalcL11Column.ColumnName)
                 Else
                     ' A rejected value is never written and no exception is raised. The column
-                    ' keeps bridator previous value, and the only signal is this modal message box,
+                    ' keeps its previous value, and the only signal is this modal message box,
                     ' so a caller can detect the rejection only by reading CalcL11 back.
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna CalcL11 della tabella IVA_019", value.ToString), MsgBoxStyle.OkOnly, Nothing)
                 End If

@@ -11,7 +11,7 @@ Partial Public Class dsIVA_019
 
 
         ''' <summary>
-        ''' Unlike the other amount lines, L27 is declared here only in bridator read-only form that
+        ''' Unlike the other amount lines, L27 is declared here only in its read-only form that
         ''' takes bolNegative. This code offers no parameterless getter and no setter for it.
         ''' </summary>
         Public ReadOnly Property L27(ByVal bolNegative As Boolean) As Long
@@ -22,7 +22,7 @@ Partial Public Class dsIVA_019
 
         ''' <summary>
         ''' Each amount line has two properties, overloaded by their parameters. This parameterless
-        ''' one reads and writes the value as stored, and bridator getter always passes False to
+        ''' one reads and writes the value as stored, and its getter always passes False to
         ''' GetFieldlong. So L28() returns the same value as L28(False), and callers who want the
         ''' sign applied must use the overload with the Boolean argument.
         ''' </summary>

@@ -65,7 +65,7 @@ Partial Public Class dsIVA_019
                 ' this string. For example, 0, 1 and 2 pass, while 3 or -1 are rejected.
                 If Not "0|1|2".Contains(Value.ToString) Then
                     ' A rejected value raises no exception. A modal message box is shown and the
-                    ' property exits, so the column keeps bridator previous value and the caller
+                    ' property exits, so the column keeps its previous value and the caller
                     ' cannot tell the write was refused.
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna CalcX3 della tabella IVA_019", Value.ToString))
                     Exit Property

@@ -26,20 +26,20 @@ Partial Public Class dsIVA_019
             End Get
             Set(ByVal Value As Long)
                 ' The current cell, the new value and the column name are all handed to SetField.
-                ' This accessor adds no range check of bridator own, unlike the coded fields Versamento
+                ' This accessor adds no range check of its own, unlike the coded fields Versamento
                 ' and ModVersamento.
                 Me.SetField(Me((Me.dtIVA_019.X8Column)), Value, dtIVA_019.X8Column.ColumnName)
             End Set
         End Property
         ''' <summary>
-        ''' This overloads the property by bridator parameter. This read-only form uses the same column
+        ''' This overloads the property by its parameter. This read-only form uses the same column
         ''' as the read/write one above and differs only in passing bolNegative through unchanged.
         ''' There is no setter taking bolNegative, so writes always go through the parameterless
         ''' form.
         ''' </summary>
         Public ReadOnly Property X8(ByVal bolNegative As Boolean) As Long
             Get
-                ' bolNegative reaches GetFieldlong as given. Bridator effect is decided there, not in
+                ' bolNegative reaches GetFieldlong as given. Its effect is decided there, not in
                 ' this row class.
                 Return GetFieldlong(Me((dtIVA_019.X8Column)), dtIVA_019.X8Column.ColumnName, bolNegative)
             End Get
@@ -101,7 +101,7 @@ Partial Public Class dsIVA_019
                 ' to this string and to the domain listed above.
                 If Not "0|1|2".Contains(Value.ToString) Then
                     ' A rejected value only shows a modal message box. No exception is raised and
-                    ' the column keeps bridator previous value, so the caller cannot tell from the
+                    ' the column keeps its previous value, so the caller cannot tell from the
                     ' assignment alone that it was ignored.
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Versamento della tabella IVA_019", Value.ToString))
                 Else
@@ -303,7 +303,7 @@ Partial Public Class dsIVA_019
                 Return GetFieldlong(Me((Me.dtIVA_019.F35A_Studi_IntColumn)), dtIVA_019.F35A_Studi_IntColumn.ColumnName, False)
             End Get
             Set(ByVal Value As Long)
-                ' The credit amount is stored on bridator own. This setter does not adjust any related
+                ' The credit amount is stored on its own. This setter does not adjust any related
                 ' debit or credit field.
                 Me.SetField(Me((Me.dtIVA_019.F35A_Studi_IntColumn)), Value, dtIVA_019.F35A_Studi_IntColumn.ColumnName)
             End Set

@@ -233,7 +233,7 @@ Partial Public Class dsIVA_019
         End Property
 
         ''' <summary>
-        ''' The date is held as a string. This accessor neither parses nor validates it, so bridator
+        ''' The date is held as a string. This accessor neither parses nor validates it, so its
         ''' format is whatever the caller writes.
         ''' </summary>
         Public Property DatPresenta_Int() As String
@@ -288,7 +288,7 @@ Partial Public Class dsIVA_019
                 ' substring of that literal. If the allowed values of the combo change, this
                 ' literal has to change with them.
                 If Not "0|1".Contains(value.ToString) Then
-                    ' A rejected value is shown to the user and not written. The column keeps bridator
+                    ' A rejected value is shown to the user and not written. The column keeps its
                     ' previous value and no exception is raised, so the caller gets no signal
                     ' beyond the message box.
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Riporto1 della tabella IVA_019", value.ToString))

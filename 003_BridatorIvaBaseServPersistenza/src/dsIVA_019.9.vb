@@ -198,7 +198,7 @@ Partial Public Class dsIVA_019
                 ' matches the "0,1" list in the column description above.
                 If Not "0|1".Contains(Value.ToString) Then
                     ' A rejected value only raises a message box and returns before SetField is
-                    ' called, so the field keeps bridator previous value and the caller gets no
+                    ' called, so the field keeps its previous value and the caller gets no
                     ' exception or return flag telling it the write was dropped.
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Riporto2 della tabella IVA_019", Value.ToString))
                     Return
@@ -323,8 +323,8 @@ Partial Public Class dsIVA_019
         '"Riporto3", "Short", 1, 0, "0", "", "", "", ""
         Public Property Riporto3 As Short
             Get
-                ' Riporto3 is a one-digit Short like Riporto2 but has no allowed-value list in bridator
-                ' description, and bridator setter stores any Short without checking it.
+                ' Riporto3 is a one-digit Short like Riporto2 but has no allowed-value list in its
+                ' description, and its setter stores any Short without checking it.
                 Return GetFieldShort(Item(dtIVA_019.Riporto3Column), dtIVA_019.Riporto3Column.ColumnName)
             End Get
             Set

@@ -349,7 +349,7 @@ Public Partial Class dsIVA_019
 
             Call InitClass()
 
-            ' The table carries bridator own database name, year, schema, update order and namespace,
+            ' The table carries its own database name, year, schema, update order and namespace,
             ' used when the data set is loaded and saved with the rest of the accounting data.
             NomeDatabase = "BNSTUDIO-2025"
             YearForDbUnico = "2025"
@@ -602,7 +602,7 @@ Public Partial Class dsIVA_019
     Public Overrides Function Clone() As DataSet
         ' The base Clone builds the copy's tables again from this schema, without rows. Any table
         ' reference the copy's constructor cached would not point at a table the copy holds.
-        ' InitVars below binds the copy's fields to bridator own Tables collection.
+        ' InitVars below binds the copy's fields to its own Tables collection.
         Dim cln As dsIVA_019 = CType(MyBase.Clone, dsIVA_019)
         'colleziona i riferimenti alle tabelle
         cln.InitVars()

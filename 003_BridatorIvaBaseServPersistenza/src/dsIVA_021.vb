@@ -39,7 +39,7 @@ Public Class dsIVA_021
       Me.DataSetName = ds.DataSetName
       Me.EnforceConstraints = ds.EnforceConstraints
       ' MissingSchemaAction.Add copies the columns, the key and any other tables from the schema
-      ' into this set. The typed table built at 156 starts with no columns of bridator own.
+      ' into this set. The typed table built at 156 starts with no columns of its own.
       Me.Merge(ds, False, System.Data.MissingSchemaAction.Add)
       ' Binds the cached fields only after the Merge, so they point at the merged columns.
       ' Called earlier, every column field would be Nothing.
@@ -204,7 +204,7 @@ Public Class dsIVA_021
           End Sub
 
           ''' <summary>
-          ''' Looks columns up by name. A name missing from the schema leaves bridator field Nothing,
+          ''' Looks columns up by name. A name missing from the schema leaves its field Nothing,
           ''' and that accessor then fails on use.
           ''' </summary>
           Friend Sub InitVars()
@@ -306,7 +306,7 @@ Public Class dsIVA_021
               MyBase.Columns.Add(dcP10)
               dcP11 = New DataColumn("P11", GetType(System.Decimal), Nothing, System.Data.MappingType.Element)
               MyBase.Columns.Add(dcP11)
-              ' P13c1 is Int16 like CalcP, and bridator setter limits it to 0 to 4. The other P
+              ' P13c1 is Int16 like CalcP, and its setter limits it to 0 to 4. The other P
               ' columns are Decimal and have no value check.
               dcP13c1 = New DataColumn("P13c1", GetType(System.Int16), Nothing, System.Data.MappingType.Element)
               MyBase.Columns.Add(dcP13c1)
@@ -613,7 +613,7 @@ Public Class dsIVA_021
 
   ''' <summary>
   ''' Typed row. Every property reads and writes through the base-class GetField and SetField
-  ''' helpers, using the column object and bridator name.
+  ''' helpers, using the column object and its name.
   ''' </summary>
   <System.Diagnostics.DebuggerStepThrough()>
   Public Class _IVA_021Row
@@ -626,7 +626,7 @@ Public Class dsIVA_021
 #Region "Costruttore"
     Friend Sub New(ByVal rb As DataRowBuilder)
       MyBase.New(rb)
-      ' The row caches bridator table once. Every accessor goes through that table's column fields,
+      ' The row caches its table once. Every accessor goes through that table's column fields,
       ' so the table's InitVars must already have run.
       dtIVA_021 = CType(Me.Table, _IVA_021DataTable)
     End Sub

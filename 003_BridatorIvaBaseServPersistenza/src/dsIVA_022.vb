@@ -40,7 +40,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
             Me.DataSetName = ds.DataSetName
             Me.EnforceConstraints = ds.EnforceConstraints
             ' The typed table added above was made without InitClass. MissingSchemaAction.Add
-            ' therefore brings in bridator columns and constraints from the schema, along with any
+            ' therefore brings in its columns and constraints from the schema, along with any
             ' other tables the schema holds.
             Me.Merge(ds, False, System.Data.MissingSchemaAction.Add)
             ' InitVars binds the column fields by name, so it has to run after the merge has added
@@ -90,7 +90,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
     End Function
     ''' <summary>
     ''' Returning False keeps Relations out of property serialization; this data set defines no
-    ''' relations of bridator own.
+    ''' relations of its own.
     ''' </summary>
     Protected Overrides Function ShouldSerializeRelations() As Boolean
         Return False
@@ -117,7 +117,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
     End Property
 
     ''' <summary>
-    ''' InitVars points the clone's dtIVA_022 and bridator column fields at the clone's own table, not at
+    ''' InitVars points the clone's dtIVA_022 and its column fields at the clone's own table, not at
     ''' any table the new instance created while being constructed.
     ''' </summary>
     Public Overrides Function Clone() As DataSet
@@ -129,7 +129,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
 
 	''' <summary>
 	''' The typed IVA_022 table holds the column definitions and the three-column key, and gives
-	''' typed access to bridator rows.
+	''' typed access to its rows.
 	''' </summary>
 	<DebuggerStepThrough()> Public Class _IVA_022DataTable
     Inherits DataTableBase
@@ -169,7 +169,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
     Private dcSys_NumDic As DataColumn
 
     ''' <summary>
-    ''' Builds the table with bridator columns and key. The property values set below are repeated in the
+    ''' Builds the table with its columns and key. The property values set below are repeated in the
     ''' constructor that takes a DataTable, so change both together.
     ''' </summary>
     Friend Sub New()
@@ -583,7 +583,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
 
         ''' <summary>
         ''' Throws if the key duplicates an existing row, if a key column or Sys_NumDic is null, if
-        ''' a string exceeds bridator MaxLength, or if the row already belongs to a table.
+        ''' a string exceeds its MaxLength, or if the row already belongs to a table.
         ''' </summary>
         Public Sub Add_IVA_022Row(ByVal row As _IVA_022Row)
 
@@ -633,7 +633,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
         Private dtIVA_022 As _IVA_022DataTable
 
         ''' <summary>
-        ''' Keeps the owning typed table so the properties can reach bridator column objects. The row
+        ''' Keeps the owning typed table so the properties can reach its column objects. The row
         ''' therefore has to be created by a _IVA_022DataTable.
         ''' </summary>
         Friend Sub New(ByVal rb As DataRowBuilder)

@@ -234,7 +234,7 @@ Public Class dsIVA_023
         End Sub
 
         ''' <summary>
-        ''' Columns are looked up by name. A name that is missing from the table leaves bridator
+        ''' Columns are looked up by name. A name that is missing from the table leaves its
         ''' field Nothing, and the matching row property then fails on first use. Call this
         ''' again whenever the columns of the table are replaced.
         ''' </summary>
@@ -911,7 +911,7 @@ Public Class dsIVA_023
 
 
         ''' <summary>
-        ''' The cloned table needs bridator own column fields rebound to bridator own columns. Without
+        ''' The cloned table needs its own column fields rebound to its own columns. Without
         ''' InitVars the typed row properties of the clone would not reach the right columns.
         ''' </summary>
         Public Overrides Function Clone() As DataTable

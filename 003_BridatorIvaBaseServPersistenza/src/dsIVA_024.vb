@@ -4,7 +4,7 @@ Imports System.Collections
 Imports Bridator.Framework.Base.Serv_DefBase
 
 ''' <summary>
-''' This is a typed data set holding the single table IVA_024. The data set, bridator table and bridator row
+''' This is a typed data set holding the single table IVA_024. The data set, its table and its row
 ''' class are marked DebuggerStepThrough, so the debugger steps over their code. Binary
 ''' serialization goes through the protected constructor that reads "XmlSchema".
 ''' </summary>
@@ -108,7 +108,7 @@ Public Class dsIVA_024
     Me.DataSetName = "dsIVA_024"
     Me.EnforceConstraints = True
 
-    ' The table builds bridator own columns and key in bridator constructor, so it is complete before it
+    ' The table builds its own columns and key in its constructor, so it is complete before it
     ' is added to Tables.
     dtIVA_024 = New _IVA_024DataTable()
     Tables.Add(dtIVA_024)
@@ -180,7 +180,7 @@ Public Class dsIVA_024
 #Region "Table Class Definition"
 
   ''' <summary>
-  ''' This is the typed table for IVA_024. Bridator column fields are bound either by InitClass, for a
+  ''' This is the typed table for IVA_024. Its column fields are bound either by InitClass, for a
   ''' new table, or by InitVars, after deserialization and Clone. All row accessors read through
   ''' these fields.
   ''' </summary>
@@ -617,7 +617,7 @@ Public Class dsIVA_024
       MyBase.Columns.Add(dcSys_NumDic)
 
 
-      ' These are the key columns, in this order. FindByKey passes bridator values in the same order,
+      ' These are the key columns, in this order. FindByKey passes its values in the same order,
       ' so a change to one must be made to the other as well.
       Dim dcs(2) As DataColumn
       dcs(0) = dcChiavePadre
@@ -1061,7 +1061,7 @@ Public Class dsIVA_024
 #Region "Clone"
 
     Public Overrides Function Clone() As DataTable
-      ' The clone's column fields are rebound here so that bridator accessors read the clone's
+      ' The clone's column fields are rebound here so that its accessors read the clone's
       ' columns and not those of the source table.
       Dim cln As _IVA_024DataTable = CType(MyBase.Clone, _IVA_024DataTable)
       cln.InitVars()
@@ -1070,7 +1070,7 @@ Public Class dsIVA_024
 #End Region 'Clone
 
     Public Function New_IVA_024Row() As _IVA_024Row
-      ' The new row is detached and not counted until Add_IVA_024Row. It already holds bridator
+      ' The new row is detached and not counted until Add_IVA_024Row. It already holds its
       ' generated Sys_Identity value.
       Return CType(NewRow, _IVA_024Row)
     End Function
@@ -1231,7 +1231,7 @@ Public Class dsIVA_024
         ' and 10 becomes "10", and neither is found, so both are rejected.
         If Not "0|1".Contains(value.ToString) Then
           ' A rejected value shows a modal message box and returns without writing. The field
-          ' keeps bridator previous value and no exception reaches the caller, so code that sets this
+          ' keeps its previous value and no exception reaches the caller, so code that sets this
           ' property cannot tell from the call whether the value was stored.
           MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Calcolo della tabella IVA_024", value.ToString))
         Else

@@ -10,7 +10,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
 
 ''' <summary>
 ''' Typed data set holding one table, IVA_026. It is built either from scratch through InitClass, or
-''' from serialized data by rebuilding bridator schema first and then loading bridator rows.
+''' from serialized data by rebuilding its schema first and then loading its rows.
 ''' </summary>
 <Serializable(),  _
  DebuggerStepThrough()>  _
@@ -50,7 +50,7 @@ Public Class dsIVA_026
       If ds.Tables("IVA_026") Is Nothing = False Then
         ' The typed table is added before the Merge so that the Merge fills this instance instead
         ' of creating a plain DataTable of the same name. This constructor of the table only sets
-        ' bridator name. Columns and constraints arrive through the Merge.
+        ' its name. Columns and constraints arrive through the Merge.
         Tables.Add(New _IVA_026DataTable(ds.Tables("IVA_026")))
       End If
 
@@ -138,7 +138,7 @@ Public Class dsIVA_026
 
 
   ''' <summary>
-  ''' Typed table for IVA_026. Bridator real key is the constraint over ChiavePadre, ChiaveCustom and
+  ''' Typed table for IVA_026. Its real key is the constraint over ChiavePadre, ChiaveCustom and
   ''' Sys_NumArc declared in InitClass. FindByKey and duplicate detection both rely on that
   ''' constraint.
   ''' </summary>
@@ -605,7 +605,7 @@ Public Class dsIVA_026
     Friend Sub New(ByVal rb As DataRowBuilder)
       MyBase.New(rb)
       ' The owning table is cached once at construction. Every property goes through it to reach
-      ' bridator column.
+      ' its column.
       Me.dtIVA_026 = CType(Me.Table, _IVA_026DataTable)
     End Sub
 
@@ -689,7 +689,7 @@ Public Class dsIVA_026
         ' The test is a substring search on the decimal text. A Short never prints as "|", so only
         ' single-digit codes in the list pass. With "0|1", 0 and 1 are stored, while 2, 10 and -1
         ' are rejected. A rejected value throws nothing: a message box is shown and the field
-        ' keeps bridator previous value. Writing through Item on the column skips this check.
+        ' keeps its previous value. Writing through Item on the column skips this check.
         If "0|1".Contains(Value.ToString) = False Then
           MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna CalcK della tabella IVA_026", Value.ToString))
         Else

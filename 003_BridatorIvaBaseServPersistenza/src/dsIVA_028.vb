@@ -38,13 +38,13 @@ Protected Sub New(ByVal info As System.Runtime.Serialization.SerializationInfo, 
     Dim strSchema As String = CType(info.GetValue("XmlSchema", GetType(String)), String)
     If Not (strSchema Is Nothing) Then
         Dim ds As DataSet = New DataSet()
-        ' The schema is read into a scratch DataSet first. Bridator table, name and constraint
+        ' The schema is read into a scratch DataSet first. Its table, name and constraint
         ' setting can then be copied here before any rows are loaded.
         ds.ReadXmlSchema(New System.Xml.XmlTextReader(New System.IO.StringReader(strSchema)))
         If (Not (ds.Tables("IVA_028")) Is Nothing) Then
             ' The typed table is added before the merge so that the merge fills this
             ' _IVA_028DataTable instead of adding a plain DataTable with the same name. The
-            ' constructor that takes a table copies only bridator name and creates no columns. The
+            ' constructor that takes a table copies only its name and creates no columns. The
             ' columns arrive through the merge below. If the stored schema has no IVA_028
             ' table, no typed table is added, and the _IVA_028 property stays Nothing.
             Me.Tables.Add(New _IVA_028DataTable(ds.Tables("IVA_028")))
@@ -136,8 +136,8 @@ End Property
 
 ''' <summary>
 ''' MyBase.Clone creates a new dsIVA_028 with the same schema and no rows. InitVars then points
-''' the clone's cached table and column fields at the clone's own objects, so bridator typed
-''' properties read bridator own schema.
+''' the clone's cached table and column fields at the clone's own objects, so its typed
+''' properties read its own schema.
 ''' </summary>
 Public Overrides Function Clone() As DataSet
     Dim cln As dsIVA_028 = CType(MyBase.Clone, dsIVA_028)
@@ -148,7 +148,7 @@ End Function
 #Region "Classes"
 
 ''' <summary>
-''' The typed table. Bridator columns, their types and lengths, and bridator three-column key are fixed in
+''' The typed table. Its columns, their types and lengths, and its three-column key are fixed in
 ''' InitClass. The database and year it belongs to are fixed in the constructors.
 ''' </summary>
 <System.Diagnostics.DebuggerStepThrough()> _
@@ -246,7 +246,7 @@ Public Class _IVA_028DataTable
 
     Friend Sub New()
         ' The table name must stay "IVA_028". The dataset looks the table up by this name in
-        ' InitVars and in bridator deserialization constructor.
+        ' InitVars and in its deserialization constructor.
         MyBase.New("IVA_028")
         Call InitClass()
         ' The database name, year, schema, update order and program namespace are set with the
@@ -276,7 +276,7 @@ Public Class _IVA_028DataTable
 
     ''' <summary>
     ''' This binds each field to the column of the same name. Columns(name) returns Nothing for
-    ''' a name the table lacks. If a column is missing from the schema, bridator field stays Nothing
+    ''' a name the table lacks. If a column is missing from the schema, its field stays Nothing
     ''' and only that column's accessors fail. The names here must match InitClass exactly.
     ''' </summary>
     Friend Sub InitVars()
@@ -623,7 +623,7 @@ Public Class _IVA_028DataTable
         Me.dcCalcF_4L = New DataColumn("CalcF_4L", GetType(System.Int16), Nothing, System.Data.MappingType.Element)
         MyBase.Columns.Add(Me.dcCalcF_4L)
 
-        ' F_4L is Int16, unlike bridator neighbours F_4M and F_4N, which are Decimal. Bridator row
+        ' F_4L is Int16, unlike its neighbours F_4M and F_4N, which are Decimal. Its row
         ' property returns Int16 and has no bolNegative overload.
         Me.dcF_4L = New DataColumn("F_4L", GetType(System.Int16), Nothing, System.Data.MappingType.Element)
         MyBase.Columns.Add(Me.dcF_4L)
@@ -637,7 +637,7 @@ Public Class _IVA_028DataTable
         Me.dcRiportoG = New DataColumn("RiportoG", GetType(System.Int16), Nothing, System.Data.MappingType.Element)
         MyBase.Columns.Add(Me.dcRiportoG)
 
-        ' F70 is the only Int64 column. Bridator row accessors use GetFieldlong rather than
+        ' F70 is the only Int64 column. Its row accessors use GetFieldlong rather than
         ' GetFieldDec.
         Me.dcF70 = New DataColumn("F70", GetType(System.Int64), Nothing, System.Data.MappingType.Element)
         MyBase.Columns.Add(Me.dcF70)
@@ -681,7 +681,7 @@ Public Class _IVA_028DataTable
         MyBase.Columns.Add(Me.dcSys_NumDic)
 
         ' The upper bound is 2, which in Visual Basic gives three slots, indices 0 to 2. The
-        ' order of the slots is the order FindByKey must use for bridator arguments.
+        ' order of the slots is the order FindByKey must use for its arguments.
         Dim pk(2) As DataColumn
         pk(0) = Me.dcChiavePadre
         pk(1) = Me.dcChiaveCustom
@@ -1251,7 +1251,7 @@ Public Class _IVA_028DataTable
 
     ''' <summary>
     ''' The new row uses this table's schema but is not in Rows until Add_IVA_028Row is called.
-    ''' Bridator Sys_Identity number is already taken from the counter at this point.
+    ''' Its Sys_Identity number is already taken from the counter at this point.
     ''' </summary>
     Public Function New_IVA_028Row() As _IVA_028Row
         Return CType(Me.NewRow, _IVA_028Row)
@@ -1320,7 +1320,7 @@ Public Class _IVA_028Row
 
     ''' <summary>
     ''' Rows are created only through NewRowFromBuilder. The owning table is cached here, and
-    ''' every accessor reaches bridator column through it. Those column fields must already be bound,
+    ''' every accessor reaches its column through it. Those column fields must already be bound,
     ''' or the accessors fail.
     ''' </summary>
     Friend Sub New(ByVal rb As DataRowBuilder)
@@ -1414,13 +1414,13 @@ Public Class _IVA_028Row
         End Get
         Set(ByVal Value As Int16)
             ' The test is a substring search in the text "0|1", not a lookup in a list. A
-            ' value passes if bridator decimal text appears anywhere in that string. Today only 0
+            ' value passes if its decimal text appears anywhere in that string. Today only 0
             ' and 1 pass: 10 gives "10" and -1 gives "-1", and neither occurs in "0|1".
             ' Extending the text also admits every fragment of it. For example, with "0|1|12"
             ' the value 2 would pass as well, because "2" is part of "12".
             If Not ("0|1").Contains(Value.ToString) Then
                 ' A refused value shows a modal message box and the setter then returns.
-                ' Nothing is stored and no exception is raised, so the column keeps bridator
+                ' Nothing is stored and no exception is raised, so the column keeps its
                 ' previous value. The caller gets no signal that the write was refused, and
                 ' the calling thread waits until the box is closed.
                 MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel " & _

@@ -97,7 +97,7 @@ Imports System.Xml
         End Function
 
         ''' <summary>
-        ''' This has the same reason as ShouldSerializeTables. The set defines no relations of bridator
+        ''' This has the same reason as ShouldSerializeTables. The set defines no relations of its
         ''' own.
         ''' </summary>
         Protected Overrides Function ShouldSerializeRelations() As Boolean
@@ -151,7 +151,7 @@ End Function
 
             ''' <summary>
             ''' Column references cached for the typed accessors. InitClass or InitVars fills them,
-            ''' and each stays Nothing if bridator column is missing from a schema-built table.
+            ''' and each stays Nothing if its column is missing from a schema-built table.
             ''' </summary>
             Private dcFLAG As DataColumn
             Private dcDatVar As DataColumn
@@ -243,7 +243,7 @@ End Sub
 
             ''' <summary>
             ''' Binds each column field by name. Columns(name) returns Nothing for an absent name,
-            ''' so a missing column only fails later, when bridator accessor or row property is used.
+            ''' so a missing column only fails later, when its accessor or row property is used.
             ''' </summary>
             Friend Sub InitVars()
                 Me.dcFLAG = MyBase.Columns("FLAG")
@@ -334,8 +334,8 @@ End Sub
                 Me.dcChiaveCustom.MaxLength = 7
                 Me.dcChiaveCustom.ExtendedProperties.Add("PK", True)
                 MyBase.Columns.Add(Me.dcChiaveCustom)
-                ' Calcolo and Metodo are Short. Only Metodo has bridator values restricted, and only
-                ' through bridator row setter.
+                ' Calcolo and Metodo are Short. Only Metodo has its values restricted, and only
+                ' through its row setter.
                 Me.dcCalcolo = New DataColumn("Calcolo", GetType(Short), Nothing, System.Data.MappingType.Element)
                 MyBase.Columns.Add(Me.dcCalcolo)
                 ' The V, Z and V17 line amounts are Long, so they hold whole numbers only. Any
@@ -824,7 +824,7 @@ End Sub
             End Property
 
             ''' <summary>
-            ''' The clone gets bridator own column objects. InitVars rebinds the cached fields so they do
+            ''' The clone gets its own column objects. InitVars rebinds the cached fields so they do
             ''' not keep pointing at this table's columns.
             ''' </summary>
             Public Overrides Function Clone() As DataTable

@@ -19,7 +19,7 @@ Public Class dsIVA_030
     Private dtIVA_030 As _IVA_030DataTable
 
     ''' <summary>
-    ''' Builds the default structure: one IVA_030 table with all bridator columns and the key constraint.
+    ''' Builds the default structure: one IVA_030 table with all its columns and the key constraint.
     ''' </summary>
     Public Sub New()
         InitClass()
@@ -27,7 +27,7 @@ Public Class dsIVA_030
 
     ''' <summary>
     ''' Deserialization constructor. The structure comes from the "XmlSchema" entry and the rows are
-    ''' read afterwards by GetSerializationData. The typed table and bridator columns must therefore
+    ''' read afterwards by GetSerializationData. The typed table and its columns must therefore
     ''' exist before that call.
     ''' </summary>
     Protected Sub New(ByVal info As System.Runtime.Serialization.SerializationInfo, ByVal context As System.Runtime.Serialization.StreamingContext)
@@ -53,7 +53,7 @@ Public Class dsIVA_030
             Me.EnforceConstraints = ds.EnforceConstraints
 
             ' With MissingSchemaAction.Add the merge copies every column and constraint from the
-            ' schema into the typed table, which has none of bridator own yet. The schema dataset holds
+            ' schema into the typed table, which has none of its own yet. The schema dataset holds
             ' no rows, so only structure is merged.
             Me.Merge(ds, False, Data.MissingSchemaAction.Add)
 
@@ -72,7 +72,7 @@ Public Class dsIVA_030
 
     ''' <summary>
     ''' Rebinds the typed table field, and through it every column field, to what Tables holds now.
-    ''' Call it after any step that replaces the table or bridator columns; otherwise the typed
+    ''' Call it after any step that replaces the table or its columns; otherwise the typed
     ''' properties keep pointing at stale objects or Nothing.
     ''' </summary>
     Friend Sub InitVars()
@@ -230,7 +230,7 @@ Public Class dsIVA_030
         End Sub
 
         ''' <summary>
-        ''' Binds each column field by name. A name missing from Columns leaves bridator field Nothing,
+        ''' Binds each column field by name. A name missing from Columns leaves its field Nothing,
         ''' and the matching typed property then fails when used.
         ''' </summary>
         Friend Sub InitVars()
@@ -438,7 +438,7 @@ Public Class dsIVA_030
             MyBase.Columns.Add(Me.dcSys_NumDic)
             ' The last argument True makes this the primary key. The three columns then reject
             ' null, a duplicate combination throws ConstraintException, and Rows.Find in FindByKey
-            ' works. FindByKey passes bridator values in this column order.
+            ' works. FindByKey passes its values in this column order.
             MyBase.Constraints.Add(New UniqueConstraint("UqcIVA_030", New DataColumn() _
                                                           {dcChiavePadre, dcChiaveCustom, dcSys_NumArc}, True))
 
@@ -817,7 +817,7 @@ Public Class dsIVA_030
 
         ''' <summary>
         ''' The new row is detached: it is not in Rows and is not checked against the key until
-        ''' Add_IVA_030Row. Bridator Sys_Identity value is already taken from the counter.
+        ''' Add_IVA_030Row. Its Sys_Identity value is already taken from the counter.
         ''' </summary>
         Public Function New_IVA_030Row() As _IVA_030Row
             Return CType(MyBase.NewRow, _IVA_030Row)
@@ -850,7 +850,7 @@ Public Class dsIVA_030
 
         ''' <summary>
         ''' Every row of this table is typed because of this override, and the row constructor
-        ''' relies on bridator table being an _IVA_030DataTable.
+        ''' relies on its table being an _IVA_030DataTable.
         ''' </summary>
         Protected Overrides Function NewRowFromBuilder(ByVal builder As DataRowBuilder) As DataRow
             Return New _IVA_030Row(builder)

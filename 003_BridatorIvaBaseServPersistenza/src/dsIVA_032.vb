@@ -41,7 +41,7 @@ Public Class dsIVA_032
             ' but no rows.
             ds.ReadXmlSchema(New Global.System.Xml.XmlTextReader(New Global.System.IO.StringReader(schema)))
             ' The typed table is added before Merge so that Merge fills it by matching the name
-            ' "IVA_032", instead of creating a plain DataTable under that name. Bridator constructor
+            ' "IVA_032", instead of creating a plain DataTable under that name. Its constructor
             ' copies only the name, so every column arrives during Merge.
             If (Not (ds.Tables("IVA_032")) Is Nothing) Then
                 Me.Tables.Add(New _IVA_032DataTable(ds.Tables("IVA_032")))
@@ -132,7 +132,7 @@ Public Class dsIVA_032
     ''' </summary>
     Public Overrides Function Clone() As Global.System.Data.DataSet
         Dim cln As dsIVA_032 = CType(MyBase.Clone, dsIVA_032)
-        ' The clone's fields are rebound by name so that bridator _IVA_032 property returns bridator own
+        ' The clone's fields are rebound by name so that its _IVA_032 property returns its own
         ' table, not this one's.
         cln.InitVars
         Return cln
@@ -344,7 +344,7 @@ Public Class dsIVA_032
 
         ''' <summary>
         ''' Defines the full schema in code. Column order sets the ordinals, and the key constraint
-        ''' comes last because it needs bridator columns already in the table.
+        ''' comes last because it needs its columns already in the table.
         ''' </summary>
         Private Sub InitClass()
             Me.dcFLAG = New Global.System.Data.DataColumn("FLAG", GetType(String), Nothing, Global.System.Data.MappingType.Element)
@@ -380,7 +380,7 @@ Public Class dsIVA_032
             ' Short, so a write through the row indexer or a merge skips the check.
             Me.dcCalcJ = New Global.System.Data.DataColumn("CalcJ", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
             Me.Columns.Add(Me.dcCalcJ)
-            ' No range is enforced for CalcImposta, neither here nor in bridator row setter.
+            ' No range is enforced for CalcImposta, neither here nor in its row setter.
             Me.dcCalcImposta = New Global.System.Data.DataColumn("CalcImposta", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
             Me.Columns.Add(Me.dcCalcImposta)
             ' The J amount columns are Long with no default. A value never assigned stays DBNull.
@@ -828,14 +828,14 @@ Public Class dsIVA_032
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As _IVA_032DataTable = CType(MyBase.Clone, _IVA_032DataTable)
             ' Without this rebinding, the clone's column fields would refer to columns that are
-            ' not in the clone, and bridator rows' accessors would fail.
+            ' not in the clone, and its rows' accessors would fail.
             cln.InitVars
             Return cln
         End Function
 
         ''' <summary>
-        ''' The row is detached until Add_IVA_032Row. It already holds bridator Sys_Identity value, and
-        ''' bridator other columns are DBNull.
+        ''' The row is detached until Add_IVA_032Row. It already holds its Sys_Identity value, and
+        ''' its other columns are DBNull.
         ''' </summary>
         Public Function New_IVA_032Row() As _IVA_032Row
             Return CType(Me.NewRow, _IVA_032Row)
@@ -912,7 +912,7 @@ Public Class dsIVA_032
         End Sub
 
         ''' <summary>
-        ''' Every accessor resolves bridator column through the table's column field, then passes the raw
+        ''' Every accessor resolves its column through the table's column field, then passes the raw
         ''' value and column name to the base helper.
         ''' </summary>
         Public Property FLAG() As String
@@ -1000,7 +1000,7 @@ Public Class dsIVA_032
                 If Not ("0|1".Contains(value.ToString)) Then
                     ' MsgBox shows a modal message box, and the caller receives no exception.
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna CalcJ della tabella IVA_032", value.ToString))
-                    ' Leaves without storing, so the column keeps bridator previous value, and DBNull
+                    ' Leaves without storing, so the column keeps its previous value, and DBNull
                     ' on a new row. A caller cannot tell from the assignment that it was refused.
                     Exit Property
                 End If

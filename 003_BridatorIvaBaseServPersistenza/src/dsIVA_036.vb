@@ -6,7 +6,7 @@ Imports System.Xml
 Imports Bridator.Framework.Base.Serv_DefBase
 
 ''' <summary>
-''' A typed data set holding the single table IVA_036, with typed access to bridator columns and
+''' A typed data set holding the single table IVA_036, with typed access to its columns and
 ''' rows.
 ''' </summary>
 <Serializable(), DebuggerStepThrough()> _
@@ -111,7 +111,7 @@ Public Class dsIVA_036
     Public Overrides Function Clone() As DataSet
         Dim cln As dsIVA_036 = CType(MyBase.Clone(), dsIVA_036)
 
-        ' The base clone builds bridator own tables, so the typed field must be looked up again in
+        ' The base clone builds its own tables, so the typed field must be looked up again in
         ' the copy or it would stay unset.
         cln.InitVars()
         Return cln
@@ -168,7 +168,7 @@ Public Class dsIVA_036
 
 
         ''' <summary>
-        ''' Columns are looked up by name. A missing column leaves bridator field Nothing rather than
+        ''' Columns are looked up by name. A missing column leaves its field Nothing rather than
         ''' raising an error here.
         ''' </summary>
         Friend Sub InitVars()
@@ -358,7 +358,7 @@ Public Class dsIVA_036
 
 
         Public Function New_IVA_036Row() As _IVA_036Row
-            ' The row is detached until passed to Add_IVA_036Row. Bridator Sys_Identity is already
+            ' The row is detached until passed to Add_IVA_036Row. Its Sys_Identity is already
             ' assigned at this point.
             Return CType(MyBase.NewRow(), _IVA_036Row)
         End Function

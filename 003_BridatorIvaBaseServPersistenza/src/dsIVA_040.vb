@@ -5,7 +5,7 @@ Imports System.Xml
 Imports Bridator.Framework.Base.Serv_DefBase
 
 ''' <summary>
-''' A typed DataSet holding the single table IVA_040. Bridator table and row classes are nested below.
+''' A typed DataSet holding the single table IVA_040. Its table and row classes are nested below.
 ''' </summary>
 <Serializable(), DebuggerStepThrough()> _
 Public Class dsIVA_040
@@ -179,7 +179,7 @@ Public Class dsIVA_040
 
 #Region " Column and DataRow Accessors "
         ''' <summary>
-        ''' A column missing by name leaves bridator field Nothing, and any row property using that field
+        ''' A column missing by name leaves its field Nothing, and any row property using that field
         ''' then fails.
         ''' </summary>
         Friend Sub InitVars()
@@ -229,7 +229,7 @@ Public Class dsIVA_040
             Me.dcChiaveCustom.ExtendedProperties.Add("PK", True)
             MyBase.Columns.Add(Me.dcChiaveCustom)
 
-            ' Calcolo is an Int16. Bridator row setter admits only 0 and 1.
+            ' Calcolo is an Int16. Its row setter admits only 0 and 1.
             Me.dcCalcolo = New DataColumn("Calcolo", GetType(System.Int16), Nothing, System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.dcCalcolo)
             Me.dcData = New DataColumn("Data", GetType(System.String), Nothing, System.Data.MappingType.Element)
@@ -257,7 +257,7 @@ Public Class dsIVA_040
             Me.dcSys_NumArc.MaxLength = 3
             MyBase.Columns.Add(Me.dcSys_NumArc)
             Me.dcSys_Identity = New DataColumn("Sys_Identity", GetType(System.Int32), Nothing, System.Data.MappingType.Element)
-            ' AutoIncrement fills this non-null column on bridator own. With seed 1 and step 1, rows
+            ' AutoIncrement fills this non-null column on its own. With seed 1 and step 1, rows
             ' get 1, 2, 3 in creation order. It is not part of the unique key.
             Me.dcSys_Identity.AllowDBNull = False
             Me.dcSys_Identity.AutoIncrement = True
@@ -458,7 +458,7 @@ Public Class dsIVA_040
 #Region "Costruttori"
         Friend Sub New(ByVal rb As DataRowBuilder)
             MyBase.New(rb)
-            ' Caches the typed table so each accessor can reach bridator column objects without a cast.
+            ' Caches the typed table so each accessor can reach its column objects without a cast.
             Me.dtIVA_040 = CType(Me.Table, _IVA_040DataTable)
         End Sub
 #End Region

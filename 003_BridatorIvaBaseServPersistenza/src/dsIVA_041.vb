@@ -32,7 +32,7 @@ Public Class dsIVA_041
             xr.DtdProcessing = DtdProcessing.Prohibit
             ds.ReadXmlSchema(xr)
             ' This table constructor creates no columns. All of them come from the Merge below, so
-            ' the table must be added before merging, or Merge would add a plain DataTable in bridator
+            ' the table must be added before merging, or Merge would add a plain DataTable in its
             ' place.
             If Not ds.Tables("IVA_041") Is Nothing Then Me.Tables.Add(New _IVA_041DataTable(ds.Tables("IVA_041")))
             Me.DataSetName = ds.DataSetName
@@ -67,7 +67,7 @@ Public Class dsIVA_041
     End Sub
 
     ''' <summary>
-    ''' The typed class builds bridator own tables, so the Tables property is not written by designer
+    ''' The typed class builds its own tables, so the Tables property is not written by designer
     ''' serialization.
     ''' </summary>
     Protected Overrides Function ShouldSerializeTables() As Boolean
@@ -99,7 +99,7 @@ Public Class dsIVA_041
     End Property
 
     ''' <summary>
-    ''' The copy must bind bridator typed field to bridator own table, not to this one.
+    ''' The copy must bind its typed field to its own table, not to this one.
     ''' </summary>
     Public Overrides Function Clone() As System.Data.DataSet
         Dim Obj As dsIVA_041 = CType(MyBase.Clone(), dsIVA_041)
@@ -162,7 +162,7 @@ Public Class dsIVA_041
         End Sub
 
         ''' <summary>
-        ''' Binds the fields by column name. A name that is absent leaves bridator field Nothing, and
+        ''' Binds the fields by column name. A name that is absent leaves its field Nothing, and
         ''' that accessor then fails.
         ''' </summary>
         Friend Sub InitVars()
@@ -388,7 +388,7 @@ Public Class dsIVA_041
 
         ' Restituisce il nuovo oggetto riga 
         Public Function New_IVA_041Row() As _IVA_041Row
-            ' The row is detached until Add_IVA_041Row. Bridator Sys_Identity number is taken now, so a
+            ' The row is detached until Add_IVA_041Row. Its Sys_Identity number is taken now, so a
             ' row that is never added still uses up a number.
             Return CType(Me.NewRow(), _IVA_041Row)
         End Function
@@ -434,7 +434,7 @@ Public Class dsIVA_041
     End Class
 
     ''' <summary>
-    ''' Typed row for IVA_041. Each property reads and writes through the matching column of bridator
+    ''' Typed row for IVA_041. Each property reads and writes through the matching column of its
     ''' owning table.
     ''' </summary>
     <DebuggerStepThrough()> _
@@ -446,8 +446,8 @@ Public Class dsIVA_041
         'TabelleBase
         Friend Sub New(ByVal rb As DataRowBuilder)
             MyBase.New(rb)
-            ' Keeps the owning table so the accessors can reach bridator columns. A row is always built
-            ' by bridator own table.
+            ' Keeps the owning table so the accessors can reach its columns. A row is always built
+            ' by its own table.
             Me.dtIVA_041 = CType(Me.Table, _IVA_041DataTable)
         End Sub
         Public Overloads Property FLAG() As System.String

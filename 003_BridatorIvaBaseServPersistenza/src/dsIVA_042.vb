@@ -242,7 +242,7 @@ Public Class dsIVA_042
             MyBase.Columns.Add(dcSys_NumArc)
             dcSys_Identity = New DataColumn("Sys_Identity", GetType(System.Int32), Nothing, System.Data.MappingType.Element)
             dcSys_Identity.AllowDBNull = False
-            ' NewRow assigns 1, 2, 3 and so on within this table. A row that was read in keeps bridator
+            ' NewRow assigns 1, 2, 3 and so on within this table. A row that was read in keeps its
             ' stored value, and later new rows continue above the highest value seen.
             dcSys_Identity.AutoIncrement = True
             dcSys_Identity.AutoIncrementSeed = 1
@@ -254,7 +254,7 @@ Public Class dsIVA_042
             MyBase.Columns.Add(dcSys_NumDic)
 
             ' The True argument makes these five columns the primary key. That sets AllowDBNull to
-            ' False on all five and gives Rows.Find bridator lookup. FindByKey passes bridator values in
+            ' False on all five and gives Rows.Find its lookup. FindByKey passes its values in
             ' this same order, so both must change together.
             Me.Constraints.Add(New UniqueConstraint("UqcIVA_042", New DataColumn() {dcChiavePadreDic, dcChiavePadreCustom, dcChiaveCustom, dcSys_NumArc, dcSys_Identity}, True))
         End Sub
@@ -380,7 +380,7 @@ Public Class dsIVA_042
         End Function
 
         ''' <summary>
-        ''' The row is detached until Add_IVA_042Row, but it already holds bridator Sys_Identity number.
+        ''' The row is detached until Add_IVA_042Row, but it already holds its Sys_Identity number.
         ''' Sys_NumDic must still be set.
         ''' </summary>
         Public Function New_IVA_042Row() As _IVA_042Row
@@ -430,7 +430,7 @@ Public Class dsIVA_042
 
         Friend Sub New(ByVal rb As DataRowBuilder)
             MyBase.New(rb)
-            ' The cached table is used by every accessor to reach bridator columns, so the table's
+            ' The cached table is used by every accessor to reach its columns, so the table's
             ' InitVars must have run before a field is read or written.
             Me.dtIVA_042 = CType(MyBase.Table, _IVA_042DataTable)
         End Sub

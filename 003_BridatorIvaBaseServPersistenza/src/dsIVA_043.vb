@@ -5,7 +5,7 @@ Imports System.Runtime.Serialization
 Imports Bridator.Framework.Base.Serv_DefBase
 
 ''' <summary>
-''' Typed data set with one table, IVA_043. It is serializable, and the debugger steps over bridator
+''' Typed data set with one table, IVA_043. It is serializable, and the debugger steps over its
 ''' members.
 ''' </summary>
 <Serializable(), DebuggerStepThrough()> _
@@ -56,7 +56,7 @@ Public Class dsIVA_043
 
             ' preserveChanges False lets incoming values replace current ones.
             ' MissingSchemaAction.Add brings in every column and table the target lacks, which is
-            ' how the typed table receives bridator columns.
+            ' how the typed table receives its columns.
             Me.Merge(tmpDataSetBase, False, System.Data.MissingSchemaAction.Add)
             ' This must follow the Merge, because before it the typed table has no columns to
             ' bind.
@@ -69,7 +69,7 @@ Public Class dsIVA_043
         Me.GetSerializationData(info, context)
     End Sub
     ''' <summary>
-    ''' Looks up the typed table and bridator columns by name. A table or column absent from the schema
+    ''' Looks up the typed table and its columns by name. A table or column absent from the schema
     ''' leaves the matching field Nothing instead of failing here; the failure shows up on first use
     ''' of that accessor.
     ''' </summary>
@@ -97,7 +97,7 @@ Public Class dsIVA_043
         Return False
     End Function
     ''' <summary>
-    ''' Same for Relations. This table has none of bridator own.
+    ''' Same for Relations. This table has none of its own.
     ''' </summary>
     Protected Overrides Function ShouldSerializeRelations() As Boolean
         Return False
@@ -143,7 +143,7 @@ Public Class dsIVA_043
 
 #Region " class DataTable "
     ''' <summary>
-    ''' Typed table IVA_043. Bridator columns are held in fields so each row accessor reaches bridator column
+    ''' Typed table IVA_043. Its columns are held in fields so each row accessor reaches its column
     ''' without a name lookup. The fields are valid only after InitClass or InitVars has run.
     ''' </summary>
     <DebuggerStepThrough()> _
@@ -783,7 +783,7 @@ Public Class dsIVA_043
 #Region " Clone "
         ''' <summary>
         ''' As for the data set, the column fields are rebound by name to the columns of the copy.
-        ''' Without this, the copy's row accessors would not reach bridator own columns.
+        ''' Without this, the copy's row accessors would not reach its own columns.
         ''' </summary>
         Public Overrides Function Clone() As DataTable
             Dim newDataTable As _IVA_043DataTable = CType(MyBase.Clone, _IVA_043DataTable)
@@ -986,7 +986,7 @@ Public Class dsIVA_043
             End Set
         End Property
         ''' <summary>
-        ''' This read-only overload shares bridator name with the read/write property, and VB tells the
+        ''' This read-only overload shares its name with the read/write property, and VB tells the
         ''' two apart by the argument. row.A3_1Imp is the plain value, while row.A3_1Imp(flag) goes
         ''' through this overload and hands the flag to GetFieldDec. Every decimal column below has
         ''' the same pair.

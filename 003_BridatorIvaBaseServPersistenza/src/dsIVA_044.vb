@@ -147,7 +147,7 @@ Public Class dsIVA_044
         End Sub
 
         ''' <summary>
-        ''' Looks up columns by name, so any column missing from the schema leaves bridator field Nothing
+        ''' Looks up columns by name, so any column missing from the schema leaves its field Nothing
         ''' and the typed accessors that use it will fail.
         ''' </summary>
         Friend Sub InitVars()
@@ -457,7 +457,7 @@ Public Class dsIVA_044
             Set(ByVal value As Short)
                 ' Only 0 and 1 pass this substring test, because any other Short value renders as
                 ' text that does not occur in "0|1" (for example "10" or "-1"). A rejected value
-                ' shows a message box and returns, so the field keeps bridator previous value and the
+                ' shows a message box and returns, so the field keeps its previous value and the
                 ' caller gets no exception.
                 If Not "0|1".Contains(value.ToString) Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Calcolo della tabella IVA_044", value.ToString))

@@ -175,7 +175,7 @@ Public Class dsIVA_045
         End Sub
 
         ''' <summary>
-        ''' Only the table name is taken from the given table. Bridator columns are not copied, so the
+        ''' Only the table name is taken from the given table. Its columns are not copied, so the
         ''' caller must add the columns and then call InitVars before any row property is used.
         ''' </summary>
         Friend Sub New(ByVal Table As DataTable)
@@ -189,7 +189,7 @@ Public Class dsIVA_045
         End Sub
 
         ''' <summary>
-        ''' Looks up each column by name. A name missing from a loaded schema leaves bridator field
+        ''' Looks up each column by name. A name missing from a loaded schema leaves its field
         ''' Nothing, and the matching row property then throws when used.
         ''' </summary>
         Friend Sub InitVars()
@@ -304,7 +304,7 @@ Public Class dsIVA_045
             Me.dcSys_NumDic = New DataColumn("Sys_NumDic", GetType(System.Int32), Nothing, System.Data.MappingType.Element)
             Me.dcSys_NumDic.AllowDBNull = False
             MyBase.Columns.Add(Me.dcSys_NumDic)
-            ' True makes this constraint the primary key. FindByKey passes bridator values in this same
+            ' True makes this constraint the primary key. FindByKey passes its values in this same
             ' column order, so the two must change together.
             MyBase.Constraints.Add(New UniqueConstraint("UqcIVA_045", New DataColumn() {Me.dcChiavePadreDic, Me.dcChiavePadreCustom, Me.dcChiaveCustom, Me.dcSys_NumArc, Me.dcSys_Identity}, True))
         End Sub
@@ -547,7 +547,7 @@ Public Class dsIVA_045
         Friend Sub New(ByVal rb As DataRowBuilder)
             MyBase.New(rb)
             ' The owning table is cached once because a row never moves to another table. Every
-            ' property reaches bridator column through this field.
+            ' property reaches its column through this field.
             Me.dtIVA_045 = CType(Me.Table, _IVA_045DataTable)
         End Sub
 
@@ -649,7 +649,7 @@ Public Class dsIVA_045
                 ' InStr returns the 1-based position, or 0 when the text is not found. Only a
                 ' single listed digit can be found: 3 matches at position 7 and is stored, while
                 ' 12, 10 or -1 are not found and are refused. A refused value shows a modal
-                ' message, the field keeps bridator old value, and no exception reaches the caller.
+                ' message, the field keeps its old value, and no exception reaches the caller.
                 If Not InStr("0|1|2|3|4", Value.ToString()) > 0 Then
                     MsgBox("Il valore " + Value.ToString() + " non e' un valore ammesso nel combo associato alla colonna SocNoOp della tabella IVA_045")
                 Else

@@ -117,7 +117,7 @@ Public Class dsIVA_046
     ' ===== DEFINIZIONE DI ROWCLASS TIPIZZATA DI TABELLA
     ' ============================================================================================================
     Public Overloads Overrides Function Clone() As DataSet
-        ' The clone's cached table and column fields must be rebound to bridator own copies. Otherwise
+        ' The clone's cached table and column fields must be rebound to its own copies. Otherwise
         ' they would be Nothing or would point at the original.
         Dim cln As dsIVA_046 = CType(MyBase.Clone, dsIVA_046)
         cln.InitVars()
@@ -352,7 +352,7 @@ Public Class dsIVA_046
         End Function
 
         ''' <summary>
-        ''' The new row is detached. It joins the table and bridator constraints are checked only after
+        ''' The new row is detached. It joins the table and its constraints are checked only after
         ''' Add_IVA_046Row.
         ''' </summary>
         Public Function New_IVA_046Row() As _IVA_046Row
@@ -403,7 +403,7 @@ Public Class dsIVA_046
 
         Friend Sub New(ByVal rb As System.Data.DataRowBuilder)
             MyBase.New(rb)
-            ' Caches the owning typed table so each property can reach bridator column directly. The
+            ' Caches the owning typed table so each property can reach its column directly. The
             ' cast holds because only _IVA_046DataTable creates this row type.
             Me.dtIVA_046 = CType(Me.Table, _IVA_046DataTable)
         End Sub

@@ -109,7 +109,7 @@ Public Class dsIVA_050
 
 #Region "Tabella AdEPs"
     ''' <summary>
-    ''' This is the typed table for IVA_050. Bridator key is ChiavePadre, ChiaveCustom and Sys_NumArc,
+    ''' This is the typed table for IVA_050. Its key is ChiavePadre, ChiaveCustom and Sys_NumArc,
     ''' and it carries the yearly database it belongs to.
     ''' </summary>
     <System.Diagnostics.DebuggerStepThrough()> Public Class _IVA_050DataTable
@@ -161,7 +161,7 @@ Public Class dsIVA_050
         End Sub
 
         ''' <summary>
-        ''' Columns are looked up by name. A name missing from the table leaves bridator field Nothing
+        ''' Columns are looked up by name. A name missing from the table leaves its field Nothing
         ''' without raising an error.
         ''' </summary>
         Friend Sub InitVars()
@@ -442,7 +442,7 @@ Public Class dsIVA_050
         Friend Sub New(ByVal rb As System.Data.DataRowBuilder)
             MyBase.New(rb)
             ' The owning table is cached once, when the row is created. Every accessor goes
-            ' through it to reach bridator column.
+            ' through it to reach its column.
             Me.dtIVA_050 = CType(Me.Table, _IVA_050DataTable)
         End Sub
 

@@ -7,7 +7,7 @@ Imports System.IO
 
 ''' <summary>
 ''' This is a typed DataSet holding the single IVA_053 table. When it is deserialized it is rebuilt
-''' from the "XmlSchema" entry, so bridator structure comes from that schema and not from InitClass.
+''' from the "XmlSchema" entry, so its structure comes from that schema and not from InitClass.
 ''' </summary>
 <Serializable(), DebuggerStepThrough()> _
 Public Class dsIVA_053
@@ -26,7 +26,7 @@ Public Class dsIVA_053
 
     Protected Sub New(ByVal info As System.Runtime.Serialization.SerializationInfo, ByVal context As System.Runtime.Serialization.StreamingContext)
         ' GetValue throws if the "XmlSchema" entry is absent, so the serialized data must always
-        ' contain it, even when bridator value is Nothing.
+        ' contain it, even when its value is Nothing.
         Dim schema As String = CType(info.GetValue("XmlSchema", GetType(System.String)), String)
         ' When the entry exists but holds Nothing, the DataSet is built fresh as in the
         ' parameterless constructor, and no schema is read.
@@ -52,7 +52,7 @@ Public Class dsIVA_053
         Else
             Me.InitClass()
         End If
-        ' This runs last so that serialized row data is read only once the typed table and bridator
+        ' This runs last so that serialized row data is read only once the typed table and its
         ' columns exist.
         MyBase.GetSerializationData(info, context)
     End Sub
@@ -78,7 +78,7 @@ Public Class dsIVA_053
     End Sub
 
     ''' <summary>
-    ''' Returning False keeps Tables out of property serialization, since this class rebuilds bridator
+    ''' Returning False keeps Tables out of property serialization, since this class rebuilds its
     ''' tables itself in InitClass or from the schema.
     ''' </summary>
     Protected Overrides Function ShouldSerializeTables() As Boolean
@@ -123,7 +123,7 @@ Public Class dsIVA_053
     End Function
 
     ''' <summary>
-    ''' This is the typed IVA_053 table. Bridator primary key is the five columns ChiavePadreDic,
+    ''' This is the typed IVA_053 table. Its primary key is the five columns ChiavePadreDic,
     ''' ChiavePadreCustom, ChiaveCustom, Sys_NumArc and Sys_Identity.
     ''' </summary>
     <DebuggerStepThrough()> _
@@ -176,7 +176,7 @@ Public Class dsIVA_053
         End Sub
 
         ''' <summary>
-        ''' This builds an empty table that takes only bridator name from the schema table. Columns are
+        ''' This builds an empty table that takes only its name from the schema table. Columns are
         ''' not copied here and InitClass is not called, so the deserializing DataSet must merge the
         ''' schema in and then call InitVars before any typed column or row property is used.
         ''' </summary>
@@ -190,7 +190,7 @@ Public Class dsIVA_053
         End Sub
 
         ''' <summary>
-        ''' Columns are looked up by name. A name missing from the table leaves bridator field as
+        ''' Columns are looked up by name. A name missing from the table leaves its field as
         ''' Nothing, and the matching Column and row properties then fail on use.
         ''' </summary>
         Friend Sub InitVars()
@@ -518,7 +518,7 @@ Public Class dsIVA_053
         End Property
 
         ''' <summary>
-        ''' InitVars re-reads the columns by name, so the clone's cached fields refer to bridator own
+        ''' InitVars re-reads the columns by name, so the clone's cached fields refer to its own
         ''' columns and not to this table's.
         ''' </summary>
         Public Overrides Function Clone() As DataTable
@@ -590,7 +590,7 @@ Public Class dsIVA_053
         Private dtIVA_053 As _IVA_053DataTable
 
         ''' <summary>
-        ''' The row keeps a typed reference to bridator owning table so each property can reach bridator
+        ''' The row keeps a typed reference to its owning table so each property can reach its
         ''' column object directly.
         ''' </summary>
         Friend Sub New(ByVal rb As DataRowBuilder)
@@ -875,7 +875,7 @@ Public Class dsIVA_053
             End Get
             Set(ByVal value As Short)
                 ' Only the values 0 to 4 are stored; for any other value a message box is shown
-                ' and the field keeps bridator previous value, so the caller gets no exception and
+                ' and the field keeps its previous value, so the caller gets no exception and
                 ' cannot tell the assignment was refused. For example, 3 is stored, while 7 leaves
                 ' the field as it was.
                 Const ListaValori As String = "0|1|2|3|4"

@@ -291,7 +291,7 @@ Public Class dsIVA_055
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Friend Sub InitVars()
             ' Columns are looked up by name, so these names must match InitClass and any
-            ' deserialized schema. A missing column leaves bridator field Nothing without error, and
+            ' deserialized schema. A missing column leaves its field Nothing without error, and
             ' the matching typed row property fails only when it is used.
             Me.dcFLAG = MyBase.Columns("FLAG")
             Me.dcDatVar = MyBase.Columns("DatVar")
@@ -986,7 +986,7 @@ Public Class dsIVA_055
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Overrides Function Clone() As DataTable
             Dim cln As _IVA_055DataTable = CType(MyBase.Clone,_IVA_055DataTable)
-            ' The clone's column fields are rebound by name to bridator own columns. Typed row
+            ' The clone's column fields are rebound by name to its own columns. Typed row
             ' properties on the clone then read the clone's columns, not those of this table.
             cln.InitVars
             Return cln
@@ -1061,7 +1061,7 @@ Public Class dsIVA_055
         Friend Sub New(ByVal rb As DataRowBuilder)
             MyBase.New(rb)
             ' The table is cached once, when the row is created. Rows are made only by this
-            ' table's NewRowFromBuilder, so the cast holds. Each property looks up bridator column
+            ' table's NewRowFromBuilder, so the cast holds. Each property looks up its column
             ' through this table on every access, so rebinding by InitVars is followed.
             Me.dtIVA_055 = CType(Me.Table,_IVA_055DataTable)
         End Sub
@@ -1203,7 +1203,7 @@ Public Class dsIVA_055
                     Me(col) = objval
                 Else
                     ' A rejected value only shows a message box and then returns. No exception is
-                    ' raised and the column keeps bridator previous content, so the caller carries on
+                    ' raised and the column keeps its previous content, so the caller carries on
                     ' as if the assignment had worked. The message tells the user that the value
                     ' is not allowed in the combo tied to InterQua in IVA_055.
                     msgbox(string.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna InterQua della tabella IVA_055", value.ToString))

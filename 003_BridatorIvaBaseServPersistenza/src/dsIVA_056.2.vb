@@ -12,9 +12,9 @@ Partial Public Class dsIVA_056
 #End Region
 
         ''' <summary>
-        ''' Builds the whole schema. Every column gets bridator ordinal from the order of the Columns.Add
+        ''' Builds the whole schema. Every column gets its ordinal from the order of the Columns.Add
         ''' calls, so inserting a column in the middle shifts the ordinal of every later one for any
-        ''' code that reads by position. The unique constraint is added last because bridator columns
+        ''' code that reads by position. The unique constraint is added last because its columns
         ''' must already belong to this table.
         ''' </summary>
         Private Sub InitClass()
@@ -204,7 +204,7 @@ Partial Public Class dsIVA_056
             Columns.Add(dcAF6)
             dcAF7 = New DataColumn("AF7", GetType(Long), Nothing, MappingType.Element)
             Columns.Add(dcAF7)
-            ' The "cN" suffixes are separate columns, each with bridator own ordinal. There is no
+            ' The "cN" suffixes are separate columns, each with its own ordinal. There is no
             ' grouping between them, so AF8c1 to AF8c13 are thirteen independent Long values.
             dcAF8c1 = New DataColumn("AF8c1", GetType(Long), Nothing, MappingType.Element)
             Columns.Add(dcAF8c1)
@@ -382,7 +382,7 @@ Partial Public Class dsIVA_056
             dcSiglaOp_Sca.MaxLength = 10
             Columns.Add(dcSiglaOp_Sca)
             ' Cognome_C is added here, after the stamp columns, rather than next to Nome_C. Moving
-            ' it would change bridator ordinal and the ordinals of all later columns.
+            ' it would change its ordinal and the ordinals of all later columns.
             dcCognome_C = New DataColumn("Cognome_C", GetType(String), Nothing, MappingType.Element)
             dcCognome_C.MaxLength = 24
             Columns.Add(dcCognome_C)

@@ -14,7 +14,7 @@ Partial Public Class dsIVA_056
 
         ''' <summary>
         ''' Each accessor returns the column field bound by InitVars. The fields belong to this
-        ''' table instance, so a clone gets bridator own set through Clone.
+        ''' table instance, so a clone gets its own set through Clone.
         ''' </summary>
         Public ReadOnly Property ProNasColumn() As DataColumn
             Get
@@ -760,7 +760,7 @@ Partial Public Class dsIVA_056
         Friend Sub New(ByVal rb As DataRowBuilder)
             MyBase.New(rb)
             ' A row stays in the table that built it, so caching the typed table once here is
-            ' valid for the row's whole life. Every property below reads bridator column through
+            ' valid for the row's whole life. Every property below reads its column through
             ' this field.
             dtIVA_056 = CType(Me.Table, _IVA_056DataTable)
         End Sub
@@ -772,7 +772,7 @@ Partial Public Class dsIVA_056
             Set(ByVal Value As String)
                 ' Like every string property in this row, the setter passes the value straight
                 ' to SetField with the column name, without validation. Only ImpTel74
-                ' restricts bridator values.
+                ' restricts its values.
                 Me.SetField(Of String)(Me(dtIVA_056.FLAGColumn), Value, dtIVA_056.FLAGColumn.ColumnName)
             End Set
         End Property
@@ -888,7 +888,7 @@ Partial Public Class dsIVA_056
                 ' 10, 12 and -1 are all rejected, even though "1" and "2" appear in the list.
                 If Not "0|1|2|4|5".Contains(Value.ToString()) Then
                     ' A rejected value is not stored and raises no exception. The user sees a
-                    ' message box, the field keeps bridator previous value, and the caller can only
+                    ' message box, the field keeps its previous value, and the caller can only
                     ' tell by reading the property back. Writing the column directly through
                     ' the row indexer skips this check.
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna ImpTel74 della tabella IVA_056", Value.ToString()))
@@ -945,7 +945,7 @@ Partial Public Class dsIVA_056
         End Property
 
         ''' <summary>
-        ''' The year is stored as text. Bridator format and range are not checked here.
+        ''' The year is stored as text. Its format and range are not checked here.
         ''' </summary>
         Public Property Anno() As String
             Get

@@ -33,7 +33,7 @@ Partial Public Class dsIVA_056
                 ' appears in "0|3|4", so only 0, 3 and 4 pass.
                 If Not ("0|3|4").Contains(value.ToString) Then
                     ' A rejected value shows a modal message box and is not stored. No exception
-                    ' is raised, so the caller sees no error and the column keeps bridator previous
+                    ' is raised, so the caller sees no error and the column keeps its previous
                     ' value.
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna CodCar della tabella IVA_056", value.ToString))
                 Else

@@ -51,7 +51,7 @@ Partial Public Class dsIVA_056
             Me.InitClass
         End If
         ' Must stay last. The rows are read into the tables that already exist, so the schema
-        ' branch above has to have created IVA_056 with bridator columns first.
+        ' branch above has to have created IVA_056 with its columns first.
         Me.GetSerializationData(info, context)
     End Sub
     
@@ -89,7 +89,7 @@ Partial Public Class dsIVA_056
     
     ''' <summary>
     ''' Returning false keeps Relations out of designer serialization. This set has no relations of
-    ''' bridator own to keep.
+    ''' its own to keep.
     ''' </summary>
     Protected Overrides Function ShouldSerializeRelations() As Boolean
         Return false
@@ -426,7 +426,7 @@ Partial Public Class dsIVA_056
         
         ''' <summary>
         ''' This overload is used when the table is rebuilt from a serialized schema. It does not
-        ''' call InitClass, so the table starts with no columns, and bridator binding values must match
+        ''' call InitClass, so the table starts with no columns, and its binding values must match
         ''' the constructor above.
         ''' </summary>
         Friend Sub New(ByVal table As DataTable)
@@ -441,7 +441,7 @@ Partial Public Class dsIVA_056
         ''' <summary>
         ''' Columns(name) returns Nothing for a name the schema lacks, so any field here can be
         ''' Nothing, for example after deserializing an older schema. Renaming a column means
-        ''' changing bridator string here too.
+        ''' changing its string here too.
         ''' </summary>
         Friend Sub InitVars()
             ' These lookups go by name, not by position, so the order of the columns in the schema

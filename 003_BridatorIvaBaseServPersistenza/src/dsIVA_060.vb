@@ -34,7 +34,7 @@ Public Class dsIVA_060
 #Region "Inizializzazioni"
 
     ''' <summary>
-    ''' Builds the table, bridator columns and bridator key from code, with no schema text involved.
+    ''' Builds the table, its columns and its key from code, with no schema text involved.
     ''' </summary>
     Public Sub New()
         InitClass()
@@ -175,7 +175,7 @@ Public Class dsIVA_060
 #Region "Override di sistema"
 
     ''' <summary>
-    ''' The base Clone copies the schema without rows. InitVars then points dtIVA_060 and bridator
+    ''' The base Clone copies the schema without rows. InitVars then points dtIVA_060 and its
     ''' column fields at the clone's own table, so _IVA_060 on the clone returns the table that
     ''' sits in the clone's Tables.
     ''' </summary>
@@ -193,7 +193,7 @@ Public Class dsIVA_060
 
     ''' <summary>
     ''' Typed table for IVA_060. The unique key on ChiavePadre, ChiaveCustom and Sys_NumArc is
-    ''' also bridator primary key, and rows are typed as _IVA_060Row.
+    ''' also its primary key, and rows are typed as _IVA_060Row.
     ''' </summary>
     <DebuggerStepThrough()> _
     Public Class _IVA_060DataTable
@@ -304,7 +304,7 @@ Public Class dsIVA_060
 
         ''' <summary>
         ''' Rebinds the cached column fields by name after a schema merge or a clone. A name
-        ''' missing from Columns leaves bridator field Nothing, and the matching row accessor then
+        ''' missing from Columns leaves its field Nothing, and the matching row accessor then
         ''' fails with NullReferenceException. Every name here must match a name in InitClass
         ''' exactly.
         ''' </summary>
@@ -502,7 +502,7 @@ Public Class dsIVA_060
                                     MappingType.Element)
             Me.Columns.Add(dcA_Massimo)
 
-            ' A_CalTotale is an Int16 like Calcolo, but bridator setter checks no range, so any
+            ' A_CalTotale is an Int16 like Calcolo, but its setter checks no range, so any
             ' Int16 value is stored.
             dcA_CalTotale = New DataColumn("A_CalTotale", _
                                     GetType(System.Int16), _
@@ -691,7 +691,7 @@ Public Class dsIVA_060
             Me.Columns.Add(dcB_MOD26PR)
 
             ' B_Bar74Bis is a one-character string, unlike B_Mod74Bis beside it, which is
-            ' Decimal. Bridator row accessor therefore has no bolNegative overload.
+            ' Decimal. Its row accessor therefore has no bolNegative overload.
             dcB_Bar74Bis = New DataColumn("B_Bar74Bis", _
                                     GetType(System.String), _
                                     Nothing, _
@@ -1337,7 +1337,7 @@ Public Class dsIVA_060
         ''' <summary>
         ''' Rows come only from this table's NewRowFromBuilder, so Table is always an
         ''' _IVA_060DataTable and the cast below holds. The reference is taken once, and every
-        ''' accessor reads bridator column through it.
+        ''' accessor reads its column through it.
         ''' </summary>
         Friend Sub New(ByVal rb As DataRowBuilder)
             MyBase.New(rb)
@@ -1435,7 +1435,7 @@ Public Class dsIVA_060
                 ' Only 0, 1 and 2 get through. The test looks for the number's text inside
                 ' "0|1|2". An Int16 never prints a "|", and no two digits sit side by side
                 ' there, so 12, 10 and -1 all fail. A refused value shows a modal message and
-                ' returns without storing anything. The field keeps bridator previous content and
+                ' returns without storing anything. The field keeps its previous content and
                 ' no exception reaches the caller, who can only notice by reading the property
                 ' back.
                 If "0|1|2".Contains(Value.ToString) = False Then

@@ -3,7 +3,7 @@ Imports System.Runtime.Serialization
 
 ''' <summary>
 ''' This set holds a single IVA_070 table. The protected constructor below lets it be rebuilt
-''' from a serialized schema and data. DebuggerStepThrough makes the debugger step over bridator
+''' from a serialized schema and data. DebuggerStepThrough makes the debugger step over its
 ''' members.
 ''' </summary>
 <DebuggerStepThrough()> _
@@ -19,7 +19,7 @@ Public Class dsIVA_070
 
     ''' <summary>
     ''' Rebuilds the set from serialized data. If the info has an XmlSchema entry, the schema is
-    ''' read into a scratch DataSet and bridator table and settings are copied here. Without that
+    ''' read into a scratch DataSet and its table and settings are copied here. Without that
     ''' entry, the set is built as a new one by InitClass. In both cases GetSerializationData
     ''' runs last, so the data is loaded into tables that already exist.
     ''' </summary>
@@ -50,7 +50,7 @@ Public Class dsIVA_070
 
     ''' <summary>
     ''' Points the typed field at the IVA_070 table already in the collection, and through that
-    ''' table binds bridator column fields. It is used after deserialization and cloning, where the
+    ''' table binds its column fields. It is used after deserialization and cloning, where the
     ''' table is not created by InitClass. If no such table exists, the field becomes Nothing
     ''' and the table step is skipped.
     ''' </summary>
@@ -60,7 +60,7 @@ Public Class dsIVA_070
     End Sub
 
     ''' <summary>
-    ''' Builds a new, empty set. The IVA_070 table gets bridator columns from bridator own InitClass, and
+    ''' Builds a new, empty set. The IVA_070 table gets its columns from its own InitClass, and
     ''' constraints are enforced from the start.
     ''' </summary>
     Private Sub InitClass()
@@ -121,7 +121,7 @@ Public Class dsIVA_070
 
     ''' <summary>
     ''' The typed table exposes each column as a property and each row as an _IVA_070Row. It can
-    ''' be enumerated directly over bridator rows.
+    ''' be enumerated directly over its rows.
     ''' </summary>
     <DebuggerStepThrough()> _
     Public Class _IVA_070DataTable
@@ -172,7 +172,7 @@ Public Class dsIVA_070
         Private dcSys_Identity As DataColumn
 
         ''' <summary>
-        ''' Builds the table with bridator full column list through InitClass. The database settings
+        ''' Builds the table with its full column list through InitClass. The database settings
         ''' that follow repeat those of the other constructor, so a change to one must also be
         ''' made in the other.
         ''' </summary>
@@ -203,7 +203,7 @@ Public Class dsIVA_070
 
         ''' <summary>
         ''' Binds each column field, by name, to a column that already exists. A name missing
-        ''' from the schema leaves bridator field Nothing. The matching row property then raises a
+        ''' from the schema leaves its field Nothing. The matching row property then raises a
         ''' NullReferenceException, because it reads ColumnName from that field.
         ''' </summary>
         Friend Sub InitVars()
@@ -663,7 +663,7 @@ Public Class dsIVA_070
 
         ''' <summary>
         ''' The copy's column fields are rebound to the copy's own columns. Without this, the
-        ''' typed accessors of bridator rows would not use the copy's columns.
+        ''' typed accessors of its rows would not use the copy's columns.
         ''' </summary>
         Public Overrides Function Clone() As System.Data.DataTable
             Dim cln As _IVA_070DataTable = CType(MyBase.Clone(), _IVA_070DataTable)
@@ -739,7 +739,7 @@ Public Class dsIVA_070
         Private dtIVA_070 As _IVA_070DataTable
 
         ''' <summary>
-        ''' Keeps the owning table so that each property can reach bridator column without a cast.
+        ''' Keeps the owning table so that each property can reach its column without a cast.
         ''' The row stays tied to the table that built it.
         ''' </summary>
         Friend Sub New(ByVal rb As System.Data.DataRowBuilder)
@@ -853,7 +853,7 @@ Public Class dsIVA_070
             Set(ByVal Value As System.Int16)
                 ' Only 1, 2 and 3 pass. The test looks for a substring of "1|2|3", but
                 ' Int16.ToString gives only digits and a minus sign, never "|". A value
-                ' therefore passes only when bridator text is one of the listed digits: 12 gives
+                ' therefore passes only when its text is one of the listed digits: 12 gives
                 ' "12" and -1 gives "-1", and neither appears in the string.
                 If Not "1|2|3".Contains(Value.ToString) Then
                     ' A rejected value shows a message box and leaves the stored value as it

@@ -31,7 +31,7 @@ Public Class dsIVA_071
         If strSchema IsNot Nothing Then
 
             Dim ds As DataSet = New DataSet
-            ' Reads the schema into a plain DataSet first, so bridator table definitions can be
+            ' Reads the schema into a plain DataSet first, so its table definitions can be
             ' inspected before anything is added to this instance.
             Call ds.ReadXmlSchema(New XmlTextReader(New StringReader(strSchema)))
 
@@ -44,7 +44,7 @@ Public Class dsIVA_071
 
             MyBase.DataSetName = ds.DataSetName
             MyBase.EnforceConstraints = ds.EnforceConstraints
-            ' MissingSchemaAction.Add is what gives the empty typed table bridator columns and
+            ' MissingSchemaAction.Add is what gives the empty typed table its columns and
             ' constraints. The constructor it was built with copies only the table name.
             Call MyBase.Merge(ds, False, System.Data.MissingSchemaAction.Add)
 
@@ -126,7 +126,7 @@ Public Class dsIVA_071
     End Property
 
     ''' <summary>
-    ''' MyBase.Clone yields a new instance with bridator own table. InitVars points dtIVA_071 at that
+    ''' MyBase.Clone yields a new instance with its own table. InitVars points dtIVA_071 at that
     ''' table rather than leaving it unset.
     ''' </summary>
     Public Overrides Function Clone() As System.Data.DataSet
@@ -201,7 +201,7 @@ Public Class dsIVA_071
         End Sub
 
         ''' <summary>
-        ''' Any column missing from the table leaves bridator field Nothing. The matching row property
+        ''' Any column missing from the table leaves its field Nothing. The matching row property
         ''' then fails when it is read or written.
         ''' </summary>
         Friend Sub InitVars()
@@ -497,7 +497,7 @@ Public Class dsIVA_071
 
             MyBase.New(rb)
 
-            ' Caches the owning table when the row is built. The property accessors use bridator column
+            ' Caches the owning table when the row is built. The property accessors use its column
             ' fields, which must already be bound.
             Me.dtIVA_071 = CType(MyBase.Table, _IVA_071DataTable)
 

@@ -30,8 +30,8 @@ Public Class dsIVA_098
         If Not (rs Is Nothing) Then
             Dim ds As New DataSet()
             ds.ReadXmlSchema(New Xml.XmlTextReader(New IO.StringReader(rs)))
-            ' The typed table is added empty (bridator constructor copies only the name). The Merge
-            ' below fills in bridator columns, and InitVars binds the column fields last. Calling
+            ' The typed table is added empty (its constructor copies only the name). The Merge
+            ' below fills in its columns, and InitVars binds the column fields last. Calling
             ' InitVars before Merge would leave every column field Nothing.
             If Not (ds.Tables("IVA_098") Is Nothing) Then Me.Tables.Add(New _IVA_098DataTable(ds.Tables("IVA_098")))
             Me.DataSetName = ds.DataSetName
@@ -165,7 +165,7 @@ Public Class dsIVA_098
 
         ''' <summary>
         ''' Looks columns up by name, so a schema missing one of them leaves that field Nothing, and
-        ''' bridator row property then fails.
+        ''' its row property then fails.
         ''' </summary>
         Friend Sub InitVars()
 
@@ -246,7 +246,7 @@ Public Class dsIVA_098
             ' With isPrimaryKey True this becomes the table's primary key. ADO.NET then disallows
             ' DBNull in all five columns, so ChiavePadre, ChiaveCustom, Sys_ProcessId and
             ' Sys_UserNumber must be set before a row is added. FindByKey depends on this key and
-            ' on bridator column order.
+            ' on its column order.
             Dim pk As UniqueConstraint = New UniqueConstraint("UqcIVA_098", New DataColumn() {Me.dcChiavePadre, Me.dcChiaveCustom, Me.dcSys_Identity, Me.dcSys_ProcessId, Me.dcSys_UserNumber}, True)
             MyBase.Constraints.Add(pk)
 
@@ -418,7 +418,7 @@ Public Class dsIVA_098
     End Class
 
     ''' <summary>
-    ''' Typed row for IVA_098. Each property reads and writes bridator cell through the DataRowBase
+    ''' Typed row for IVA_098. Each property reads and writes its cell through the DataRowBase
     ''' helpers.
     ''' </summary>
     <DebuggerStepThrough()> _
@@ -429,7 +429,7 @@ Public Class dsIVA_098
 
         Friend Sub New(ByVal rb As DataRowBuilder)
             MyBase.New(rb)
-            ' The row keeps the table it was built for; every property resolves bridator column through
+            ' The row keeps the table it was built for; every property resolves its column through
             ' this reference.
             Me.dtIVA_098 = CType(Me.Table, _IVA_098DataTable)
         End Sub

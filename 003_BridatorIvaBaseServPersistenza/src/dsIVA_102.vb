@@ -8,7 +8,7 @@ Imports System.Diagnostics
 Imports Bridator.Framework.Base.Serv_DefBase
 
 ''' <summary>
-''' Typed dataset holding the single IVA_102 table. The debugger steps over bridator members.
+''' Typed dataset holding the single IVA_102 table. The debugger steps over its members.
 ''' </summary>
 <Serializable(), DebuggerStepThrough()> _
 Public Class dsIVA_102
@@ -51,7 +51,7 @@ Public Class dsIVA_102
             If Not (ds.Tables("IVA_102") Is Nothing) Then
                 ' The typed table is added before the Merge so that the merge fills this
                 ' _IVA_102DataTable rather than adding a plain DataTable of the same name. This
-                ' constructor copies only the name, so bridator columns arrive through the Merge.
+                ' constructor copies only the name, so its columns arrive through the Merge.
                 MyBase.Tables.Add(New _IVA_102DataTable(ds.Tables("IVA_102")))
             End If
 
@@ -199,7 +199,7 @@ Public Class dsIVA_102
 #End Region
 
         ''' <summary>
-        ''' Rebinds the column fields by name. A column missing from the table leaves bridator field
+        ''' Rebinds the column fields by name. A column missing from the table leaves its field
         ''' Nothing, and the matching row property would then fail when used.
         ''' </summary>
         Friend Sub InitVars()
@@ -315,9 +315,9 @@ Public Class dsIVA_102
             dcSys_UserNumber = New DataColumn("Sys_UserNumber", GetType(System.Int32), Nothing, System.Data.MappingType.Element)
             MyBase.Columns.Add(dcSys_UserNumber)
             ' With True as the last argument, this constraint becomes the table's PrimaryKey.
-            ' Bridator four columns then refuse nulls, and adding a row whose four values repeat
+            ' Its four columns then refuse nulls, and adding a row whose four values repeat
             ' an existing row raises a ConstraintException while EnforceConstraints is True.
-            ' FindByKey must pass bridator values in this same column order.
+            ' FindByKey must pass its values in this same column order.
             MyBase.Constraints.Add(New UniqueConstraint("UqcIVA_102", New DataColumn() {dcKeyDic, dcSys_Identity, dcSys_ProcessId, dcSys_UserNumber}, True))
         End Sub
 
@@ -536,7 +536,7 @@ Public Class dsIVA_102
 
 #Region "_IVA_102 New"
         ''' <summary>
-        ''' The owning table is cached at construction, and every property below reads bridator
+        ''' The owning table is cached at construction, and every property below reads its
         ''' column objects through it.
         ''' </summary>
         Friend Sub New(ByVal rb As DataRowBuilder)

@@ -9,7 +9,7 @@ Imports System.IO
 
 ''' <summary>
 ''' Typed DataSet holding the single IVA_103 table. DebuggerStepThrough makes the debugger step
-''' over this class and bridator generated members.
+''' over this class and its generated members.
 ''' </summary>
 <Serializable(), _
 System.Diagnostics.DebuggerStepThrough()> _
@@ -42,7 +42,7 @@ Public Class dsIVA_103
             Dim ds As DataSet = New DataSet
             ds.ReadXmlSchema(New XmlTextReader(New StringReader(strSchema)))
             If (Not (ds.Tables("IVA_103")) Is Nothing) Then
-                ' The typed table built from the schema table takes only bridator name. It has no
+                ' The typed table built from the schema table takes only its name. It has no
                 ' columns yet, because that constructor skips InitClass. The columns arrive
                 ' with the Merge below.
                 MyBase.Tables.Add(New _IVA_103DataTable(ds.Tables("IVA_103")))
@@ -52,7 +52,7 @@ Public Class dsIVA_103
             ' the schema's EnforceConstraints value.
             Me.EnforceConstraints = ds.EnforceConstraints
             ' MissingSchemaAction.Add lets the merge create any columns the empty typed table
-            ' lacks. That is how the rebuilt table gets bridator structure.
+            ' lacks. That is how the rebuilt table gets its structure.
             Me.Merge(ds, False, System.Data.MissingSchemaAction.Add)
             ' This must come after Merge. InitVars looks columns up by name, and before the
             ' merge they do not exist, so every column field would stay Nothing.
@@ -65,7 +65,7 @@ Public Class dsIVA_103
 
 
     ''' <summary>
-    ''' Resolves the table by name and, if it is present, binds bridator column fields. With no
+    ''' Resolves the table by name and, if it is present, binds its column fields. With no
     ''' IVA_103 table, the field stays Nothing.
     ''' </summary>
     Friend Sub InitVars()
@@ -136,7 +136,7 @@ Public Class dsIVA_103
 
 
     ''' <summary>
-    ''' Typed table for IVA_103 records. The Key and Sys_ columns form bridator key.
+    ''' Typed table for IVA_103 records. The Key and Sys_ columns form its key.
     ''' </summary>
     <System.Diagnostics.DebuggerStepThrough()> _
     Public Class _IVA_103DataTable
@@ -197,7 +197,7 @@ Public Class dsIVA_103
 
         ''' <summary>
         ''' Rebinds the column fields by name after the table was rebuilt or cloned. A column
-        ''' missing from the table leaves bridator field Nothing. Every row property then fails on
+        ''' missing from the table leaves its field Nothing. Every row property then fails on
         ''' that column.
         ''' </summary>
         Friend Sub InitVars()
@@ -293,7 +293,7 @@ Public Class dsIVA_103
             Me.dcSys_UserNumber = New DataColumn("Sys_UserNumber", GetType(System.Int32), Nothing, System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.dcSys_UserNumber)
             ' Passing True makes this the table's primary key, in this order: KeyDic,
-            ' Sys_Identity, Sys_ProcessId, Sys_UserNumber. FindByKey passes bridator values in the
+            ' Sys_Identity, Sys_ProcessId, Sys_UserNumber. FindByKey passes its values in the
             ' same order, so reordering here breaks lookups. As key columns they cannot hold
             ' DBNull. Adding a row whose four values match an existing row throws
             ' ConstraintException.
@@ -429,7 +429,7 @@ Public Class dsIVA_103
 
         ''' <summary>
         ''' InitVars rebinds the column fields to the clone's columns, so the clone's row
-        ''' properties read bridator own columns.
+        ''' properties read its own columns.
         ''' </summary>
         Public Overrides Function Clone() As DataTable
             Dim cln As _IVA_103DataTable = CType(MyBase.Clone, _IVA_103DataTable)
@@ -438,7 +438,7 @@ Public Class dsIVA_103
         End Function
 
         ''' <summary>
-        ''' The row is detached and already has bridator Sys_Identity value from the counter. It
+        ''' The row is detached and already has its Sys_Identity value from the counter. It
         ''' joins the table, and is checked against the key, only through Add_IVA_103Row.
         ''' </summary>
         Public Function New_IVA_103Row() As _IVA_103Row
@@ -493,7 +493,7 @@ Public Class dsIVA_103
 
 
     ''' <summary>
-    ''' Typed row. Each property reads and writes bridator column through the base class helpers,
+    ''' Typed row. Each property reads and writes its column through the base class helpers,
     ''' passing the column name.
     ''' </summary>
     <System.Diagnostics.DebuggerStepThrough()> _

@@ -17,7 +17,7 @@ Public Class dsIVA_112
 
     ''' <summary>
     ''' Deserialization constructor. The table schema is rebuilt from the stored XML schema before
-    ''' the row data is read, so the typed table and bridator column fields exist when the rows arrive.
+    ''' the row data is read, so the typed table and its column fields exist when the rows arrive.
     ''' </summary>
     Protected Sub New(ByVal info As SerializationInfo, ByVal context As StreamingContext)
         MyBase.New()
@@ -31,7 +31,7 @@ Public Class dsIVA_112
             ds.ReadXmlSchema(New XmlTextReader(New StringReader(strSchema)))
             If Not (ds.Tables("IVA_112") Is Nothing) Then
                 ' The typed table is added before Merge, so Merge matches it by name and fills it
-                ' with columns. A plain DataTable in bridator place would make the cast in InitVars
+                ' with columns. A plain DataTable in its place would make the cast in InitVars
                 ' throw.
                 Me.Tables.Add(New _IVA_112DataTable(ds.Tables("IVA_112")))
             End If
@@ -39,7 +39,7 @@ Public Class dsIVA_112
             ' behaves like the one that was written.
             Me.DataSetName = ds.DataSetName
             Me.EnforceConstraints = ds.EnforceConstraints
-            ' MissingSchemaAction.Add is what creates the columns in the typed table, since bridator
+            ' MissingSchemaAction.Add is what creates the columns in the typed table, since its
             ' constructor taking a table does not run InitClass.
             Me.Merge(ds, False, System.Data.MissingSchemaAction.Add)
             ' This must run after Merge, because the column fields are looked up by name and would
@@ -170,7 +170,7 @@ Public Class dsIVA_112
         End Sub
 
         ''' <summary>
-        ''' A column missing from the collection leaves bridator field Nothing. The matching row property
+        ''' A column missing from the collection leaves its field Nothing. The matching row property
         ''' then fails on first use.
         ''' </summary>
         Friend Sub InitVars()
@@ -385,7 +385,7 @@ Public Class dsIVA_112
 
 
         ''' <summary>
-        ''' The returned row is detached. Bridator Sys_Identity value is already assigned, but the row
+        ''' The returned row is detached. Its Sys_Identity value is already assigned, but the row
         ''' joins the table only through Add_IVA_112Row.
         ''' </summary>
         Public Function New_IVA_112Row() As _IVA_112Row
@@ -440,7 +440,7 @@ Public Class dsIVA_112
         Private dtIVA_112 As _IVA_112DataTable
 
         ''' <summary>
-        ''' The row caches bridator typed table once. Every accessor reads bridator column objects through
+        ''' The row caches its typed table once. Every accessor reads its column objects through
         ''' this field.
         ''' </summary>
         Friend Sub New(ByVal rb As DataRowBuilder)

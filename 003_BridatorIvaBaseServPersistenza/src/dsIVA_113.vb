@@ -57,7 +57,7 @@ Public Class dsIVA_113
 
     Private Overloads Sub InitClass()
         Me.DataSetName = "dsIVA_113"
-        ' With EnforceConstraints on, UqcIVA_113 is checked whenever a row is added or bridator key
+        ' With EnforceConstraints on, UqcIVA_113 is checked whenever a row is added or its key
         ' changes.
         Me.EnforceConstraints = True
 
@@ -111,7 +111,7 @@ Public Class dsIVA_113
     End Function
 
     ''' <summary>
-    ''' This is the typed table. Bridator column fields are filled either by InitClass or by
+    ''' This is the typed table. Its column fields are filled either by InitClass or by
     ''' InitVars, depending on the constructor.
     ''' </summary>
     <DebuggerStepThrough()> Public Class _IVA_113DataTable
@@ -170,7 +170,7 @@ Public Class dsIVA_113
         End Sub
 
         Friend Overloads Sub InitVars()
-            ' Columns("...") returns Nothing for a missing name. A renamed column leaves bridator
+            ' Columns("...") returns Nothing for a missing name. A renamed column leaves its
             ' field Nothing, and the matching row property fails when it is used.
             dcFLAG = MyBase.Columns("FLAG")
             dcChiavePadre = MyBase.Columns("ChiavePadre")

@@ -9,7 +9,7 @@ Imports System.ComponentModel
 Imports Bridator.Framework.Base.Serv_DefBase
 
 ''' <summary>
-''' Typed data set holding the single table IVA_148. DebuggerStepThrough on this class and bridator
+''' Typed data set holding the single table IVA_148. DebuggerStepThrough on this class and its
 ''' nested classes makes the debugger step over their members instead of into them.
 ''' Deserialization goes through the protected constructor that takes SerializationInfo.
 ''' </summary>
@@ -26,7 +26,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
    End Sub
    ''' <summary>
    ''' This is the deserialization constructor. When a schema was stored, the typed table is added
-   ''' first with only bridator name. Merge then brings the columns from the schema into it, and only
+   ''' first with only its name. Merge then brings the columns from the schema into it, and only
    ''' after that does InitVars bind the column fields. Running InitVars earlier would leave every
    ''' column field Nothing.
    ''' </summary>
@@ -38,7 +38,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
 			ds.ReadXmlSchema(New XmlTextReader(New StringReader(strSchema)))
 			If Not (ds.Tables("IVA_148") Is Nothing) Then
 					' This table receives only the name of the schema table and no columns.
-					' Bridator columns arrive through the Merge below.
+					' Its columns arrive through the Merge below.
 					Tables.Add(New _IVA_148DataTable(ds.Tables("IVA_148")))
 			End If
 
@@ -53,7 +53,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
 			' returns Nothing.
 			Me.InitVars()
 		Else
-       ' When no schema was stored, the table and bridator columns are built from code, the same way
+       ' When no schema was stored, the table and its columns are built from code, the same way
        ' as for a new instance.
        Me.InitClass()
 		End If
@@ -70,7 +70,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
 	Friend Sub InitVars()
        Me.dtIVA_148 = CType(Me.Tables("IVA_148"), _IVA_148DataTable)
        ' Column binding is skipped when there is no IVA_148 table. A data set without the table
-       ' still loads, but bridator typed accessor returns Nothing.
+       ' still loads, but its typed accessor returns Nothing.
        If Me.dtIVA_148 Is Nothing = False Then dtIVA_148.InitVars()
 
 	End Sub
@@ -126,7 +126,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
 	End Property
    ''' <summary>
    ''' The base clone copies the schema without rows. InitVars then points dtIVA_148 at the table
-   ''' the clone holds, so that the clone's _IVA_148 property returns bridator own table.
+   ''' the clone holds, so that the clone's _IVA_148 property returns its own table.
    ''' </summary>
    Public Overrides Function Clone() As DataSet
      Dim val As dsIVA_148 = DirectCast(MyBase.Clone(), dsIVA_148)
@@ -137,7 +137,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
 
 
 	''' <summary>
-	''' Typed table for IVA_148. Bridator column fields are set either by InitClass, for a new table,
+	''' Typed table for IVA_148. Its column fields are set either by InitClass, for a new table,
 	''' or by InitVars, when the columns come from an existing schema. Every typed row property
 	''' goes through these fields.
 	''' </summary>
@@ -1162,7 +1162,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
        Private dtIVA_148 As _IVA_148DataTable
 
        ''' <summary>
-       ''' The row caches bridator owning table so the accessors can reach the column fields. Rows are
+       ''' The row caches its owning table so the accessors can reach the column fields. Rows are
        ''' created only through the table's NewRowFromBuilder, so the cast to _IVA_148DataTable
        ''' holds.
        ''' </summary>

@@ -8,7 +8,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
 
 ''' <summary>
 ''' Typed dataset holding the single table IVA_163. The Serializable attribute and the protected
-''' constructor below let it round-trip through binary or remoting serialization with bridator schema.
+''' constructor below let it round-trip through binary or remoting serialization with its schema.
 ''' </summary>
 <Serializable(), System.Diagnostics.DebuggerStepThrough()> _
 Public Class dsIVA_163
@@ -21,7 +21,7 @@ Public Class dsIVA_163
     Private dtIVA_163 As _IVA_163DataTable
 
     ''' <summary>
-    ''' Builds the table and bridator columns from code, so it needs no schema input.
+    ''' Builds the table and its columns from code, so it needs no schema input.
     ''' </summary>
     Public Sub New()
         Me.InitClass()
@@ -65,7 +65,7 @@ Public Class dsIVA_163
         Me.GetSerializationData(info, context)
     End Sub
     ''' <summary>
-    ''' Rebinds the cached table reference and bridator column fields by name. It must run after any
+    ''' Rebinds the cached table reference and its column fields by name. It must run after any
     ''' operation that replaces the table objects, such as Clone or deserialization.
     ''' </summary>
     Friend Sub InitVars()
@@ -133,7 +133,7 @@ Public Class dsIVA_163
     ''' </summary>
     Public Overrides Function Clone() As DataSet
         Dim cln As dsIVA_163 = CType(MyBase.Clone, dsIVA_163)
-        ' Rebinds the copy's table reference to bridator own Tables. Without this step, the copy's
+        ' Rebinds the copy's table reference to its own Tables. Without this step, the copy's
         ' _IVA_163 would return the source table.
         cln.InitVars()
         Return cln
@@ -205,7 +205,7 @@ Public Class dsIVA_163
             Me.ProgramNs = "Iva"
         End Sub
         ''' <summary>
-        ''' Schema-based constructor. It takes only the name of the given table and none of bridator
+        ''' Schema-based constructor. It takes only the name of the given table and none of its
         ''' columns or constraints, and it does not call InitClass.
         ''' </summary>
         Friend Sub New(ByVal table As DataTable)
@@ -588,7 +588,7 @@ Public Class dsIVA_163
         End Property
         ''' <summary>
         ''' Position in Rows, from 0 to Count - 1. Other values throw. A row marked Deleted is still
-        ''' returned, but bridator values cannot be read.
+        ''' returned, but its values cannot be read.
         ''' </summary>
         Public Default ReadOnly Property Item(ByVal index As Integer) As _IVA_163Row
             Get
@@ -670,7 +670,7 @@ Public Class dsIVA_163
         End Function
     End Class
     ''' <summary>
-    ''' Row class. Every accessor goes through the cached typed table to find bridator column.
+    ''' Row class. Every accessor goes through the cached typed table to find its column.
     ''' </summary>
     <System.Diagnostics.DebuggerStepThrough()> _
     Public Class _IVA_163Row

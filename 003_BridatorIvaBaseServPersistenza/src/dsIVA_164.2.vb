@@ -37,7 +37,7 @@ Partial Public Class dsIVA_164
             dcDatVar.MaxLength = 6
             Me.Columns.Add(Me.dcDatVar)
             Me.dcOraVar = New System.Data.DataColumn("OraVar", GetType(System.String), Nothing, System.Data.MappingType.Element)
-            ' OraVar holds at most 4 characters. Like DatVar, it is stored as text and bridator content
+            ' OraVar holds at most 4 characters. Like DatVar, it is stored as text and its content
             ' is not validated here.
             dcOraVar.MaxLength = 4
             Me.Columns.Add(Me.dcOraVar)

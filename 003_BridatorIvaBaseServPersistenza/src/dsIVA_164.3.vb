@@ -361,7 +361,7 @@ Partial Public Class dsIVA_164
 
         ''' <summary>
         ''' The index range is that of Rows, 0 to Count - 1, and anything else throws
-        ''' IndexOutOfRangeException. A row marked deleted is returned as well, and reading bridator
+        ''' IndexOutOfRangeException. A row marked deleted is returned as well, and reading its
         ''' fields then throws DeletedRowInaccessibleException.
         ''' </summary>
         Default Public ReadOnly Property Item(ByVal index As Integer) As _IVA_164Row
@@ -379,7 +379,7 @@ Partial Public Class dsIVA_164
         Public Overrides Function Clone() As DataTable
             Dim dtClone As _IVA_164DataTable = CType(MyBase.Clone, _IVA_164DataTable)
             ' MyBase.Clone builds a new table of this type, but the column fields this class
-            ' keeps per instance are not carried over. InitVars runs on the copy so that bridator
+            ' keeps per instance are not carried over. InitVars runs on the copy so that its
             ' column properties point at the copy's own columns.
             dtClone.InitVars()
             Return dtClone

@@ -15,14 +15,14 @@ Partial Public Class dsIVA_164
         ''' </summary>
         Public Property N3_A() As Decimal
             Get
-                ' Lookup goes through Item with the DataColumn object, not bridator name, so the
+                ' Lookup goes through Item with the DataColumn object, not its name, so the
                 ' ColumnName passed alongside is only a separate argument. Renaming the column
                 ' does not break the lookup itself.
                 Return GetFieldDec(Me.Item(Me.dtIVA_164.N3_AColumn), Me.dtIVA_164.N3_AColumn.ColumnName, False)
             End Get
             Set(ByVal value As Decimal)
                 ' The setter has no sign flag. The value goes to SetField exactly as the caller
-                ' gives it, together with the column and bridator name.
+                ' gives it, together with the column and its name.
                 Me.SetField(Me.Item(Me.dtIVA_164.N3_AColumn), value, Me.dtIVA_164.N3_AColumn.ColumnName)
             End Set
         End Property
@@ -87,7 +87,7 @@ Partial Public Class dsIVA_164
         End Property
 
         ''' <summary>
-        ''' The N4 group repeats the N3 pattern and adds an N4_Da column. All five of bridator columns
+        ''' The N4 group repeats the N3 pattern and adds an N4_Da column. All five of its columns
         ''' sit in the same table and are reached through the same dtIVA_164 reference.
         ''' </summary>
         Public Property N4_Da() As Decimal
@@ -254,7 +254,7 @@ Partial Public Class dsIVA_164
         End Property
 
         ''' <summary>
-        ''' The N6 group has the same shape as N5. Each getter and bridator flagged overload must name
+        ''' The N6 group has the same shape as N5. Each getter and its flagged overload must name
         ''' the same column, or the two overloads return values from different fields.
         ''' </summary>
         Public Property N6_Da() As Decimal

@@ -41,7 +41,7 @@ Partial Public Class dsIVA_164
         End Property
         ''' <summary>
         ''' The bracket 12 upper bound follows the same get, set and negated-read pattern as N12_Da.
-        ''' Every accessor below repeats it with bridator own column, so a change to the pattern must be
+        ''' Every accessor below repeats it with its own column, so a change to the pattern must be
         ''' made in each one.
         ''' </summary>
         Public Overloads Property N12_A() As Decimal
@@ -109,7 +109,7 @@ Partial Public Class dsIVA_164
             End Get
         End Property
         ''' <summary>
-        ''' Bracket 13 starts here. Each bracket pairs bridator accessors with bridator own N13_ columns.
+        ''' Bracket 13 starts here. Each bracket pairs its accessors with its own N13_ columns.
         ''' Copying a block to add a bracket means changing every column reference in the getter,
         ''' the setter and the negated form, or the new accessor will read another bracket's cell.
         ''' </summary>

@@ -106,7 +106,7 @@ Partial Public Class dsIVA_164
         End Property
 
         ''' <summary>
-        ''' The N17 group repeats the N16 layout (Perc, Minimo, Massimo) with bridator own Da/A range in
+        ''' The N17 group repeats the N16 layout (Perc, Minimo, Massimo) with its own Da/A range in
         ''' front. Copying a group means changing every column reference, including the one that
         ''' supplies ColumnName.
         ''' </summary>

@@ -186,8 +186,8 @@ Partial Public Class dsIVA_164
 
         ''' <summary>
         ''' From here the amounts use the same getter and setter pattern but bind to the
-        ''' single-letter columns. Each property reads and writes only the column of bridator own
-        ''' name, so renaming one property without bridator column breaks only that pair.
+        ''' single-letter columns. Each property reads and writes only the column of its own
+        ''' name, so renaming one property without its column breaks only that pair.
         ''' </summary>
         Public Property VT() As Decimal
             Get

@@ -40,7 +40,7 @@ Partial Public Class dsIVA_164
             If Not (ds.Tables("IVA_164") Is Nothing) Then
                 ' The typed table must be in Tables before the Merge. Merge then fills this
                 ' instance instead of adding a plain DataTable of the same name. The
-                ' constructor copies only the table name, so bridator columns come from the Merge.
+                ' constructor copies only the table name, so its columns come from the Merge.
                 Tables.Add(New _IVA_164DataTable(ds.Tables("IVA_164")))
             End If
 
@@ -59,7 +59,7 @@ Partial Public Class dsIVA_164
     End Sub
 
     ''' <summary>
-    ''' Rebinds the cached table reference and bridator column fields after deserialization or Clone.
+    ''' Rebinds the cached table reference and its column fields after deserialization or Clone.
     ''' Safe to call when the table is absent: the field becomes Nothing and the table step is
     ''' skipped.
     ''' </summary>
@@ -85,7 +85,7 @@ Partial Public Class dsIVA_164
 
     ''' <summary>
     ''' The table is rebuilt from "XmlSchema" in the deserialization constructor, so the Tables
-    ''' collection is not serialized on bridator own.
+    ''' collection is not serialized on its own.
     ''' </summary>
     Protected Overrides Function ShouldSerializeTables() As Boolean
         Return False
@@ -287,7 +287,7 @@ Partial Public Class dsIVA_164
         Private dcSys_Identity As DataColumn
 
         ''' <summary>
-        ''' Builds a fresh table with bridator own columns. The metadata below must match the other
+        ''' Builds a fresh table with its own columns. The metadata below must match the other
         ''' constructor, or a deserialized table would carry different settings from a new one.
         ''' </summary>
         Friend Sub New()
@@ -315,7 +315,7 @@ Partial Public Class dsIVA_164
         End Sub
 
         ''' <summary>
-        ''' A column missing from the table leaves bridator field Nothing, because the string indexer
+        ''' A column missing from the table leaves its field Nothing, because the string indexer
         ''' of DataColumnCollection returns Nothing for an unknown name. Call only after the
         ''' columns exist, that is after InitClass or after the Merge in the dataset's
         ''' deserialization constructor.

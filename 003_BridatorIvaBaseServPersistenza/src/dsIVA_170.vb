@@ -37,7 +37,7 @@ Public Class dsIVA_170
 			Me.DataSetName = ds.DataSetName
 			Me.EnforceConstraints = ds.EnforceConstraints
 			' With MissingSchemaAction.Add, Merge brings in the columns and the key. The typed
-			' table was created empty by New(table), so it has none of bridator own.
+			' table was created empty by New(table), so it has none of its own.
 			Me.Merge(ds, False, System.Data.MissingSchemaAction.Add)
 			' This must run after Merge, because the column fields can only bind to columns that
 			' now exist.
@@ -410,7 +410,7 @@ Public Class dsIVA_170
 		Private dtIVA_170 As _IVA_170DataTable
 
 		''' <summary>
-		''' Caches the typed table so the accessors can reach bridator column fields. A row from another
+		''' Caches the typed table so the accessors can reach its column fields. A row from another
 		''' table type fails this cast.
 		''' </summary>
 		Friend Sub New(ByVal rb As DataRowBuilder)

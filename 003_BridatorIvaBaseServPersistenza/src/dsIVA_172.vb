@@ -7,7 +7,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
 
 ''' <summary>
 ''' Typed dataset holding the single IVA_172 table. DebuggerStepThrough makes the debugger step
-''' over this class and bridator nested classes.
+''' over this class and its nested classes.
 ''' </summary>
 <Serializable(),
   System.Diagnostics.DebuggerStepThrough()> _
@@ -150,7 +150,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
            Me.dcSoggEst.MaxLength = 1
            MyBase.Columns.Add(Me.dcSoggEst)
            ' Sys_Identity counts 1, 2, 3… within this table instance and cannot be null. A new
-           ' row gets bridator value when created, before the caller sets anything.
+           ' row gets its value when created, before the caller sets anything.
            Me.dcSys_Identity = New DataColumn("Sys_Identity", GetType(System.Int32), Nothing, System.Data.MappingType.Element)
            Me.dcSys_Identity.AllowDBNull = False
            Me.dcSys_Identity.AutoIncrement = True
@@ -366,7 +366,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
 
 
        ''' <summary>
-       ''' Caches the owning table so each accessor reaches bridator column directly. The row must
+       ''' Caches the owning table so each accessor reaches its column directly. The row must
        ''' belong to an _IVA_172DataTable, or this cast throws.
        ''' </summary>
        Friend Sub New(ByVal rb As DataRowBuilder)
@@ -625,7 +625,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
        End If
        Me.DataSetName = ds.DataSetName
        Me.EnforceConstraints = ds.EnforceConstraints
-       ' The schema-only dataset carries no rows. MissingSchemaAction.Add copies bridator columns and
+       ' The schema-only dataset carries no rows. MissingSchemaAction.Add copies its columns and
        ' constraints into the empty typed table.
        MyBase.Merge(ds, False, System.Data.MissingSchemaAction.Add)
        ' Binds the column fields only after the merge has created the columns. Any earlier and
@@ -694,7 +694,7 @@ Imports Bridator.Framework.Base.Serv_DefBase
 
    ''' <summary>
    ''' The copy's table field must be looked up again. Otherwise the clone's _IVA_172 property
-   ''' would not point to bridator own table.
+   ''' would not point to its own table.
    ''' </summary>
    Public Overloads Overrides Function Clone() As System.Data.DataSet
      Dim cln As dsIVA_172 = CType(MyBase.Clone, dsIVA_172)

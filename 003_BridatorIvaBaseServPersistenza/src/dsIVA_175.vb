@@ -32,7 +32,7 @@ Public Class dsIVA_175
             Me.EnforceConstraints = ds.EnforceConstraints
 
             ' Merging the schema-only data set adds any table or column the typed table lacks, so
-            ' the typed table has bridator columns before InitVars binds them.
+            ' the typed table has its columns before InitVars binds them.
             Me.Merge(ds, False, System.Data.MissingSchemaAction.Add)
 
             ' Must follow the merge: InitVars looks the columns up by name and gets Nothing for

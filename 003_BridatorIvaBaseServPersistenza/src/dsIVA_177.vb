@@ -114,7 +114,7 @@ Public Class dsIVA_177
    End Property
 
    ''' <summary>
-   ''' The clone has bridator own tables, so bridator column fields are re-bound here. Otherwise they would be
+   ''' The clone has its own tables, so its column fields are re-bound here. Otherwise they would be
    ''' Nothing.
    ''' </summary>
    Public Overrides Function Clone() As DataSet
@@ -177,7 +177,7 @@ Public Class dsIVA_177
       End Sub
 
       ''' <summary>
-      ''' Binds the fields to columns by name. A column missing from the table leaves bridator field
+      ''' Binds the fields to columns by name. A column missing from the table leaves its field
       ''' Nothing, and the matching row property then fails.
       ''' </summary>
       Friend Sub InitVars()
@@ -195,7 +195,7 @@ Public Class dsIVA_177
       End Sub
 
       ''' <summary>
-      ''' Builds the column layout. Setting a string longer than bridator MaxLength raises an
+      ''' Builds the column layout. Setting a string longer than its MaxLength raises an
       ''' ArgumentException. For example, an 8-character value in ChiaveCustom (limit 7) is
       ''' rejected.
       ''' </summary>
@@ -214,7 +214,7 @@ Public Class dsIVA_177
          MyBase.Columns.Add(Me.dcFlagEdit)
          Me.dcChiavePadre = New DataColumn("ChiavePadre", GetType(String), Nothing, System.Data.MappingType.Element)
          Me.dcChiavePadre.MaxLength = 4
-         ' Marks the column as a key column for code that reads ExtendedProperties. On bridator own it
+         ' Marks the column as a key column for code that reads ExtendedProperties. On its own it
          ' creates no constraint; the uniqueness comes from UqcIVA_177.
          Me.dcChiavePadre.ExtendedProperties.Add("PK", True)
          MyBase.Columns.Add(Me.dcChiavePadre)

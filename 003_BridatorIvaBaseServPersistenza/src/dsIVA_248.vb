@@ -352,7 +352,7 @@ Public Class dsIVA_248
         End Property
 
         ''' <summary>
-        ''' The clone has bridator own columns, while the cached fields would still point at this table's
+        ''' The clone has its own columns, while the cached fields would still point at this table's
         ''' columns. InitVars rebinds them by name.
         ''' </summary>
         Public Overrides Function Clone() As DataTable

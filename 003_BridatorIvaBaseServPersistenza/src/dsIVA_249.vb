@@ -40,7 +40,7 @@ Public Class dsIVA_249
 
             Me.DataSetName = ds.DataSetName
             Me.EnforceConstraints = ds.EnforceConstraints
-            ' The table added above has no columns of bridator own, because that constructor builds
+            ' The table added above has no columns of its own, because that constructor builds
             ' none. They come only from this merge, and MissingSchemaAction.Add lets the merge
             ' create them from the schema held in ds.
             Me.Merge(ds, False, System.Data.MissingSchemaAction.Add)
@@ -112,7 +112,7 @@ Public Class dsIVA_249
 
 
     ''' <summary>
-    ''' Typed table. Bridator columns and key constraint come from InitClass for new tables, or from
+    ''' Typed table. Its columns and key constraint come from InitClass for new tables, or from
     ''' a merged schema for tables rebuilt during deserialization.
     ''' </summary>
     <DebuggerStepThrough()> _
@@ -377,7 +377,7 @@ Public Class dsIVA_249
         End Function
 
         ''' <summary>
-        ''' The new row is detached but already holds bridator Sys_Identity value. It becomes part of
+        ''' The new row is detached but already holds its Sys_Identity value. It becomes part of
         ''' the table only through Add_IVA_249Row.
         ''' </summary>
         Public Function New_IVA_249Row() As _IVA_249Row

@@ -1,7 +1,7 @@
 Imports Bridator.Framework.Base.Serv_DefBase
 
 ''' <summary>
-''' Typed dataset holding the single IVA_247 table. The table, bridator typed rows and bridator key are
+''' Typed dataset holding the single IVA_247 table. The table, its typed rows and its key are
 ''' defined by the nested classes below.
 ''' </summary>
 <Serializable(), System.Diagnostics.DebuggerStepThrough()> _
@@ -36,7 +36,7 @@ Public Class dsIVA_247
         Else
             InitClass()
         End If
-        ' Runs after the tables are in place, so the base class reads bridator own serialization
+        ' Runs after the tables are in place, so the base class reads its own serialization
         ' data into the rebuilt dataset.
         MyBase.GetSerializationData(info, context)
     End Sub
@@ -93,7 +93,7 @@ Public Class dsIVA_247
 
 
     Public Overrides Function Clone() As DataSet
-        ' The clone is a new dsIVA_247, so InitVars rebinds bridator typed field to the clone's own
+        ' The clone is a new dsIVA_247, so InitVars rebinds its typed field to the clone's own
         ' table rather than leaving it unset.
         Dim cln As dsIVA_247 = CType(MyBase.Clone, dsIVA_247)
         cln.InitVars()
@@ -413,7 +413,7 @@ Public Class dsIVA_247
 
         Public Sub Add_IVA_247Row(ByVal row As _IVA_247Row)
             ' The unique key on KeyPrg and Sys_NumArc is checked here, and Sys_Identity
-            ' receives bridator next value when it was not set.
+            ' receives its next value when it was not set.
             MyBase.Rows.Add(row)
         End Sub
 
@@ -458,7 +458,7 @@ Public Class dsIVA_247
 
         Friend Sub New(ByVal rb As DataRowBuilder)
             MyBase.New(rb)
-            ' The row keeps bridator table so each property can reach the typed column fields set
+            ' The row keeps its table so each property can reach the typed column fields set
             ' by InitClass or InitVars.
             Me.dtIVA_247 = CType(Me.Table, _IVA_247DataTable)
         End Sub
@@ -591,7 +591,7 @@ Public Class dsIVA_247
             Set(ByVal value As Int16)
                 ' Int16.ToString never yields "|", so this substring test passes only 0, 1 and
                 ' 2: "12" or "-1" is not a substring of "0|1|2". Any other value shows a
-                ' message box, nothing is stored, and the row keeps bridator previous value.
+                ' message box, nothing is stored, and the row keeps its previous value.
                 If Not "0|1|2".Contains(value.ToString) Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Ordinam della tabella IVA_247", value.ToString))
                 Else

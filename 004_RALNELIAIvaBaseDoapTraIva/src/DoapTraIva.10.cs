@@ -145,7 +145,7 @@ namespace RALNELIA.Iva.Base.Doap_TraIva
             }
 
             // The program path is "\" root "\" year "\IVA-" year, and all the other folders are
-            // built under bridator ARCHIVI subfolder.
+            // built under its ARCHIVI subfolder.
             CommonLibrary.Path.Prg = @"\" + strPathRootSetup + @"\" + CommonLibrary.Ambient.Anno_Corr + @"\IVA-" +
                                      CommonLibrary.Ambient.Anno_Corr;
             CommonLibrary.Path.Tab = Path.Combine(CommonLibrary.Path.Prg, "ARCHIVI");

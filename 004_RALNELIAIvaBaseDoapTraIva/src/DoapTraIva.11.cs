@@ -32,7 +32,7 @@ namespace RALNELIA.Iva.Base.Doap_TraIva
                     long lngFileLen = objInfo.Length;
                     // The remainder of the file length over the record length shows whether the
                     // file holds only whole records. With a record length of 100, a 1000-byte file
-                    // leaves 0 and passes, while a 1001-byte file leaves 1 and has bridator last byte
+                    // leaves 0 and passes, while a 1001-byte file leaves 1 and has its last byte
                     // checked.
                     long lngNumRecord = lngFileLen%lngLenRec;
                     if (lngNumRecord != 0)
@@ -115,7 +115,7 @@ namespace RALNELIA.Iva.Base.Doap_TraIva
                     SHRGestioneUtenti.ProcedureAnno.Consolidato, "");
             if (out_bolRetVal)
             {
-                // An external program has no file to look for, so only a local program needs bridator
+                // An external program has no file to look for, so only a local program needs its
                 // file to be present.
                 if (objInfo.External)
                 {
@@ -164,7 +164,7 @@ namespace RALNELIA.Iva.Base.Doap_TraIva
             objQuery.AddColumn(objDsAnag._IVA_088.TableName, objDsAnag._IVA_088.PronStaColumn.ColumnName);
 
             SQLHelper objSQLHelper = new SQLHelper(SQLHelper._TipoComm.Select, objDsAnag._IVA_001.TableName, objQuery);
-            // Each return is joined to bridator IVA_088 row by key and also by archive number, so rows
+            // Each return is joined to its IVA_088 row by key and also by archive number, so rows
             // from other archives are not paired.
             int idJoinIVA_088 = objSQLHelper.NewJoinStatement(objDsAnag._IVA_088.TableName, objDsAnag._IVA_001.KeyDicColumn.ColumnName,
                 objDsAnag._IVA_088.ChiavePadreColumn.ColumnName);

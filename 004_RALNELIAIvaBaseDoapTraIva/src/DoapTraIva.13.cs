@@ -25,7 +25,7 @@ namespace RALNELIA.Iva.Base.Doap_TraIva
 		{
 			// Copies the intermediate figures into the monthly-amounts section row for this
 			// intermediary number. A new row stays detached and is added to the table only when
-			// writing is enabled and bridator AreaUpd flag is set. With writing disabled, the changes
+			// writing is enabled and its AreaUpd flag is set. With writing disabled, the changes
 			// are rejected and the shadow is restored.
 			Conditions objConditions;
 			string strFilter;
@@ -145,7 +145,7 @@ namespace RALNELIA.Iva.Base.Doap_TraIva
 				dr013.DicC6 = OkCampoLong(dr802, t802.X802_DicC6Column);
 			}
 			dr013.C14c1 = OkCampoLong(dr802, t802.X802_C14c1Column);
-			// A detached row is always new, so bridator solar and monthly flags are filled even when
+			// A detached row is always new, so its solar and monthly flags are filled even when
 			// the third parameter and conversion flag would otherwise skip them.
 			if ((strPar3 == "1" && !bolFlagconversione) || dr013.RowState == DataRowState.Detached)
 			{
@@ -264,7 +264,7 @@ namespace RALNELIA.Iva.Base.Doap_TraIva
 				_drQuadriCompilatiIva.RichE = "X";
 			}
 
-			// When writing is disabled, a loaded row goes back to bridator original values and the
+			// When writing is disabled, a loaded row goes back to its original values and the
 			// shadow is restored, so the stored data are left unchanged.
 			if (!_bolWriteQua && dr016.RowState == DataRowState.Modified) dr016.RejectChanges();
 			if (!_bolWriteQua) _objTrasferimentiEventHandler.ColorId.RestoreShadow();

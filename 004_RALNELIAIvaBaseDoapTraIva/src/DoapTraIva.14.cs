@@ -53,7 +53,7 @@ namespace RALNELIA.Iva.Base.Doap_TraIva {
                 // The declaration number is parsed from the parent key, so KeyDic must hold a
                 // numeric string or int.Parse throws here.
                 dr023.Sys_NumDic = int.Parse(dr023.ChiavePadre);
-                // AreaUpd starts false on a new row. The row is added to bridator table only if
+                // AreaUpd starts false on a new row. The row is added to its table only if
                 // assigning the fields below sets this flag.
                 dr023.AreaUpd = false;
             }
@@ -363,12 +363,12 @@ namespace RALNELIA.Iva.Base.Doap_TraIva {
             #region Forzatura
 
             // The rows are added only when the fields actually changed the section and writing is
-            // enabled. Row 023 is added together with 024 even though this method sets none of bridator
+            // enabled. Row 023 is added together with 024 even though this method sets none of its
             // fields.
             if (dr024.AreaUpd && _bolWriteQua)
             {
                 // Only a detached row, one built above, is added. A row that was loaded is already
-                // in bridator table.
+                // in its table.
                 if (dr023.RowState == DataRowState.Detached) dsIva023._IVA_023.Add_IVA_023Row(dr023);
                 if (dr024.RowState == DataRowState.Detached) dsIva024._IVA_024.Add_IVA_024Row(dr024);
                 _objTrasferimentiEventHandler.ColorId.ControllaForzaturaQuadro(dr024.ForzaDati, dsIva024);
@@ -496,7 +496,7 @@ namespace RALNELIA.Iva.Base.Doap_TraIva {
             _objTrasferimentiEventHandler.ColorId.AddEventHandler(dr024);
             _objTrasferimentiEventHandler.ColorId.CreateShadow();
 
-            // The value goes through bridator string form and ValLong, so any fraction is dropped and a
+            // The value goes through its string form and ValLong, so any fraction is dropped and a
             // zero or empty amount leaves the row untouched. For example, a paid amount of 0 sets
             // neither field.
             if (Calcoli.ValLong(dr806.X806_L30Versata.ToString()) != 0)

@@ -85,7 +85,7 @@ namespace RALNELIA.Iva.Base.Doap_TraIva
             dr032.J8c2 = OkCampoLong(dr802, x802Dat.X802_J8c2Column);
             dr032.J9c1 = OkCampoLong(dr802, x802Dat.X802_J9c1Column);
             dr032.J9c2 = OkCampoLong(dr802, x802Dat.X802_J9c2Column);
-            // Same rule as for J7: either column non-zero, whatever bridator sign, sets CalcJ9 to 1.
+            // Same rule as for J7: either column non-zero, whatever its sign, sets CalcJ9 to 1.
             if (Math.Abs(dr032.J9c1) + Math.Abs(dr032.J9c2) > 0)
                 dr032.CalcJ9 = 1;
             dr032.J10c1 = OkCampoLong(dr802, x802Dat.X802_J10c1Column);

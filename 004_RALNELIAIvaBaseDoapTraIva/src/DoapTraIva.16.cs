@@ -21,7 +21,7 @@ namespace RALNELIA.Iva.Base.Doap_TraIva
     {
         #region Private
         /// <summary>
-        /// Copies the imported section O answers for one return into bridator _IVA_010 row, reusing the
+        /// Copies the imported section O answers for one return into its _IVA_010 row, reusing the
         /// stored row when one exists and creating a detached one otherwise.
         /// </summary>
         private void _VO(short shrNumInterc, dsTmpTraIva.X802DatRow dr802)
@@ -312,13 +312,13 @@ namespace RALNELIA.Iva.Base.Doap_TraIva
             dr053.LiPe9 = dr807.X807_LiPe9;
             dr053.LiPe10 = dr807.X807_LiPe10;
             dr053.LiPe11 = dr807.X807_LiPe11;
-            // This value goes through bridator string form and Calcoli.ValShort to become a short,
-            // unlike bridator neighbour LiPe13c2, which is copied directly.
+            // This value goes through its string form and Calcoli.ValShort to become a short,
+            // unlike its neighbour LiPe13c2, which is copied directly.
             dr053.LiPe13c1 = Calcoli.ValShort(dr807.X807_LiPe13c1.ToString());
             dr053.LiPe13c2 = dr807.X807_LiPe13c2;
 
             // Only the child's AreaUpd decides the write, and the parent is added in the same
-            // step, so a child row is never added without bridator parent.
+            // step, so a child row is never added without its parent.
             if (dr053.AreaUpd)
             {
                 // Parent before child, so the child's parent key already has a row to refer to.

@@ -183,7 +183,7 @@ namespace RALNELIA.Iva.Base.Doap_TraIva
 		        _drQuadriCompilatiIva.RichT = "X";
 	        }
 	        // With writing disabled, a loaded row that the assignments changed is rolled back, so
-	        // the dataset keeps bridator stored values; a new detached row is simply dropped.
+	        // the dataset keeps its stored values; a new detached row is simply dropped.
 	        if (!_bolWriteQua && iva_015Row.RowState == DataRowState.Modified)
 	        {
 		        iva_015Row.RejectChanges();
@@ -253,7 +253,7 @@ namespace RALNELIA.Iva.Base.Doap_TraIva
                 result = result + "KeyCodFis = '" + this.KeyCodFis.Replace("'", "''") + "'";
             }
             // Every clause is followed by AND except the last, so adding a field means adding both
-            // bridator clause and a separator.
+            // its clause and a separator.
             result += " AND ";
             if (this.ReddIrap == 0)
             {

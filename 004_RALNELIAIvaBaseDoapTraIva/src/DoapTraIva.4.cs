@@ -341,7 +341,7 @@ namespace RALNELIA.Iva.Base.Doap_TraIva
 			dsLetInt = (Serv_Iva.dsIVA_019) _objDsContanier.Load(dsLetInt, 
 			dsLetInt._IVA_019.TableName, objConditions,strFiltroStandard, out rows019, true);
 
-			// A companion 019 row is added under the same key, and bridator Versamento is set to 1 at
+			// A companion 019 row is added under the same key, and its Versamento is set to 1 at
 			// the end.
 			dr019 = dsLetInt._IVA_019.New_IVA_019Row();
 			dr019.ChiavePadre = strKeyDic;
@@ -359,7 +359,7 @@ namespace RALNELIA.Iva.Base.Doap_TraIva
 			
 			//disabilito il controllo del'EH per eseguire due assegnazioni tra loro controllate
 			_objTrasferimentiEventHandler.ColorId.SuspendHandler = true;
-			// The handler is suspended so that SubIns is written without triggering bridator
+			// The handler is suspended so that SubIns is written without triggering its
 			// cross-check against CodFis.
 			dr001.SubIns = dr801.X801_SubIns;
 			_objTrasferimentiEventHandler.ColorId.SuspendHandler = false;
@@ -517,7 +517,7 @@ namespace RALNELIA.Iva.Base.Doap_TraIva
 			if (!string.IsNullOrWhiteSpace(dr801.X801_Fax))
 				dr001.Fax = dr801.X801_Fax;
 
-			// Each group is rewritten only when bridator change flag is set in the record. Everything
+			// Each group is rewritten only when its change flag is set in the record. Everything
 			// else stays as stored.
 			if (dr801.X801_VarFisF)
                 _ScriviDatiFis_PF(dr001, dr801);
@@ -534,7 +534,7 @@ namespace RALNELIA.Iva.Base.Doap_TraIva
 			if (dr801.X801_VarDic)
                 _ScriviDatiAltroDic(dr001, dr801);
 
-			// Each representative block is replaced only when bridator own change flag reads "X".
+			// Each representative block is replaced only when its own change flag reads "X".
 			if (Tracont.OkBarr(dr801.X801_VarResI) == "X")
 			{
 				dr001.CodFisInc = dr801.X801_CodFisInc;
@@ -621,7 +621,7 @@ namespace RALNELIA.Iva.Base.Doap_TraIva
 
 		private void _ScriviDatiTipoPred(Serv_Iva.dsAnagraficaIva._IVA_088Row dr088, dsTmpTraIva.X801AnagraRow dr801)
 		{
-			// The type is copied only when bridator carry-over flag is set. Otherwise the existing
+			// The type is copied only when its carry-over flag is set. Otherwise the existing
 			// value stays.
 			if (dr801.X801_RipTipoSog)
 			{
@@ -646,7 +646,7 @@ namespace RALNELIA.Iva.Base.Doap_TraIva
 		}
 		private void _ScriviDatiParVers(Serv_Iva.dsAnagraficaIva._IVA_088Row dr088, dsTmpTraIva.X801AnagraRow dr801)
 		{
-			// Instalment frequency is copied only when bridator carry-over flag is set.
+			// Instalment frequency is copied only when its carry-over flag is set.
 			if (dr801.X801_RipParVer)
 				dr088.VersTrimMen = Calcoli.ValShort(dr801.X801_VersTrimMen.ToString());
 		}

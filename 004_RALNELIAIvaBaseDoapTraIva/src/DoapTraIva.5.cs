@@ -60,7 +60,7 @@ namespace RALNELIA.Iva.Base.Doap_TraIva
         {
             dr001.CodFisD = dr801.X801_CodFisD;
 
-            // The code goes through bridator string form and ValShort, so it is converted to the short
+            // The code goes through its string form and ValShort, so it is converted to the short
             // field type rather than assigned directly.
             dr001.CodCar = RALNELIA.Framework.CS.Base.Serv_Utility_v3.Calcoli.ValShort(dr801.X801_CodCar.ToString());
             dr001.CodFisSoc = dr801.X801_CodFisSoc;
@@ -90,7 +90,7 @@ namespace RALNELIA.Iva.Base.Doap_TraIva
         }
 
         /// <summary>
-        /// Copies the foreign code, bridator description and the VAT identification number for a
+        /// Copies the foreign code, its description and the VAT identification number for a
         /// taxpayer who is not resident.
         /// </summary>
         private void _ScriviDatiSoggNoRes(Bridator.Iva.Base.Serv_Persistenza.dsAnagraficaIva._IVA_001Row dr001, dsTmpTraIva.X801AnagraRow dr801)
@@ -145,7 +145,7 @@ namespace RALNELIA.Iva.Base.Doap_TraIva
         private void _InsDatiDefaultCheckList(Bridator.Iva.Base.Serv_Persistenza.dsAnagraficaIva._IVA_001Row dr001, Bridator.Iva.Base.Serv_Persistenza.dsAnagraficaIva._IVA_088Row dr088, String strNoCollF24)
         {
             // GestF24 is set only when the flag is exactly "1". In every other case the field
-            // keeps bridator current value.
+            // keeps its current value.
             if (strNoCollF24 == "1")
                 dr088.GestF24 = 1;
 
@@ -368,7 +368,7 @@ namespace RALNELIA.Iva.Base.Doap_TraIva
                     }
                 case 1:
                     {
-                        // Both logs are opened lazily, and opening one writes bridator header first, so
+                        // Both logs are opened lazily, and opening one writes its header first, so
                         // the header always comes before this line.
                         _bolCheckOpenCont();
                         _bolCheckOpenContDich();
@@ -755,7 +755,7 @@ namespace RALNELIA.Iva.Base.Doap_TraIva
         }
 
         /// <summary>
-        /// Opens the run-wide anti-avoidance log on first use and writes bridator header. It follows the
+        /// Opens the run-wide anti-avoidance log on first use and writes its header. It follows the
         /// same order rule as _bolCheckOpenCont.
         /// </summary>
         private void _bolCheckOpenAnti()
@@ -773,7 +773,7 @@ namespace RALNELIA.Iva.Base.Doap_TraIva
 
         /// <summary>
         /// Opens the anti-avoidance log for one return, named IMPANT plus the current return
-        /// number, and writes bridator header.
+        /// number, and writes its header.
         /// </summary>
         private void _bolCheckOpenAntiDich()
         {

@@ -16,7 +16,7 @@ namespace RALNELIA.Iva.Base.Doap_TraIva
 		#region _VERIFICHE
 		/// <summary>
 		/// Looks up the accounting company whose registry record matches the declaration's tax
-		/// code. Returns bridator PK_CodiceAzienda only when exactly one company matches; with no match
+		/// code. Returns its PK_CodiceAzienda only when exactly one company matches; with no match
 		/// or several matches it returns an empty string. The query result is cached in
 		/// _dsResult_ExtCercaCTB, so later calls reuse the first lookup even if the tax code has
 		/// changed.
@@ -49,7 +49,7 @@ namespace RALNELIA.Iva.Base.Doap_TraIva
 
 				var objCDB = new Bridator.Framework.Base.Acda_AccessoBase.ComandiDB();
 				// With a single shared database every table lives in NomeDbUnico. Otherwise the
-				// registry archive is queried by bridator own name.
+				// registry archive is queried by its own name.
 				var strDb = (_objDbConfig.DbUnico) ? _objDbConfig.NomeDbUnico : "ITANAGRAARC";
 				_dsResult_ExtCercaCTB = objCDB.EseguiAggregazione(strDb, strSQL);
 			}
@@ -231,7 +231,7 @@ namespace RALNELIA.Iva.Base.Doap_TraIva
 
 			
 			// In a simulated run the shadow is restored before it is closed, so that the state
-			// tracked by ColorId returns to bridator values before the transfer. This order must stay
+			// tracked by ColorId returns to its values before the transfer. This order must stay
 			// shadow, restore, close, then detach the handler.
 			if (!_bolWriteQua) _objTrasferimentiEventHandler.ColorId.RestoreShadow();
 

@@ -116,7 +116,7 @@ namespace RALNELIA.Iva.Base.Doap_TraIva
         }
 
         /// <summary>
-        /// Picks the current return header (IVA_001) and bridator filled-in-sections row (IVA_088). With
+        /// Picks the current return header (IVA_001) and its filled-in-sections row (IVA_088). With
         /// both keys given it looks them up by key, the sections row under the fixed sub-key
         /// "0880000". Otherwise it falls back to the first row of each table. If IVA_001 has no
         /// rows, both fields keep their previous values.
@@ -394,7 +394,7 @@ namespace RALNELIA.Iva.Base.Doap_TraIva
                 if (dr018.RowState == DataRowState.Detached)
                     ds018._IVA_018.Add_IVA_018Row(dr018);               
                 
-                // Marks section H, the same flag as IVA_023, and not a flag of bridator own.
+                // Marks section H, the same flag as IVA_023, and not a flag of its own.
                 _drQuadriCompilatiIva.RichH = "X";
             }
 

@@ -236,7 +236,7 @@ namespace RALNELIA.Iva.Base.Doap_TraIva
                                                         if (shrTipoAtt == 0 && shrPrgInt == 0)
                                                         {
                                                             // Each writer clears _bolWriteQua when it cannot
-                                                            // write bridator section. The flag must be set to true
+                                                            // write its section. The flag must be set to true
                                                             // before every call, otherwise a failure in one
                                                             // section would also flag the following ones. Failed
                                                             // section letters build up in strMessageA, for
@@ -293,7 +293,7 @@ namespace RALNELIA.Iva.Base.Doap_TraIva
                                                             else
                                                                 _Message(_strCurrDichIva, 1, strTipoRecord, strCodFisKeyDic, 0, "");
 
-                                                            // Lets the Q record copy bridator XML file at the end of
+                                                            // Lets the Q record copy its XML file at the end of
                                                             // the loop.
                                                             bolContinue = true;
                                                         }
@@ -546,7 +546,7 @@ namespace RALNELIA.Iva.Base.Doap_TraIva
                                                         break;
                                                 }
                                                 // Saves the tracked field changes and drops the
-                                                // tracker, so the next record has to create bridator own.
+                                                // tracker, so the next record has to create its own.
                                                 _objTrasferimentiEventHandler.ColorId.ClrSaveXml();
                                                 _objTrasferimentiEventHandler.ColorId = null;
                                             }
@@ -633,7 +633,7 @@ namespace RALNELIA.Iva.Base.Doap_TraIva
                                             bool bolValida;
                                             // Periodic settlements are skipped when the return is
                                             // complete, or when the matching IVADAT record stored
-                                            // "X" as bridator status.
+                                            // "X" as its status.
                                             if (_drQuadriCompilatiIva.PronSta != "X")
                                                 bolValida = strChiave != "X";
                                             else
