@@ -66,7 +66,7 @@ namespace Bridator.Framework.Base.Acda_Accesso
             return DbConfig.Corrente ?? throw new InvalidOperationException("Configurazione database non inizializzata");
         }
 
-        /// <summary>Opens a connection to the physical database of strDatabase ("" = none).</summary>
+        /// <summary>Opens a connection to the physical database of strDatabase (to none with bolSenzaDb).</summary>
         internal static MySqlConnection Apri(string strDatabase, bool bolSenzaDb = false)
         {
             DbConfig cfg = Cfg();

@@ -297,7 +297,7 @@ namespace RALNELIA.Framework.CS.Base.Serv_Utility_v3
         private bool _bolAttivo;
         private string _strFile;
 
-        /// <summary>Turns the log on, into strFile or (null) TEMPI.LOG of the archive's LOG folder.</summary>
+        /// <summary>Turns the log on, into strFile or (null) TEMPI + user number + .LOG in the archive's LOG folder.</summary>
         public void EnableLogTiming_Net(string strFile)
         {
             _bolAttivo = true;
