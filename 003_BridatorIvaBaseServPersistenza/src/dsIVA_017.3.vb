@@ -753,136 +753,81 @@ Partial Public Class dsIVA_017
 
         Public Property FLAG() As String
             Get
-                Dim ret1 As Object
-                ' Every getter follows this pattern: read the raw value, convert it with the
-                ' helper, then write ret1 back. The write-back stores ret1 as the helper leaves
-                ' it. A read therefore also assigns the column, so it needs a row that accepts
-                ' writes and can raise the table's column-change events.
-                ret1 = Me(Me.dtIVA_017.FLAGColumn)
-                Dim ret As String = Me.GetFieldString(ret1, Me.dtIVA_017.FLAGColumn.ColumnName)
-                Me(Me.dtIVA_017.FLAGColumn) = ret1
-                Return ret
+                ' Every getter passes the raw value ByRef to the helper, and Visual Basic writes it
+                ' back to the column afterwards. A read therefore also assigns the column, so it
+                ' needs a row that accepts writes and can raise the table's column-change events.
+                Return Me.GetFieldString(Me(Me.dtIVA_017.FLAGColumn), Me.dtIVA_017.FLAGColumn.ColumnName)
             End Get
             Set(ByVal value As String)
-                Dim ret1 As Object
-                ' Every setter follows this pattern: read the raw value, let SetField combine it
-                ' with the new value in ret1, then store ret1. The column receives what SetField
-                ' leaves, which is not necessarily value itself.
-                ret1 = Me(Me.dtIVA_017.FLAGColumn)
-                Me.SetField(ret1, value, Me.dtIVA_017.FLAGColumn.ColumnName)
-                Me(Me.dtIVA_017.FLAGColumn) = ret1
+                ' Every setter passes the raw value ByRef to SetField, and the column receives what
+                ' SetField leaves there, which is not necessarily value itself.
+                Me.SetField(Me(Me.dtIVA_017.FLAGColumn), value, Me.dtIVA_017.FLAGColumn.ColumnName)
             End Set
         End Property
 
         Public Property DatVar() As String
             Get
-                Dim ret1 As Object
-                ret1 = Me(Me.dtIVA_017.DatVarColumn)
-                Dim ret As String = Me.GetFieldString(ret1, Me.dtIVA_017.DatVarColumn.ColumnName)
-                Me(Me.dtIVA_017.DatVarColumn) = ret1
-                Return ret
+                Return Me.GetFieldString(Me(Me.dtIVA_017.DatVarColumn), Me.dtIVA_017.DatVarColumn.ColumnName)
             End Get
             Set(ByVal value As String)
-                Dim ret1 As Object
-                ret1 = Me(Me.dtIVA_017.DatVarColumn)
-                Me.SetField(ret1, value, Me.dtIVA_017.DatVarColumn.ColumnName)
-                Me(Me.dtIVA_017.DatVarColumn) = ret1
+                Me.SetField(Me(Me.dtIVA_017.DatVarColumn), value, Me.dtIVA_017.DatVarColumn.ColumnName)
             End Set
         End Property
 
         Public Property OraVar() As String
             Get
-                Dim ret1 As Object
-                ret1 = Me(Me.dtIVA_017.OraVarColumn)
-                Dim ret As String = Me.GetFieldString(ret1, Me.dtIVA_017.OraVarColumn.ColumnName)
-                Me(Me.dtIVA_017.OraVarColumn) = ret1
-                Return ret
+                Return Me.GetFieldString(Me(Me.dtIVA_017.OraVarColumn), Me.dtIVA_017.OraVarColumn.ColumnName)
             End Get
             Set(ByVal value As String)
-                Dim ret1 As Object
-                ret1 = Me(Me.dtIVA_017.OraVarColumn)
-                Me.SetField(ret1, value, Me.dtIVA_017.OraVarColumn.ColumnName)
-                Me(Me.dtIVA_017.OraVarColumn) = ret1
+                Me.SetField(Me(Me.dtIVA_017.OraVarColumn), value, Me.dtIVA_017.OraVarColumn.ColumnName)
             End Set
         End Property
 
         Public Property FlagEdit() As String
             Get
-                Dim ret1 As Object
-                ret1 = Me(Me.dtIVA_017.FlagEditColumn)
-                Dim ret As String = Me.GetFieldString(ret1, Me.dtIVA_017.FlagEditColumn.ColumnName)
-                Me(Me.dtIVA_017.FlagEditColumn) = ret1
-                Return ret
+                Return Me.GetFieldString(Me(Me.dtIVA_017.FlagEditColumn), Me.dtIVA_017.FlagEditColumn.ColumnName)
             End Get
             Set(ByVal value As String)
-                Dim ret1 As Object
-                ret1 = Me(Me.dtIVA_017.FlagEditColumn)
-                Me.SetField(ret1, value, Me.dtIVA_017.FlagEditColumn.ColumnName)
-                Me(Me.dtIVA_017.FlagEditColumn) = ret1
+                Me.SetField(Me(Me.dtIVA_017.FlagEditColumn), value, Me.dtIVA_017.FlagEditColumn.ColumnName)
             End Set
         End Property
 
         Public Property ChiavePadre() As String
             Get
-                Dim ret1 As Object
                 ' Together with ChiaveCustom and Sys_NumArc, this value forms the key FindByKey
                 ' looks up. Changing it moves the row under a different key.
-                ret1 = Me(Me.dtIVA_017.ChiavePadreColumn)
-                Dim ret As String = Me.GetFieldString(ret1, Me.dtIVA_017.ChiavePadreColumn.ColumnName)
-                Me(Me.dtIVA_017.ChiavePadreColumn) = ret1
-                Return ret
+                Return Me.GetFieldString(Me(Me.dtIVA_017.ChiavePadreColumn), Me.dtIVA_017.ChiavePadreColumn.ColumnName)
             End Get
             Set(ByVal value As String)
-                Dim ret1 As Object
-                ret1 = Me(Me.dtIVA_017.ChiavePadreColumn)
-                Me.SetField(ret1, value, Me.dtIVA_017.ChiavePadreColumn.ColumnName)
-                Me(Me.dtIVA_017.ChiavePadreColumn) = ret1
+                Me.SetField(Me(Me.dtIVA_017.ChiavePadreColumn), value, Me.dtIVA_017.ChiavePadreColumn.ColumnName)
             End Set
         End Property
 
         Public Property ChiaveCustom() As String
             Get
-                Dim ret1 As Object
                 ' This is the second part of the FindByKey key, so changing it also changes which
                 ' key finds the row.
-                ret1 = Me(Me.dtIVA_017.ChiaveCustomColumn)
-                Dim ret As String = Me.GetFieldString(ret1, Me.dtIVA_017.ChiaveCustomColumn.ColumnName)
-                Me(Me.dtIVA_017.ChiaveCustomColumn) = ret1
-                Return ret
+                Return Me.GetFieldString(Me(Me.dtIVA_017.ChiaveCustomColumn), Me.dtIVA_017.ChiaveCustomColumn.ColumnName)
             End Get
             Set(ByVal value As String)
-                Dim ret1 As Object
-                ret1 = Me(Me.dtIVA_017.ChiaveCustomColumn)
-                Me.SetField(ret1, value, Me.dtIVA_017.ChiaveCustomColumn.ColumnName)
-                Me(Me.dtIVA_017.ChiaveCustomColumn) = ret1
+                Me.SetField(Me(Me.dtIVA_017.ChiaveCustomColumn), value, Me.dtIVA_017.ChiaveCustomColumn.ColumnName)
             End Set
         End Property
 
         Public Property ForzaDati() As String
             Get
-                Dim ret1 As Object
-                ret1 = Me(Me.dtIVA_017.ForzaDatiColumn)
-                Dim ret As String = Me.GetFieldString(ret1, Me.dtIVA_017.ForzaDatiColumn.ColumnName)
-                Me(Me.dtIVA_017.ForzaDatiColumn) = ret1
-                Return ret
+                Return Me.GetFieldString(Me(Me.dtIVA_017.ForzaDatiColumn), Me.dtIVA_017.ForzaDatiColumn.ColumnName)
             End Get
             Set(ByVal value As String)
-                Dim ret1 As Object
-                ret1 = Me(Me.dtIVA_017.ForzaDatiColumn)
-                Me.SetField(ret1, value, Me.dtIVA_017.ForzaDatiColumn.ColumnName)
-                Me(Me.dtIVA_017.ForzaDatiColumn) = ret1
+                Me.SetField(Me(Me.dtIVA_017.ForzaDatiColumn), value, Me.dtIVA_017.ForzaDatiColumn.ColumnName)
             End Set
         End Property
 
         Public Property CalcF() As Short
             Get
-                Dim ret1 As Object
-                ret1 = Me(Me.dtIVA_017.CalcFColumn)
                 ' The column is read as Short through GetFieldShort. The setter below is the only
                 ' property here that checks the value it is given.
-                Dim ret As Short = Me.GetFieldShort(ret1, Me.dtIVA_017.CalcFColumn.ColumnName)
-                Me(Me.dtIVA_017.CalcFColumn) = ret1
-                Return ret
+                Return Me.GetFieldShort(Me(Me.dtIVA_017.CalcFColumn), Me.dtIVA_017.CalcFColumn.ColumnName)
             End Get
             Set(ByVal value As Short)
                 ' The check is a substring test on the text of value, and for a Short only 0 and 1
@@ -896,31 +841,21 @@ Partial Public Class dsIVA_017
                 Else
                     ' Only values 0 and 1 reach this point and go through the same store pattern
                     ' as the other setters.
-                    Dim ret1 As Object
-                    ret1 = Me(Me.dtIVA_017.CalcFColumn)
-                    Me.SetField(ret1, value, Me.dtIVA_017.CalcFColumn.ColumnName)
-                    Me(Me.dtIVA_017.CalcFColumn) = ret1
+                    Me.SetField(Me(Me.dtIVA_017.CalcFColumn), value, Me.dtIVA_017.CalcFColumn.ColumnName)
                 End If
             End Set
         End Property
 
         Public Property F1Imp() As Long
             Get
-                Dim ret1 As Object
-                ret1 = Me(Me.dtIVA_017.F1ImpColumn)
                 ' The plain getter passes False to GetFieldlong, so it returns the same as
                 ' F1Imp(False).
-                Dim ret As Long = Me.GetFieldlong(ret1, Me.dtIVA_017.F1ImpColumn.ColumnName, False)
-                Me(Me.dtIVA_017.F1ImpColumn) = ret1
-                Return ret
+                Return Me.GetFieldlong(Me(Me.dtIVA_017.F1ImpColumn), Me.dtIVA_017.F1ImpColumn.ColumnName, False)
             End Get
             Set(ByVal value As Long)
-                Dim ret1 As Object
-                ret1 = Me(Me.dtIVA_017.F1ImpColumn)
                 ' Long setters apply no range or membership check, unlike CalcF. Any Long value
                 ' goes to SetField.
-                Me.SetField(ret1, value, Me.dtIVA_017.F1ImpColumn.ColumnName)
-                Me(Me.dtIVA_017.F1ImpColumn) = ret1
+                Me.SetField(Me(Me.dtIVA_017.F1ImpColumn), value, Me.dtIVA_017.F1ImpColumn.ColumnName)
             End Set
         End Property
 
@@ -930,27 +865,16 @@ Partial Public Class dsIVA_017
         ''' </summary>
         Public ReadOnly Property F1Imp(ByVal bolNegative As Boolean) As Long
             Get
-                Dim ret1 As Object
-                ret1 = Me(Me.dtIVA_017.F1ImpColumn)
-                Dim ret As Long = Me.GetFieldlong(ret1, Me.dtIVA_017.F1ImpColumn.ColumnName, bolNegative)
-                Me(Me.dtIVA_017.F1ImpColumn) = ret1
-                Return ret
+                Return Me.GetFieldlong(Me(Me.dtIVA_017.F1ImpColumn), Me.dtIVA_017.F1ImpColumn.ColumnName, bolNegative)
             End Get
         End Property
 
         Public Property F1Iva() As Long
             Get
-                Dim ret1 As Object
-                ret1 = Me(Me.dtIVA_017.F1IvaColumn)
-                Dim ret As Long = Me.GetFieldlong(ret1, Me.dtIVA_017.F1IvaColumn.ColumnName, False)
-                Me(Me.dtIVA_017.F1IvaColumn) = ret1
-                Return ret
+                Return Me.GetFieldlong(Me(Me.dtIVA_017.F1IvaColumn), Me.dtIVA_017.F1IvaColumn.ColumnName, False)
             End Get
             Set(ByVal value As Long)
-                Dim ret1 As Object
-                ret1 = Me(Me.dtIVA_017.F1IvaColumn)
-                Me.SetField(ret1, value, Me.dtIVA_017.F1IvaColumn.ColumnName)
-                Me(Me.dtIVA_017.F1IvaColumn) = ret1
+                Me.SetField(Me(Me.dtIVA_017.F1IvaColumn), value, Me.dtIVA_017.F1IvaColumn.ColumnName)
             End Set
         End Property
 
@@ -959,27 +883,16 @@ Partial Public Class dsIVA_017
         ''' </summary>
         Public ReadOnly Property F1Iva(ByVal bolNegative As Boolean) As Long
             Get
-                Dim ret1 As Object
-                ret1 = Me(Me.dtIVA_017.F1IvaColumn)
-                Dim ret As Long = Me.GetFieldlong(ret1, Me.dtIVA_017.F1IvaColumn.ColumnName, bolNegative)
-                Me(Me.dtIVA_017.F1IvaColumn) = ret1
-                Return ret
+                Return Me.GetFieldlong(Me(Me.dtIVA_017.F1IvaColumn), Me.dtIVA_017.F1IvaColumn.ColumnName, bolNegative)
             End Get
         End Property
 
         Public Property F2Imp() As Long
             Get
-                Dim ret1 As Object
-                ret1 = Me(Me.dtIVA_017.F2ImpColumn)
-                Dim ret As Long = Me.GetFieldlong(ret1, Me.dtIVA_017.F2ImpColumn.ColumnName, False)
-                Me(Me.dtIVA_017.F2ImpColumn) = ret1
-                Return ret
+                Return Me.GetFieldlong(Me(Me.dtIVA_017.F2ImpColumn), Me.dtIVA_017.F2ImpColumn.ColumnName, False)
             End Get
             Set(ByVal value As Long)
-                Dim ret1 As Object
-                ret1 = Me(Me.dtIVA_017.F2ImpColumn)
-                Me.SetField(ret1, value, Me.dtIVA_017.F2ImpColumn.ColumnName)
-                Me(Me.dtIVA_017.F2ImpColumn) = ret1
+                Me.SetField(Me(Me.dtIVA_017.F2ImpColumn), value, Me.dtIVA_017.F2ImpColumn.ColumnName)
             End Set
         End Property
 
@@ -988,27 +901,16 @@ Partial Public Class dsIVA_017
         ''' </summary>
         Public ReadOnly Property F2Imp(ByVal bolNegative As Boolean) As Long
             Get
-                Dim ret1 As Object
-                ret1 = Me(Me.dtIVA_017.F2ImpColumn)
-                Dim ret As Long = Me.GetFieldlong(ret1, Me.dtIVA_017.F2ImpColumn.ColumnName, bolNegative)
-                Me(Me.dtIVA_017.F2ImpColumn) = ret1
-                Return ret
+                Return Me.GetFieldlong(Me(Me.dtIVA_017.F2ImpColumn), Me.dtIVA_017.F2ImpColumn.ColumnName, bolNegative)
             End Get
         End Property
 
         Public Property F2Iva() As Long
             Get
-                Dim ret1 As Object
-                ret1 = Me(Me.dtIVA_017.F2IvaColumn)
-                Dim ret As Long = Me.GetFieldlong(ret1, Me.dtIVA_017.F2IvaColumn.ColumnName, False)
-                Me(Me.dtIVA_017.F2IvaColumn) = ret1
-                Return ret
+                Return Me.GetFieldlong(Me(Me.dtIVA_017.F2IvaColumn), Me.dtIVA_017.F2IvaColumn.ColumnName, False)
             End Get
             Set(ByVal value As Long)
-                Dim ret1 As Object
-                ret1 = Me(Me.dtIVA_017.F2IvaColumn)
-                Me.SetField(ret1, value, Me.dtIVA_017.F2IvaColumn.ColumnName)
-                Me(Me.dtIVA_017.F2IvaColumn) = ret1
+                Me.SetField(Me(Me.dtIVA_017.F2IvaColumn), value, Me.dtIVA_017.F2IvaColumn.ColumnName)
             End Set
         End Property
 
@@ -1017,27 +919,16 @@ Partial Public Class dsIVA_017
         ''' </summary>
         Public ReadOnly Property F2Iva(ByVal bolNegative As Boolean) As Long
             Get
-                Dim ret1 As Object
-                ret1 = Me(Me.dtIVA_017.F2IvaColumn)
-                Dim ret As Long = Me.GetFieldlong(ret1, Me.dtIVA_017.F2IvaColumn.ColumnName, bolNegative)
-                Me(Me.dtIVA_017.F2IvaColumn) = ret1
-                Return ret
+                Return Me.GetFieldlong(Me(Me.dtIVA_017.F2IvaColumn), Me.dtIVA_017.F2IvaColumn.ColumnName, bolNegative)
             End Get
         End Property
 
         Public Property F3Imp() As Long
             Get
-                Dim ret1 As Object
-                ret1 = Me(Me.dtIVA_017.F3ImpColumn)
-                Dim ret As Long = Me.GetFieldlong(ret1, Me.dtIVA_017.F3ImpColumn.ColumnName, False)
-                Me(Me.dtIVA_017.F3ImpColumn) = ret1
-                Return ret
+                Return Me.GetFieldlong(Me(Me.dtIVA_017.F3ImpColumn), Me.dtIVA_017.F3ImpColumn.ColumnName, False)
             End Get
             Set(ByVal value As Long)
-                Dim ret1 As Object
-                ret1 = Me(Me.dtIVA_017.F3ImpColumn)
-                Me.SetField(ret1, value, Me.dtIVA_017.F3ImpColumn.ColumnName)
-                Me(Me.dtIVA_017.F3ImpColumn) = ret1
+                Me.SetField(Me(Me.dtIVA_017.F3ImpColumn), value, Me.dtIVA_017.F3ImpColumn.ColumnName)
             End Set
         End Property
 
@@ -1046,27 +937,16 @@ Partial Public Class dsIVA_017
         ''' </summary>
         Public ReadOnly Property F3Imp(ByVal bolNegative As Boolean) As Long
             Get
-                Dim ret1 As Object
-                ret1 = Me(Me.dtIVA_017.F3ImpColumn)
-                Dim ret As Long = Me.GetFieldlong(ret1, Me.dtIVA_017.F3ImpColumn.ColumnName, bolNegative)
-                Me(Me.dtIVA_017.F3ImpColumn) = ret1
-                Return ret
+                Return Me.GetFieldlong(Me(Me.dtIVA_017.F3ImpColumn), Me.dtIVA_017.F3ImpColumn.ColumnName, bolNegative)
             End Get
         End Property
 
         Public Property F3Iva() As Long
             Get
-                Dim ret1 As Object
-                ret1 = Me(Me.dtIVA_017.F3IvaColumn)
-                Dim ret As Long = Me.GetFieldlong(ret1, Me.dtIVA_017.F3IvaColumn.ColumnName, False)
-                Me(Me.dtIVA_017.F3IvaColumn) = ret1
-                Return ret
+                Return Me.GetFieldlong(Me(Me.dtIVA_017.F3IvaColumn), Me.dtIVA_017.F3IvaColumn.ColumnName, False)
             End Get
             Set(ByVal value As Long)
-                Dim ret1 As Object
-                ret1 = Me(Me.dtIVA_017.F3IvaColumn)
-                Me.SetField(ret1, value, Me.dtIVA_017.F3IvaColumn.ColumnName)
-                Me(Me.dtIVA_017.F3IvaColumn) = ret1
+                Me.SetField(Me(Me.dtIVA_017.F3IvaColumn), value, Me.dtIVA_017.F3IvaColumn.ColumnName)
             End Set
         End Property
 
@@ -1075,27 +955,16 @@ Partial Public Class dsIVA_017
         ''' </summary>
         Public ReadOnly Property F3Iva(ByVal bolNegative As Boolean) As Long
             Get
-                Dim ret1 As Object
-                ret1 = Me(Me.dtIVA_017.F3IvaColumn)
-                Dim ret As Long = Me.GetFieldlong(ret1, Me.dtIVA_017.F3IvaColumn.ColumnName, bolNegative)
-                Me(Me.dtIVA_017.F3IvaColumn) = ret1
-                Return ret
+                Return Me.GetFieldlong(Me(Me.dtIVA_017.F3IvaColumn), Me.dtIVA_017.F3IvaColumn.ColumnName, bolNegative)
             End Get
         End Property
 
         Public Property F4Imp() As Long
             Get
-                Dim ret1 As Object
-                ret1 = Me(Me.dtIVA_017.F4ImpColumn)
-                Dim ret As Long = Me.GetFieldlong(ret1, Me.dtIVA_017.F4ImpColumn.ColumnName, False)
-                Me(Me.dtIVA_017.F4ImpColumn) = ret1
-                Return ret
+                Return Me.GetFieldlong(Me(Me.dtIVA_017.F4ImpColumn), Me.dtIVA_017.F4ImpColumn.ColumnName, False)
             End Get
             Set(ByVal value As Long)
-                Dim ret1 As Object
-                ret1 = Me(Me.dtIVA_017.F4ImpColumn)
-                Me.SetField(ret1, value, Me.dtIVA_017.F4ImpColumn.ColumnName)
-                Me(Me.dtIVA_017.F4ImpColumn) = ret1
+                Me.SetField(Me(Me.dtIVA_017.F4ImpColumn), value, Me.dtIVA_017.F4ImpColumn.ColumnName)
             End Set
         End Property
 
@@ -1104,27 +973,16 @@ Partial Public Class dsIVA_017
         ''' </summary>
         Public ReadOnly Property F4Imp(ByVal bolNegative As Boolean) As Long
             Get
-                Dim ret1 As Object
-                ret1 = Me(Me.dtIVA_017.F4ImpColumn)
-                Dim ret As Long = Me.GetFieldlong(ret1, Me.dtIVA_017.F4ImpColumn.ColumnName, bolNegative)
-                Me(Me.dtIVA_017.F4ImpColumn) = ret1
-                Return ret
+                Return Me.GetFieldlong(Me(Me.dtIVA_017.F4ImpColumn), Me.dtIVA_017.F4ImpColumn.ColumnName, bolNegative)
             End Get
         End Property
 
         Public Property F4Iva() As Long
             Get
-                Dim ret1 As Object
-                ret1 = Me(Me.dtIVA_017.F4IvaColumn)
-                Dim ret As Long = Me.GetFieldlong(ret1, Me.dtIVA_017.F4IvaColumn.ColumnName, False)
-                Me(Me.dtIVA_017.F4IvaColumn) = ret1
-                Return ret
+                Return Me.GetFieldlong(Me(Me.dtIVA_017.F4IvaColumn), Me.dtIVA_017.F4IvaColumn.ColumnName, False)
             End Get
             Set(ByVal value As Long)
-                Dim ret1 As Object
-                ret1 = Me(Me.dtIVA_017.F4IvaColumn)
-                Me.SetField(ret1, value, Me.dtIVA_017.F4IvaColumn.ColumnName)
-                Me(Me.dtIVA_017.F4IvaColumn) = ret1
+                Me.SetField(Me(Me.dtIVA_017.F4IvaColumn), value, Me.dtIVA_017.F4IvaColumn.ColumnName)
             End Set
         End Property
 
@@ -1133,11 +991,7 @@ Partial Public Class dsIVA_017
         ''' </summary>
         Public ReadOnly Property F4Iva(ByVal bolNegative As Boolean) As Long
             Get
-                Dim ret1 As Object
-                ret1 = Me(Me.dtIVA_017.F4IvaColumn)
-                Dim ret As Long = Me.GetFieldlong(ret1, Me.dtIVA_017.F4IvaColumn.ColumnName, bolNegative)
-                Me(Me.dtIVA_017.F4IvaColumn) = ret1
-                Return ret
+                Return Me.GetFieldlong(Me(Me.dtIVA_017.F4IvaColumn), Me.dtIVA_017.F4IvaColumn.ColumnName, bolNegative)
             End Get
         End Property
 

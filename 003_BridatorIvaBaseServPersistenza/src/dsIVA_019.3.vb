@@ -1333,32 +1333,26 @@ Partial Public Class dsIVA_019
         End Sub
         
         ''' <summary>
-        ''' Every property in this row follows the same pattern. The getter reads the raw value into
-        ''' obj, converts it for the caller with GetFieldString, and then assigns obj back to the
-        ''' column. That write-back is a real column assignment, so reading a property raises the
-        ''' table's ColumnChanging and ColumnChanged events. Whatever obj holds after the conversion
-        ''' call is what stays in the row. Once the row is attached, ADO.NET throws
+        ''' Every property in this row follows the same pattern. The getter passes the raw value
+        ''' ByRef to GetFieldString, and Visual Basic then assigns it back to the column. That
+        ''' write-back is a real column assignment, so reading a property raises the table's
+        ''' ColumnChanging and ColumnChanged events. Whatever the conversion call leaves there is
+        ''' what stays in the row. Once the row is attached, ADO.NET throws
         ''' ReadOnlyException on any assignment to a ReadOnly column, so these getters would throw
         ''' if such a column were made ReadOnly.
         ''' </summary>
         Public Property FLAG() As String
             Get
                 '--- Return end value
-                Dim obj As Object
                 With Me
-                    obj = .Item(dtIVA_019.FLAGColumn)
-                    FLAG = .GetFieldString(obj, dtIVA_019.FLAGColumn.ColumnName)
-                    .Item(dtIVA_019.FLAGColumn) = obj
+                    FLAG = .GetFieldString(.Item(dtIVA_019.FLAGColumn), dtIVA_019.FLAGColumn.ColumnName)
                 End With
             End Get
             Set
                 ' The current value is read before SetField so that SetField receives it alongside
-                ' Value. The column then gets obj as SetField leaves it, not Value directly.
+                ' Value. The column then gets it as SetField leaves it, not Value directly.
                 With Me
-                    Dim obj As Object
-                    obj = .Item(dtIVA_019.FLAGColumn)
-                    .SetField(obj, Value, dtIVA_019.FLAGColumn.ColumnName)
-                    .Item(dtIVA_019.FLAGColumn) = obj
+                    .SetField(.Item(dtIVA_019.FLAGColumn), Value, dtIVA_019.FLAGColumn.ColumnName)
                 End With
             End Set
         End Property
@@ -1366,19 +1360,13 @@ Partial Public Class dsIVA_019
         Public Property DatVar() As String
             Get
                 '--- Return end value
-                Dim obj As Object
                 With Me
-                    obj = .Item(dtIVA_019.DatVarColumn)
-                    DatVar = .GetFieldString(obj, dtIVA_019.DatVarColumn.ColumnName)
-                    .Item(dtIVA_019.DatVarColumn) = obj
+                    DatVar = .GetFieldString(.Item(dtIVA_019.DatVarColumn), dtIVA_019.DatVarColumn.ColumnName)
                 End With
             End Get
             Set
                 With Me
-                    Dim obj As Object
-                    obj = .Item(dtIVA_019.DatVarColumn)
-                    .SetField(obj, Value, dtIVA_019.DatVarColumn.ColumnName)
-                    .Item(dtIVA_019.DatVarColumn) = obj
+                    .SetField(.Item(dtIVA_019.DatVarColumn), Value, dtIVA_019.DatVarColumn.ColumnName)
                 End With
             End Set
         End Property
@@ -1386,19 +1374,13 @@ Partial Public Class dsIVA_019
         Public Property OraVar() As String
             Get
                 '--- Return end value
-                Dim obj As Object
                 With Me
-                    obj = .Item(dtIVA_019.OraVarColumn)
-                    OraVar = .GetFieldString(obj, dtIVA_019.OraVarColumn.ColumnName)
-                    .Item(dtIVA_019.OraVarColumn) = obj
+                    OraVar = .GetFieldString(.Item(dtIVA_019.OraVarColumn), dtIVA_019.OraVarColumn.ColumnName)
                 End With
             End Get
             Set
                 With Me
-                    Dim obj As Object
-                    obj = .Item(dtIVA_019.OraVarColumn)
-                    .SetField(obj, Value, dtIVA_019.OraVarColumn.ColumnName)
-                    .Item(dtIVA_019.OraVarColumn) = obj
+                    .SetField(.Item(dtIVA_019.OraVarColumn), Value, dtIVA_019.OraVarColumn.ColumnName)
                 End With
             End Set
         End Property
@@ -1406,19 +1388,13 @@ Partial Public Class dsIVA_019
         Public Property FlagEdit() As String
             Get
                 '--- Return end value
-                Dim obj As Object
                 With Me
-                    obj = .Item(dtIVA_019.FlagEditColumn)
-                    FlagEdit = .GetFieldString(obj, dtIVA_019.FlagEditColumn.ColumnName)
-                    .Item(dtIVA_019.FlagEditColumn) = obj
+                    FlagEdit = .GetFieldString(.Item(dtIVA_019.FlagEditColumn), dtIVA_019.FlagEditColumn.ColumnName)
                 End With
             End Get
             Set
                 With Me
-                    Dim obj As Object
-                    obj = .Item(dtIVA_019.FlagEditColumn)
-                    .SetField(obj, Value, dtIVA_019.FlagEditColumn.ColumnName)
-                    .Item(dtIVA_019.FlagEditColumn) = obj
+                    .SetField(.Item(dtIVA_019.FlagEditColumn), Value, dtIVA_019.FlagEditColumn.ColumnName)
                 End With
             End Set
         End Property
@@ -1431,19 +1407,13 @@ Partial Public Class dsIVA_019
         Public Property ChiavePadre() As String
             Get
                 '--- Return end value
-                Dim obj As Object
                 With Me
-                    obj = .Item(dtIVA_019.ChiavePadreColumn)
-                    ChiavePadre = .GetFieldString(obj, dtIVA_019.ChiavePadreColumn.ColumnName)
-                    .Item(dtIVA_019.ChiavePadreColumn) = obj
+                    ChiavePadre = .GetFieldString(.Item(dtIVA_019.ChiavePadreColumn), dtIVA_019.ChiavePadreColumn.ColumnName)
                 End With
             End Get
             Set
                 With Me
-                    Dim obj As Object
-                    obj = .Item(dtIVA_019.ChiavePadreColumn)
-                    .SetField(obj, Value, dtIVA_019.ChiavePadreColumn.ColumnName)
-                    .Item(dtIVA_019.ChiavePadreColumn) = obj
+                    .SetField(.Item(dtIVA_019.ChiavePadreColumn), Value, dtIVA_019.ChiavePadreColumn.ColumnName)
                 End With
             End Set
         End Property
@@ -1454,19 +1424,13 @@ Partial Public Class dsIVA_019
         Public Property ChiaveCustom() As String
             Get
                 '--- Return end value
-                Dim obj As Object
                 With Me
-                    obj = .Item(dtIVA_019.ChiaveCustomColumn)
-                    ChiaveCustom = .GetFieldString(obj, dtIVA_019.ChiaveCustomColumn.ColumnName)
-                    .Item(dtIVA_019.ChiaveCustomColumn) = obj
+                    ChiaveCustom = .GetFieldString(.Item(dtIVA_019.ChiaveCustomColumn), dtIVA_019.ChiaveCustomColumn.ColumnName)
                 End With
             End Get
             Set
                 With Me
-                    Dim obj As Object
-                    obj = .Item(dtIVA_019.ChiaveCustomColumn)
-                    .SetField(obj, Value, dtIVA_019.ChiaveCustomColumn.ColumnName)
-                    .Item(dtIVA_019.ChiaveCustomColumn) = obj
+                    .SetField(.Item(dtIVA_019.ChiaveCustomColumn), Value, dtIVA_019.ChiaveCustomColumn.ColumnName)
                 End With
             End Set
         End Property
@@ -1474,19 +1438,13 @@ Partial Public Class dsIVA_019
         Public Property ForzaDati() As String
             Get
                 '--- Return end value
-                Dim obj As Object
                 With Me
-                    obj = .Item(dtIVA_019.ForzaDatiColumn)
-                    ForzaDati = .GetFieldString(obj, dtIVA_019.ForzaDatiColumn.ColumnName)
-                    .Item(dtIVA_019.ForzaDatiColumn) = obj
+                    ForzaDati = .GetFieldString(.Item(dtIVA_019.ForzaDatiColumn), dtIVA_019.ForzaDatiColumn.ColumnName)
                 End With
             End Get
             Set
                 With Me
-                    Dim obj As Object
-                    obj = .Item(dtIVA_019.ForzaDatiColumn)
-                    .SetField(obj, Value, dtIVA_019.ForzaDatiColumn.ColumnName)
-                    .Item(dtIVA_019.ForzaDatiColumn) = obj
+                    .SetField(.Item(dtIVA_019.ForzaDatiColumn), Value, dtIVA_019.ForzaDatiColumn.ColumnName)
                 End With
             End Set
         End Property
@@ -1498,11 +1456,8 @@ Partial Public Class dsIVA_019
         Public Property CalcL() As Short
             Get
                 '--- Return end value
-                Dim obj As Object
                 With Me
-                    obj = .Item(dtIVA_019.CalcLColumn)
-                    CalcL = .GetFieldShort(obj, dtIVA_019.CalcLColumn.ColumnName)
-                    .Item(dtIVA_019.CalcLColumn) = obj
+                    CalcL = .GetFieldShort(.Item(dtIVA_019.CalcLColumn), dtIVA_019.CalcLColumn.ColumnName)
                 End With
             End Get
             Set
@@ -1519,10 +1474,7 @@ Partial Public Class dsIVA_019
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna CalcL della tabella IVA_019", Value.ToString))
                 Else
                     With Me
-                        Dim obj As Object
-                        obj = .Item(dtIVA_019.CalcLColumn)
-                        .SetField(obj, Value, dtIVA_019.CalcLColumn.ColumnName)
-                        .Item(dtIVA_019.CalcLColumn) = obj
+                        .SetField(.Item(dtIVA_019.CalcLColumn), Value, dtIVA_019.CalcLColumn.ColumnName)
                     End With
                 End If
             End Set

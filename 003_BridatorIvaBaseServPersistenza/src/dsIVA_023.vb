@@ -30,7 +30,7 @@ Public Class dsIVA_023
         ' GetValue throws a SerializationException when the stream has no "XmlSchema" entry. A
         ' present but null entry takes the Else branch and builds the default schema.
         Dim strSchema As String = CStr(info.GetValue("XmlSchema", GetType(String)))
-        If Not strSchema Is CStr(Nothing) Then
+        If Not strSchema Is Nothing Then
             ' lo schema è diverso da null: qualcosa è entrato a far parte del
             ' dataset in fase di designing. Ribadiamo lo Schema già in memoria.
             Dim ds As DataSet = New DataSet()
@@ -39,7 +39,7 @@ Public Class dsIVA_023
             ' table. Otherwise dtIVA_023 stays Nothing after InitVars and _IVA_023 returns
             ' Nothing. On this path the column settings come from the serialized schema, not
             ' from InitClass.
-            If Not ds.Tables("IVA_023") Is CStr(Nothing) Then MyBase.Tables.Add(New _IVA_023DataTable(ds.Tables("IVA_023")))
+            If Not ds.Tables("IVA_023") Is Nothing Then MyBase.Tables.Add(New _IVA_023DataTable(ds.Tables("IVA_023")))
             MyBase.DataSetName = ds.DataSetName
             MyBase.EnforceConstraints = ds.EnforceConstraints
             ' The typed table added above has only a name and no columns. This merge, with

@@ -281,12 +281,12 @@ Public Class dsIVA_025
             Columns.Add(dcFlagEdit)
             dcChiavePadre = New DataColumn("ChiavePadre", GetType(System.String), Nothing, MappingType.Element)
             dcChiavePadre.MaxLength = 4
-            dcChiavePadre.ExtendedProperties.Add("PK", CType(True, Object))
+            dcChiavePadre.ExtendedProperties.Add("PK", True)
 
             Columns.Add(dcChiavePadre)
             dcChiaveCustom = New DataColumn("ChiaveCustom", GetType(System.String), Nothing, MappingType.Element)
             dcChiaveCustom.MaxLength = 7
-            dcChiaveCustom.ExtendedProperties.Add("PK", CType(True, Object))
+            dcChiaveCustom.ExtendedProperties.Add("PK", True)
 
             Columns.Add(dcChiaveCustom)
             dcForzaDati = New DataColumn("ForzaDati", GetType(System.String), Nothing, MappingType.Element)

@@ -25,12 +25,12 @@ Public Class dsIVA_036
         MyBase.New()
 
         'Get the XmlSchema as a SerializationInfo.
-        Dim param As String = info.GetValue("XmlSchema", GetType(System.String))
+        Dim strSchema As String = info.GetValue("XmlSchema", GetType(System.String))
 
-        If (Not (param) Is Nothing) Then
+        If (Not (strSchema) Is Nothing) Then
 
             Dim ds As New DataSet()
-            ds.ReadXmlSchema(New XmlTextReader(New System.IO.StringReader(param)))
+            ds.ReadXmlSchema(New XmlTextReader(New System.IO.StringReader(strSchema)))
             If (Not (ds.Tables("IVA_036")) Is Nothing) Then
                 ' This table is built only from the schema table's name and has no columns
                 ' yet. The Merge below adds the columns from the schema, so MaxLength,

@@ -452,117 +452,79 @@ Public Class dsIVA_050
                 ' goes through the row's set path and raises the column change events, just like a
                 ' write would.
                 Dim dc As DataColumn = dtIVA_050.FLAGColumn
-                Dim obj As Object = Me(dc)
-                Dim val_ As String = GetFieldString(obj, dtIVA_050.FLAGColumn.ColumnName)
-                Me(dc) = obj
-                Return val_
+                Return GetFieldString(Me(dc), dtIVA_050.FLAGColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
-                ' The current field value is handed to SetField along with the new value. The
-                ' result in obj is what gets stored.
+                ' The current field value is handed to SetField along with the new value. What
+                ' SetField leaves there is what gets stored.
                 Dim dc As DataColumn = dtIVA_050.FLAGColumn
-                Dim obj As Object = Me(dc)
-                SetField(obj, Value, dtIVA_050.FLAGColumn.ColumnName)
-                Me(dc) = obj
+                SetField(Me(dc), Value, dtIVA_050.FLAGColumn.ColumnName)
             End Set
         End Property
         Public Property DatVar() As String
             Get
                 Dim dc As DataColumn = dtIVA_050.DatVarColumn
-                Dim obj As Object = Me(dc)
-                Dim val_ As String = GetFieldString(obj, dtIVA_050.DatVarColumn.ColumnName)
-                Me(dc) = obj
-                Return val_
+                Return GetFieldString(Me(dc), dtIVA_050.DatVarColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 Dim dc As DataColumn = dtIVA_050.DatVarColumn
-                Dim obj As Object = Me(dc)
-                SetField(obj, Value, dtIVA_050.DatVarColumn.ColumnName)
-                Me(dc) = obj
+                SetField(Me(dc), Value, dtIVA_050.DatVarColumn.ColumnName)
             End Set
         End Property
         Public Property OraVar() As String
             Get
                 Dim dc As DataColumn = dtIVA_050.OraVarColumn
-                Dim obj As Object = Me(dc)
-                Dim val_ As String = GetFieldString(obj, dtIVA_050.OraVarColumn.ColumnName)
-                Me(dc) = obj
-                Return val_
+                Return GetFieldString(Me(dc), dtIVA_050.OraVarColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 Dim dc As DataColumn = dtIVA_050.OraVarColumn
-                Dim obj As Object = Me(dc)
-                SetField(obj, Value, dtIVA_050.OraVarColumn.ColumnName)
-                Me(dc) = obj
+                SetField(Me(dc), Value, dtIVA_050.OraVarColumn.ColumnName)
             End Set
         End Property
         Public Property FlagEdit() As String
             Get
                 Dim dc As DataColumn = dtIVA_050.FlagEditColumn
-                Dim obj As Object = Me(dc)
-                Dim val_ As String = GetFieldString(obj, dtIVA_050.FlagEditColumn.ColumnName)
-                Me(dc) = obj
-                Return val_
+                Return GetFieldString(Me(dc), dtIVA_050.FlagEditColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 Dim dc As DataColumn = dtIVA_050.FlagEditColumn
-                Dim obj As Object = Me(dc)
-                SetField(obj, Value, dtIVA_050.FlagEditColumn.ColumnName)
-                Me(dc) = obj
+                SetField(Me(dc), Value, dtIVA_050.FlagEditColumn.ColumnName)
             End Set
         End Property
         Public Property ChiavePadre() As String
             Get
                 Dim dc As DataColumn = dtIVA_050.ChiavePadreColumn
-                Dim obj As Object = Me(dc)
-                Dim val_ As String = GetFieldString(obj, dtIVA_050.ChiavePadreColumn.ColumnName)
-                Me(dc) = obj
-                Return val_
+                Return GetFieldString(Me(dc), dtIVA_050.ChiavePadreColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 Dim dc As DataColumn = dtIVA_050.ChiavePadreColumn
-                Dim obj As Object = Me(dc)
-                SetField(obj, Value, dtIVA_050.ChiavePadreColumn.ColumnName)
-                Me(dc) = obj
+                SetField(Me(dc), Value, dtIVA_050.ChiavePadreColumn.ColumnName)
             End Set
         End Property
         Public Property ChiaveCustom() As String
             Get
                 Dim dc As DataColumn = dtIVA_050.ChiaveCustomColumn
-                Dim obj As Object = Me(dc)
-                Dim val_ As String = GetFieldString(obj, dtIVA_050.ChiaveCustomColumn.ColumnName)
-                Me(dc) = obj
-                Return val_
+                Return GetFieldString(Me(dc), dtIVA_050.ChiaveCustomColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 Dim dc As DataColumn = dtIVA_050.ChiaveCustomColumn
-                Dim obj As Object = Me(dc)
-                SetField(obj, Value, dtIVA_050.ChiaveCustomColumn.ColumnName)
-                Me(dc) = obj
+                SetField(Me(dc), Value, dtIVA_050.ChiaveCustomColumn.ColumnName)
             End Set
         End Property
         Public Property ForzaDati() As String
             Get
                 Dim dc As DataColumn = dtIVA_050.ForzaDatiColumn
-                Dim obj As Object = Me(dc)
-                Dim val_ As String = GetFieldString(obj, dtIVA_050.ForzaDatiColumn.ColumnName)
-                Me(dc) = obj
-                Return val_
+                Return GetFieldString(Me(dc), dtIVA_050.ForzaDatiColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 Dim dc As DataColumn = dtIVA_050.ForzaDatiColumn
-                Dim obj As Object = Me(dc)
-                SetField(obj, Value, dtIVA_050.ForzaDatiColumn.ColumnName)
-                Me(dc) = obj
+                SetField(Me(dc), Value, dtIVA_050.ForzaDatiColumn.ColumnName)
             End Set
         End Property
         Public Property Calcolo() As Short
             Get
                 Dim dc As DataColumn = dtIVA_050.CalcoloColumn
-                Dim obj As Object = Me(dc)
-                Dim val_ As Short = GetFieldShort(obj, dtIVA_050.CalcoloColumn.ColumnName)
-                Me(dc) = obj
-                Return val_
+                Return GetFieldShort(Me(dc), dtIVA_050.CalcoloColumn.ColumnName)
             End Get
             Set(ByVal Value As Short)
                 ' Only 0 and 1 pass, because they are the only Short values whose text appears in
@@ -573,9 +535,7 @@ Public Class dsIVA_050
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Calcolo della tabella IVA_050", Value.ToString))
                 Else
                     Dim dc As DataColumn = dtIVA_050.CalcoloColumn
-                    Dim obj As Object = Me(dc)
-                    SetField(obj, Value, dtIVA_050.CalcoloColumn.ColumnName)
-                    Me(dc) = obj
+                    SetField(Me(dc), Value, dtIVA_050.CalcoloColumn.ColumnName)
                 End If
             End Set
         End Property
@@ -585,16 +545,11 @@ Public Class dsIVA_050
         Public Property D1() As Long
             Get
                 Dim dc As DataColumn = dtIVA_050.D1Column
-                Dim obj As Object = Me(dc)
-                Dim val_ As Long = GetFieldlong(obj, dtIVA_050.D1Column.ColumnName, False)
-                Me(dc) = obj
-                Return val_
+                Return GetFieldlong(Me(dc), dtIVA_050.D1Column.ColumnName, False)
             End Get
             Set(ByVal Value As Long)
                 Dim dc As DataColumn = dtIVA_050.D1Column
-                Dim obj As Object = Me(dc)
-                SetField(obj, Value, dtIVA_050.D1Column.ColumnName)
-                Me(dc) = obj
+                SetField(Me(dc), Value, dtIVA_050.D1Column.ColumnName)
             End Set
         End Property
         ''' <summary>
@@ -604,199 +559,133 @@ Public Class dsIVA_050
         Public ReadOnly Property D1(ByVal bolNegative As Boolean) As Long
             Get
                 Dim dc As DataColumn = dtIVA_050.D1Column
-                Dim obj As Object = Me(dc)
-                Dim val_ As Long = GetFieldlong(obj, dtIVA_050.D1Column.ColumnName, bolNegative)
-                Me(dc) = obj
-                Return val_
+                Return GetFieldlong(Me(dc), dtIVA_050.D1Column.ColumnName, bolNegative)
             End Get
         End Property
         Public Property D51() As Long
             Get
                 Dim dc As DataColumn = dtIVA_050.D51Column
-                Dim obj As Object = Me(dc)
-                Dim val_ As Long = GetFieldlong(obj, dtIVA_050.D51Column.ColumnName, False)
-                Me(dc) = obj
-                Return val_
+                Return GetFieldlong(Me(dc), dtIVA_050.D51Column.ColumnName, False)
             End Get
             Set(ByVal Value As Long)
                 Dim dc As DataColumn = dtIVA_050.D51Column
-                Dim obj As Object = Me(dc)
-                SetField(obj, Value, dtIVA_050.D51Column.ColumnName)
-                Me(dc) = obj
+                SetField(Me(dc), Value, dtIVA_050.D51Column.ColumnName)
             End Set
         End Property
         Public ReadOnly Property D51(ByVal bolNegative As Boolean) As Long
             Get
                 Dim dc As DataColumn = dtIVA_050.D51Column
-                Dim obj As Object = Me(dc)
-                Dim val_ As Long = GetFieldlong(obj, dtIVA_050.D51Column.ColumnName, bolNegative)
-                Me(dc) = obj
-                Return val_
+                Return GetFieldlong(Me(dc), dtIVA_050.D51Column.ColumnName, bolNegative)
             End Get
         End Property
         Public Property D52() As Long
             Get
                 Dim dc As DataColumn = dtIVA_050.D52Column
-                Dim obj As Object = Me(dc)
-                Dim val_ As Long = GetFieldlong(obj, dtIVA_050.D52Column.ColumnName, False)
-                Me(dc) = obj
-                Return val_
+                Return GetFieldlong(Me(dc), dtIVA_050.D52Column.ColumnName, False)
             End Get
             Set(ByVal Value As Long)
                 Dim dc As DataColumn = dtIVA_050.D52Column
-                Dim obj As Object = Me(dc)
-                SetField(obj, Value, dtIVA_050.D52Column.ColumnName)
-                Me(dc) = obj
+                SetField(Me(dc), Value, dtIVA_050.D52Column.ColumnName)
             End Set
         End Property
         Public ReadOnly Property D52(ByVal bolNegative As Boolean) As Long
             Get
                 Dim dc As DataColumn = dtIVA_050.D52Column
-                Dim obj As Object = Me(dc)
-                Dim val_ As Long = GetFieldlong(obj, dtIVA_050.D52Column.ColumnName, bolNegative)
-                Me(dc) = obj
-                Return val_
+                Return GetFieldlong(Me(dc), dtIVA_050.D52Column.ColumnName, bolNegative)
             End Get
         End Property
         Public Property D53() As Long
             Get
                 Dim dc As DataColumn = dtIVA_050.D53Column
-                Dim obj As Object = Me(dc)
-                Dim val_ As Long = GetFieldlong(obj, dtIVA_050.D53Column.ColumnName, False)
-                Me(dc) = obj
-                Return val_
+                Return GetFieldlong(Me(dc), dtIVA_050.D53Column.ColumnName, False)
             End Get
             Set(ByVal Value As Long)
                 Dim dc As DataColumn = dtIVA_050.D53Column
-                Dim obj As Object = Me(dc)
-                SetField(obj, Value, dtIVA_050.D53Column.ColumnName)
-                Me(dc) = obj
+                SetField(Me(dc), Value, dtIVA_050.D53Column.ColumnName)
             End Set
         End Property
         Public ReadOnly Property D53(ByVal bolNegative As Boolean) As Long
             Get
                 Dim dc As DataColumn = dtIVA_050.D53Column
-                Dim obj As Object = Me(dc)
-                Dim val_ As Long = GetFieldlong(obj, dtIVA_050.D53Column.ColumnName, bolNegative)
-                Me(dc) = obj
-                Return val_
+                Return GetFieldlong(Me(dc), dtIVA_050.D53Column.ColumnName, bolNegative)
             End Get
         End Property
         Public Property D54() As Long
             Get
                 Dim dc As DataColumn = dtIVA_050.D54Column
-                Dim obj As Object = Me(dc)
-                Dim val_ As Long = GetFieldlong(obj, dtIVA_050.D54Column.ColumnName, False)
-                Me(dc) = obj
-                Return val_
+                Return GetFieldlong(Me(dc), dtIVA_050.D54Column.ColumnName, False)
             End Get
             Set(ByVal Value As Long)
                 Dim dc As DataColumn = dtIVA_050.D54Column
-                Dim obj As Object = Me(dc)
-                SetField(obj, Value, dtIVA_050.D54Column.ColumnName)
-                Me(dc) = obj
+                SetField(Me(dc), Value, dtIVA_050.D54Column.ColumnName)
             End Set
         End Property
         Public ReadOnly Property D54(ByVal bolNegative As Boolean) As Long
             Get
                 Dim dc As DataColumn = dtIVA_050.D54Column
-                Dim obj As Object = Me(dc)
-                Dim val_ As Long = GetFieldlong(obj, dtIVA_050.D54Column.ColumnName, bolNegative)
-                Me(dc) = obj
-                Return val_
+                Return GetFieldlong(Me(dc), dtIVA_050.D54Column.ColumnName, bolNegative)
             End Get
         End Property
         Public Property D55() As Long
             Get
                 Dim dc As DataColumn = dtIVA_050.D55Column
-                Dim obj As Object = Me(dc)
-                Dim val_ As Long = GetFieldlong(obj, dtIVA_050.D55Column.ColumnName, False)
-                Me(dc) = obj
-                Return val_
+                Return GetFieldlong(Me(dc), dtIVA_050.D55Column.ColumnName, False)
             End Get
             Set(ByVal Value As Long)
                 Dim dc As DataColumn = dtIVA_050.D55Column
-                Dim obj As Object = Me(dc)
-                SetField(obj, Value, dtIVA_050.D55Column.ColumnName)
-                Me(dc) = obj
+                SetField(Me(dc), Value, dtIVA_050.D55Column.ColumnName)
             End Set
         End Property
         Public ReadOnly Property D55(ByVal bolNegative As Boolean) As Long
             Get
                 Dim dc As DataColumn = dtIVA_050.D55Column
-                Dim obj As Object = Me(dc)
-                Dim val_ As Long = GetFieldlong(obj, dtIVA_050.D55Column.ColumnName, bolNegative)
-                Me(dc) = obj
-                Return val_
+                Return GetFieldlong(Me(dc), dtIVA_050.D55Column.ColumnName, bolNegative)
             End Get
         End Property
         Public Property D56() As Long
             Get
                 Dim dc As DataColumn = dtIVA_050.D56Column
-                Dim obj As Object = Me(dc)
-                Dim val_ As Long = GetFieldlong(obj, dtIVA_050.D56Column.ColumnName, False)
-                Me(dc) = obj
-                Return val_
+                Return GetFieldlong(Me(dc), dtIVA_050.D56Column.ColumnName, False)
             End Get
             Set(ByVal Value As Long)
                 Dim dc As DataColumn = dtIVA_050.D56Column
-                Dim obj As Object = Me(dc)
-                SetField(obj, Value, dtIVA_050.D56Column.ColumnName)
-                Me(dc) = obj
+                SetField(Me(dc), Value, dtIVA_050.D56Column.ColumnName)
             End Set
         End Property
         Public ReadOnly Property D56(ByVal bolNegative As Boolean) As Long
             Get
                 Dim dc As DataColumn = dtIVA_050.D56Column
-                Dim obj As Object = Me(dc)
-                Dim val_ As Long = GetFieldlong(obj, dtIVA_050.D56Column.ColumnName, bolNegative)
-                Me(dc) = obj
-                Return val_
+                Return GetFieldlong(Me(dc), dtIVA_050.D56Column.ColumnName, bolNegative)
             End Get
         End Property
         Public Property Sys_NumArc() As String
             Get
                 Dim dc As DataColumn = dtIVA_050.Sys_NumArcColumn
-                Dim obj As Object = Me(dc)
-                Dim val_ As String = GetFieldString(obj, dtIVA_050.Sys_NumArcColumn.ColumnName)
-                Me(dc) = obj
-                Return val_
+                Return GetFieldString(Me(dc), dtIVA_050.Sys_NumArcColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 Dim dc As DataColumn = dtIVA_050.Sys_NumArcColumn
-                Dim obj As Object = Me(dc)
-                SetField(obj, Value, dtIVA_050.Sys_NumArcColumn.ColumnName)
-                Me(dc) = obj
+                SetField(Me(dc), Value, dtIVA_050.Sys_NumArcColumn.ColumnName)
             End Set
         End Property
         Public Property Sys_Identity() As Integer
             Get
                 Dim dc As DataColumn = dtIVA_050.Sys_IdentityColumn
-                Dim obj As Object = Me(dc)
-                Dim val_ As Integer = GetFieldInt(obj, dtIVA_050.Sys_IdentityColumn.ColumnName)
-                Me(dc) = obj
-                Return val_
+                Return GetFieldInt(Me(dc), dtIVA_050.Sys_IdentityColumn.ColumnName)
             End Get
             Set(ByVal Value As Integer)
                 Dim dc As DataColumn = dtIVA_050.Sys_IdentityColumn
-                Dim obj As Object = Me(dc)
-                SetField(obj, Value, dtIVA_050.Sys_IdentityColumn.ColumnName)
-                Me(dc) = obj
+                SetField(Me(dc), Value, dtIVA_050.Sys_IdentityColumn.ColumnName)
             End Set
         End Property
         Public Property Sys_NumDic() As Integer
             Get
                 Dim dc As DataColumn = dtIVA_050.Sys_NumDicColumn
-                Dim obj As Object = Me(dc)
-                Dim val_ As Integer = GetFieldInt(obj, dtIVA_050.Sys_NumDicColumn.ColumnName)
-                Me(dc) = obj
-                Return val_
+                Return GetFieldInt(Me(dc), dtIVA_050.Sys_NumDicColumn.ColumnName)
             End Get
             Set(ByVal Value As Integer)
                 Dim dc As DataColumn = dtIVA_050.Sys_NumDicColumn
-                Dim obj As Object = Me(dc)
-                SetField(obj, Value, dtIVA_050.Sys_NumDicColumn.ColumnName)
-                Me(dc) = obj
+                SetField(Me(dc), Value, dtIVA_050.Sys_NumDicColumn.ColumnName)
             End Set
         End Property
     End Class

@@ -705,14 +705,14 @@ Partial Public Class dsIVA_056
             ' DataRowCollection.Remove takes the row out of the table completely instead of
             ' marking it Deleted. A later update therefore sends no delete for it. Use the
             ' row's Delete method when the removal must reach the data source.
-            Me.Rows.Remove(CType(row, DataRow))
+            Me.Rows.Remove(row)
         End Sub
 
         Public Sub Add_IVA_056Row(ByVal row As _IVA_056Row)
             ' The row must come from New_IVA_056Row on this table and must not already be
             ' attached. Adding it checks constraints, so a duplicate primary key throws
             ' ConstraintException and the row is not added.
-            Me.Rows.Add(CType(row, DataRow))
+            Me.Rows.Add(row)
         End Sub
 
         Public Function GetEnumerator() As IEnumerator Implements IEnumerable.GetEnumerator

@@ -26,10 +26,10 @@ Public Class dsIVA_098
     ''' rebuilt from it. Otherwise the default schema from InitClass is used.
     ''' </summary>
     Protected Sub New(ByVal info As System.Runtime.Serialization.SerializationInfo, ByVal context As System.Runtime.Serialization.StreamingContext)
-        Dim rs As String = CType(info.GetValue("XmlSchema", GetType(String)), String)
-        If Not (rs Is Nothing) Then
+        Dim strSchema As String = CType(info.GetValue("XmlSchema", GetType(String)), String)
+        If Not (strSchema Is Nothing) Then
             Dim ds As New DataSet()
-            ds.ReadXmlSchema(New Xml.XmlTextReader(New IO.StringReader(rs)))
+            ds.ReadXmlSchema(New Xml.XmlTextReader(New IO.StringReader(strSchema)))
             ' The typed table is added empty (its constructor copies only the name). The Merge
             ' below fills in its columns, and InitVars binds the column fields last. Calling
             ' InitVars before Merge would leave every column field Nothing.
@@ -441,12 +441,9 @@ Public Class dsIVA_098
                 Return MyBase.GetFieldString(objValue, Me.dtIVA_098.FLAGColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
-                ' The value stored is whatever objValue holds after SetField. Writing it back also
-                ' runs the column checks such as MaxLength.
-                Dim objValue As Object
-                objValue = MyBase.Item(Me.dtIVA_098.FLAGColumn)
-                MyBase.SetField(objValue, Value, Me.dtIVA_098.FLAGColumn.ColumnName)
-                MyBase.Item(Me.dtIVA_098.FLAGColumn) = objValue
+                ' The value stored is whatever SetField leaves in the cell argument. Writing it back
+                ' also runs the column checks such as MaxLength.
+                MyBase.SetField(MyBase.Item(Me.dtIVA_098.FLAGColumn), Value, Me.dtIVA_098.FLAGColumn.ColumnName)
             End Set
         End Property
 
@@ -457,10 +454,7 @@ Public Class dsIVA_098
                 Return MyBase.GetFieldString(objValue, Me.dtIVA_098.DatVarColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
-                Dim objValue As Object
-                objValue = MyBase.Item(Me.dtIVA_098.DatVarColumn)
-                MyBase.SetField(objValue, Value, Me.dtIVA_098.DatVarColumn.ColumnName)
-                MyBase.Item(Me.dtIVA_098.DatVarColumn) = objValue
+                MyBase.SetField(MyBase.Item(Me.dtIVA_098.DatVarColumn), Value, Me.dtIVA_098.DatVarColumn.ColumnName)
             End Set
         End Property
 
@@ -471,10 +465,7 @@ Public Class dsIVA_098
                 Return MyBase.GetFieldString(objValue, Me.dtIVA_098.OraVarColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
-                Dim objValue As Object
-                objValue = MyBase.Item(Me.dtIVA_098.OraVarColumn)
-                MyBase.SetField(objValue, Value, Me.dtIVA_098.OraVarColumn.ColumnName)
-                MyBase.Item(Me.dtIVA_098.OraVarColumn) = objValue
+                MyBase.SetField(MyBase.Item(Me.dtIVA_098.OraVarColumn), Value, Me.dtIVA_098.OraVarColumn.ColumnName)
             End Set
         End Property
 
@@ -485,10 +476,7 @@ Public Class dsIVA_098
                 Return MyBase.GetFieldString(objValue, Me.dtIVA_098.FlagEditColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
-                Dim objValue As Object
-                objValue = MyBase.Item(Me.dtIVA_098.FlagEditColumn)
-                MyBase.SetField(objValue, Value, Me.dtIVA_098.FlagEditColumn.ColumnName)
-                MyBase.Item(Me.dtIVA_098.FlagEditColumn) = objValue
+                MyBase.SetField(MyBase.Item(Me.dtIVA_098.FlagEditColumn), Value, Me.dtIVA_098.FlagEditColumn.ColumnName)
             End Set
         End Property
 
@@ -499,10 +487,7 @@ Public Class dsIVA_098
                 Return MyBase.GetFieldString(objValue, Me.dtIVA_098.ChiavePadreColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
-                Dim objValue As Object
-                objValue = MyBase.Item(Me.dtIVA_098.ChiavePadreColumn)
-                MyBase.SetField(objValue, Value, Me.dtIVA_098.ChiavePadreColumn.ColumnName)
-                MyBase.Item(Me.dtIVA_098.ChiavePadreColumn) = objValue
+                MyBase.SetField(MyBase.Item(Me.dtIVA_098.ChiavePadreColumn), Value, Me.dtIVA_098.ChiavePadreColumn.ColumnName)
             End Set
         End Property
 
@@ -513,10 +498,7 @@ Public Class dsIVA_098
                 Return MyBase.GetFieldString(objValue, Me.dtIVA_098.ChiaveCustomColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
-                Dim objValue As Object
-                objValue = MyBase.Item(Me.dtIVA_098.ChiaveCustomColumn)
-                MyBase.SetField(objValue, Value, Me.dtIVA_098.ChiaveCustomColumn.ColumnName)
-                MyBase.Item(Me.dtIVA_098.ChiaveCustomColumn) = objValue
+                MyBase.SetField(MyBase.Item(Me.dtIVA_098.ChiaveCustomColumn), Value, Me.dtIVA_098.ChiaveCustomColumn.ColumnName)
             End Set
         End Property
 
@@ -527,10 +509,7 @@ Public Class dsIVA_098
                 Return MyBase.GetFieldString(objValue, Me.dtIVA_098.NumInterColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
-                Dim objValue As Object
-                objValue = MyBase.Item(Me.dtIVA_098.NumInterColumn)
-                MyBase.SetField(objValue, Value, Me.dtIVA_098.NumInterColumn.ColumnName)
-                MyBase.Item(Me.dtIVA_098.NumInterColumn) = objValue
+                MyBase.SetField(MyBase.Item(Me.dtIVA_098.NumInterColumn), Value, Me.dtIVA_098.NumInterColumn.ColumnName)
             End Set
         End Property
 
@@ -542,10 +521,7 @@ Public Class dsIVA_098
                 Return MyBase.GetFieldShort(objValue, Me.dtIVA_098.InterQuaColumn.ColumnName)
             End Get
             Set(ByVal Value As Short)
-                Dim objValue As Object
-                objValue = MyBase.Item(Me.dtIVA_098.InterQuaColumn)
-                MyBase.SetField(objValue, Value, Me.dtIVA_098.InterQuaColumn.ColumnName)
-                MyBase.Item(Me.dtIVA_098.InterQuaColumn) = objValue
+                MyBase.SetField(MyBase.Item(Me.dtIVA_098.InterQuaColumn), Value, Me.dtIVA_098.InterQuaColumn.ColumnName)
             End Set
         End Property
 
@@ -556,10 +532,7 @@ Public Class dsIVA_098
                 Return MyBase.GetFieldString(objValue, Me.dtIVA_098.CodificaColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
-                Dim objValue As Object
-                objValue = MyBase.Item(Me.dtIVA_098.CodificaColumn)
-                MyBase.SetField(objValue, Value, Me.dtIVA_098.CodificaColumn.ColumnName)
-                MyBase.Item(Me.dtIVA_098.CodificaColumn) = objValue
+                MyBase.SetField(MyBase.Item(Me.dtIVA_098.CodificaColumn), Value, Me.dtIVA_098.CodificaColumn.ColumnName)
             End Set
         End Property
 
@@ -570,10 +543,7 @@ Public Class dsIVA_098
                 Return MyBase.GetFieldString(objValue, Me.dtIVA_098.DesAttColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
-                Dim objValue As Object
-                objValue = MyBase.Item(Me.dtIVA_098.DesAttColumn)
-                MyBase.SetField(objValue, Value, Me.dtIVA_098.DesAttColumn.ColumnName)
-                MyBase.Item(Me.dtIVA_098.DesAttColumn) = objValue
+                MyBase.SetField(MyBase.Item(Me.dtIVA_098.DesAttColumn), Value, Me.dtIVA_098.DesAttColumn.ColumnName)
             End Set
         End Property
 
@@ -584,10 +554,7 @@ Public Class dsIVA_098
                 Return MyBase.GetFieldString(objValue, Me.dtIVA_098.DesIntercalareColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
-                Dim objValue As Object
-                objValue = MyBase.Item(Me.dtIVA_098.DesIntercalareColumn)
-                MyBase.SetField(objValue, Value, Me.dtIVA_098.DesIntercalareColumn.ColumnName)
-                MyBase.Item(Me.dtIVA_098.DesIntercalareColumn) = objValue
+                MyBase.SetField(MyBase.Item(Me.dtIVA_098.DesIntercalareColumn), Value, Me.dtIVA_098.DesIntercalareColumn.ColumnName)
             End Set
         End Property
 
@@ -601,10 +568,7 @@ Public Class dsIVA_098
                 Return MyBase.GetFieldInt(objValue, Me.dtIVA_098.Sys_IdentityColumn.ColumnName)
             End Get
             Set(ByVal Value As Integer)
-                Dim objValue As Object
-                objValue = MyBase.Item(Me.dtIVA_098.Sys_IdentityColumn)
-                MyBase.SetField(objValue, Value, Me.dtIVA_098.Sys_IdentityColumn.ColumnName)
-                MyBase.Item(Me.dtIVA_098.Sys_IdentityColumn) = objValue
+                MyBase.SetField(MyBase.Item(Me.dtIVA_098.Sys_IdentityColumn), Value, Me.dtIVA_098.Sys_IdentityColumn.ColumnName)
             End Set
         End Property
 
@@ -615,10 +579,7 @@ Public Class dsIVA_098
                 Return MyBase.GetFieldInt(objValue, Me.dtIVA_098.Sys_ProcessIdColumn.ColumnName)
             End Get
             Set(ByVal Value As Integer)
-                Dim objValue As Object
-                objValue = MyBase.Item(Me.dtIVA_098.Sys_ProcessIdColumn)
-                MyBase.SetField(objValue, Value, Me.dtIVA_098.Sys_ProcessIdColumn.ColumnName)
-                MyBase.Item(Me.dtIVA_098.Sys_ProcessIdColumn) = objValue
+                MyBase.SetField(MyBase.Item(Me.dtIVA_098.Sys_ProcessIdColumn), Value, Me.dtIVA_098.Sys_ProcessIdColumn.ColumnName)
             End Set
         End Property
 
@@ -629,10 +590,7 @@ Public Class dsIVA_098
                 Return MyBase.GetFieldInt(objValue, Me.dtIVA_098.Sys_UserNumberColumn.ColumnName)
             End Get
             Set(ByVal Value As Integer)
-                Dim objValue As Object
-                objValue = MyBase.Item(Me.dtIVA_098.Sys_UserNumberColumn)
-                MyBase.SetField(objValue, Value, Me.dtIVA_098.Sys_UserNumberColumn.ColumnName)
-                MyBase.Item(Me.dtIVA_098.Sys_UserNumberColumn) = objValue
+                MyBase.SetField(MyBase.Item(Me.dtIVA_098.Sys_UserNumberColumn), Value, Me.dtIVA_098.Sys_UserNumberColumn.ColumnName)
             End Set
         End Property
 

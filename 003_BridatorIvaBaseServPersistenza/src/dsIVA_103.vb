@@ -517,255 +517,255 @@ Public Class dsIVA_103
         Public Property FLAG() As String
             Get
                 Dim row As DataRow
-                Dim colName As DataColumn
+                Dim col As DataColumn
                 row = Me
-                colName = Me.dtIVA_103.FLAGColumn
-                Return GetFieldString(row(colName), Me.dtIVA_103.FLAGColumn.ColumnName)
+                col = Me.dtIVA_103.FLAGColumn
+                Return GetFieldString(row(col), Me.dtIVA_103.FLAGColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 Dim row As DataRow
-                Dim colName As DataColumn
+                Dim col As DataColumn
                 row = Me
-                colName = Me.dtIVA_103.FLAGColumn
-                SetField(row(colName), Value, Me.dtIVA_103.FLAGColumn.ColumnName)
+                col = Me.dtIVA_103.FLAGColumn
+                SetField(row(col), Value, Me.dtIVA_103.FLAGColumn.ColumnName)
             End Set
         End Property
 
         Public Property DatVar() As String
             Get
                 Dim row As DataRow
-                Dim colName As DataColumn
+                Dim col As DataColumn
                 row = Me
-                colName = Me.dtIVA_103.DatVarColumn
-                Return GetFieldString(row(colName), Me.dtIVA_103.DatVarColumn.ColumnName)
+                col = Me.dtIVA_103.DatVarColumn
+                Return GetFieldString(row(col), Me.dtIVA_103.DatVarColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 Dim row As DataRow
-                Dim colName As DataColumn
+                Dim col As DataColumn
                 row = Me
-                colName = Me.dtIVA_103.DatVarColumn
-                SetField(row(colName), Value, Me.dtIVA_103.DatVarColumn.ColumnName)
+                col = Me.dtIVA_103.DatVarColumn
+                SetField(row(col), Value, Me.dtIVA_103.DatVarColumn.ColumnName)
             End Set
         End Property
 
         Public Property OraVar() As String
             Get
                 Dim row As DataRow
-                Dim colName As DataColumn
+                Dim col As DataColumn
                 row = Me
-                colName = Me.dtIVA_103.OraVarColumn
-                Return GetFieldString(row(colName), Me.dtIVA_103.OraVarColumn.ColumnName)
+                col = Me.dtIVA_103.OraVarColumn
+                Return GetFieldString(row(col), Me.dtIVA_103.OraVarColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 Dim row As DataRow
-                Dim colName As DataColumn
+                Dim col As DataColumn
                 row = Me
-                colName = Me.dtIVA_103.OraVarColumn
-                SetField(row(colName), Value, Me.dtIVA_103.OraVarColumn.ColumnName)
+                col = Me.dtIVA_103.OraVarColumn
+                SetField(row(col), Value, Me.dtIVA_103.OraVarColumn.ColumnName)
             End Set
         End Property
 
         Public Property FlagEdit() As String
             Get
                 Dim row As DataRow
-                Dim colName As DataColumn
+                Dim col As DataColumn
                 row = Me
-                colName = Me.dtIVA_103.FlagEditColumn
-                Return GetFieldString(row(colName), Me.dtIVA_103.FlagEditColumn.ColumnName)
+                col = Me.dtIVA_103.FlagEditColumn
+                Return GetFieldString(row(col), Me.dtIVA_103.FlagEditColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 Dim row As DataRow
-                Dim colName As DataColumn
+                Dim col As DataColumn
                 row = Me
-                colName = Me.dtIVA_103.FlagEditColumn
-                SetField(row(colName), Value, Me.dtIVA_103.FlagEditColumn.ColumnName)
+                col = Me.dtIVA_103.FlagEditColumn
+                SetField(row(col), Value, Me.dtIVA_103.FlagEditColumn.ColumnName)
             End Set
         End Property
 
         Public Property KeyDic() As String
             Get
                 Dim row As DataRow
-                Dim colName As DataColumn
+                Dim col As DataColumn
                 row = Me
-                colName = Me.dtIVA_103.KeyDicColumn
-                Return GetFieldString(row(colName), Me.dtIVA_103.KeyDicColumn.ColumnName)
+                col = Me.dtIVA_103.KeyDicColumn
+                Return GetFieldString(row(col), Me.dtIVA_103.KeyDicColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 Dim row As DataRow
-                Dim colName As DataColumn
+                Dim col As DataColumn
                 row = Me
-                colName = Me.dtIVA_103.KeyDicColumn
-                SetField(row(colName), Value, Me.dtIVA_103.KeyDicColumn.ColumnName)
+                col = Me.dtIVA_103.KeyDicColumn
+                SetField(row(col), Value, Me.dtIVA_103.KeyDicColumn.ColumnName)
             End Set
         End Property
 
         Public Property KeyRagSoc() As String
             Get
                 Dim row As DataRow
-                Dim colName As DataColumn
+                Dim col As DataColumn
                 row = Me
-                colName = Me.dtIVA_103.KeyRagSocColumn
-                Return GetFieldString(row(colName), Me.dtIVA_103.KeyRagSocColumn.ColumnName)
+                col = Me.dtIVA_103.KeyRagSocColumn
+                Return GetFieldString(row(col), Me.dtIVA_103.KeyRagSocColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 Dim row As DataRow
-                Dim colName As DataColumn
+                Dim col As DataColumn
                 row = Me
-                colName = Me.dtIVA_103.KeyRagSocColumn
-                SetField(row(colName), Value, Me.dtIVA_103.KeyRagSocColumn.ColumnName)
+                col = Me.dtIVA_103.KeyRagSocColumn
+                SetField(row(col), Value, Me.dtIVA_103.KeyRagSocColumn.ColumnName)
             End Set
         End Property
 
         Public Property KeyCodFis() As String
             Get
                 Dim row As DataRow
-                Dim colName As DataColumn
+                Dim col As DataColumn
                 row = Me
-                colName = Me.dtIVA_103.KeyCodFisColumn
-                Return GetFieldString(row(colName), Me.dtIVA_103.KeyCodFisColumn.ColumnName)
+                col = Me.dtIVA_103.KeyCodFisColumn
+                Return GetFieldString(row(col), Me.dtIVA_103.KeyCodFisColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 Dim row As DataRow
-                Dim colName As DataColumn
+                Dim col As DataColumn
                 row = Me
-                colName = Me.dtIVA_103.KeyCodFisColumn
-                SetField(row(colName), Value, Me.dtIVA_103.KeyCodFisColumn.ColumnName)
+                col = Me.dtIVA_103.KeyCodFisColumn
+                SetField(row(col), Value, Me.dtIVA_103.KeyCodFisColumn.ColumnName)
             End Set
         End Property
 
         Public Property CodAnag() As String
             Get
                 Dim row As DataRow
-                Dim colName As DataColumn
+                Dim col As DataColumn
                 row = Me
-                colName = Me.dtIVA_103.CodAnagColumn
-                Return GetFieldString(row(colName), Me.dtIVA_103.CodAnagColumn.ColumnName)
+                col = Me.dtIVA_103.CodAnagColumn
+                Return GetFieldString(row(col), Me.dtIVA_103.CodAnagColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 Dim row As DataRow
-                Dim colName As DataColumn
+                Dim col As DataColumn
                 row = Me
-                colName = Me.dtIVA_103.CodAnagColumn
-                SetField(row(colName), Value, Me.dtIVA_103.CodAnagColumn.ColumnName)
+                col = Me.dtIVA_103.CodAnagColumn
+                SetField(row(col), Value, Me.dtIVA_103.CodAnagColumn.ColumnName)
             End Set
         End Property
 
         Public Property PronSta() As String
             Get
                 Dim row As DataRow
-                Dim colName As DataColumn
+                Dim col As DataColumn
                 row = Me
-                colName = Me.dtIVA_103.PronStaColumn
-                Return GetFieldString(row(colName), Me.dtIVA_103.PronStaColumn.ColumnName)
+                col = Me.dtIVA_103.PronStaColumn
+                Return GetFieldString(row(col), Me.dtIVA_103.PronStaColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 Dim row As DataRow
-                Dim colName As DataColumn
+                Dim col As DataColumn
                 row = Me
-                colName = Me.dtIVA_103.PronStaColumn
-                SetField(row(colName), Value, Me.dtIVA_103.PronStaColumn.ColumnName)
+                col = Me.dtIVA_103.PronStaColumn
+                SetField(row(col), Value, Me.dtIVA_103.PronStaColumn.ColumnName)
             End Set
         End Property
 
         Public Property Regime() As Int16
             Get
                 Dim row As DataRow
-                Dim colName As DataColumn
+                Dim col As DataColumn
                 row = Me
-                colName = Me.dtIVA_103.RegimeColumn
-                Return GetFieldShort(row(colName), Me.dtIVA_103.RegimeColumn.ColumnName)
+                col = Me.dtIVA_103.RegimeColumn
+                Return GetFieldShort(row(col), Me.dtIVA_103.RegimeColumn.ColumnName)
             End Get
             Set(ByVal Value As Int16)
                 Dim row As DataRow
-                Dim colName As DataColumn
+                Dim col As DataColumn
                 row = Me
-                colName = Me.dtIVA_103.RegimeColumn
-                SetField(row(colName), Value, Me.dtIVA_103.RegimeColumn.ColumnName)
+                col = Me.dtIVA_103.RegimeColumn
+                SetField(row(col), Value, Me.dtIVA_103.RegimeColumn.ColumnName)
             End Set
         End Property
 
         Public Property TipoDich() As Int16
             Get
                 Dim row As DataRow
-                Dim colName As DataColumn
+                Dim col As DataColumn
                 row = Me
-                colName = Me.dtIVA_103.TipoDichColumn
-                Return GetFieldShort(row(colName), Me.dtIVA_103.TipoDichColumn.ColumnName)
+                col = Me.dtIVA_103.TipoDichColumn
+                Return GetFieldShort(row(col), Me.dtIVA_103.TipoDichColumn.ColumnName)
             End Get
             Set(ByVal Value As Int16)
                 Dim row As DataRow
-                Dim colName As DataColumn
+                Dim col As DataColumn
                 row = Me
-                colName = Me.dtIVA_103.TipoDichColumn
-                SetField(row(colName), Value, Me.dtIVA_103.TipoDichColumn.ColumnName)
+                col = Me.dtIVA_103.TipoDichColumn
+                SetField(row(col), Value, Me.dtIVA_103.TipoDichColumn.ColumnName)
             End Set
         End Property
 
         Public Property Controllata() As String
             Get
                 Dim row As DataRow
-                Dim colName As DataColumn
+                Dim col As DataColumn
                 row = Me
-                colName = Me.dtIVA_103.ControllataColumn
-                Return GetFieldString(row(colName), Me.dtIVA_103.ControllataColumn.ColumnName)
+                col = Me.dtIVA_103.ControllataColumn
+                Return GetFieldString(row(col), Me.dtIVA_103.ControllataColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 Dim row As DataRow
-                Dim colName As DataColumn
+                Dim col As DataColumn
                 row = Me
-                colName = Me.dtIVA_103.ControllataColumn
-                SetField(row(colName), Value, Me.dtIVA_103.ControllataColumn.ColumnName)
+                col = Me.dtIVA_103.ControllataColumn
+                SetField(row(col), Value, Me.dtIVA_103.ControllataColumn.ColumnName)
             End Set
         End Property
 
         Public Property Stampata() As String
             Get
                 Dim row As DataRow
-                Dim colName As DataColumn
+                Dim col As DataColumn
                 row = Me
-                colName = Me.dtIVA_103.StampataColumn
-                Return GetFieldString(row(colName), Me.dtIVA_103.StampataColumn.ColumnName)
+                col = Me.dtIVA_103.StampataColumn
+                Return GetFieldString(row(col), Me.dtIVA_103.StampataColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 Dim row As DataRow
-                Dim colName As DataColumn
+                Dim col As DataColumn
                 row = Me
-                colName = Me.dtIVA_103.StampataColumn
-                SetField(row(colName), Value, Me.dtIVA_103.StampataColumn.ColumnName)
+                col = Me.dtIVA_103.StampataColumn
+                SetField(row(col), Value, Me.dtIVA_103.StampataColumn.ColumnName)
             End Set
         End Property
 
         Public Property Scaricata() As String
             Get
                 Dim row As DataRow
-                Dim colName As DataColumn
+                Dim col As DataColumn
                 row = Me
-                colName = Me.dtIVA_103.ScaricataColumn
-                Return GetFieldString(row(colName), Me.dtIVA_103.ScaricataColumn.ColumnName)
+                col = Me.dtIVA_103.ScaricataColumn
+                Return GetFieldString(row(col), Me.dtIVA_103.ScaricataColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 Dim row As DataRow
-                Dim colName As DataColumn
+                Dim col As DataColumn
                 row = Me
-                colName = Me.dtIVA_103.ScaricataColumn
-                SetField(row(colName), Value, Me.dtIVA_103.ScaricataColumn.ColumnName)
+                col = Me.dtIVA_103.ScaricataColumn
+                SetField(row(col), Value, Me.dtIVA_103.ScaricataColumn.ColumnName)
             End Set
         End Property
 
         Public Property Simulazione() As String
             Get
                 Dim row As DataRow
-                Dim colName As DataColumn
+                Dim col As DataColumn
                 row = Me
-                colName = Me.dtIVA_103.SimulazioneColumn
-                Return GetFieldString(row(colName), Me.dtIVA_103.SimulazioneColumn.ColumnName)
+                col = Me.dtIVA_103.SimulazioneColumn
+                Return GetFieldString(row(col), Me.dtIVA_103.SimulazioneColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 Dim row As DataRow
-                Dim colName As DataColumn
+                Dim col As DataColumn
                 row = Me
-                colName = Me.dtIVA_103.SimulazioneColumn
-                SetField(row(colName), Value, Me.dtIVA_103.SimulazioneColumn.ColumnName)
+                col = Me.dtIVA_103.SimulazioneColumn
+                SetField(row(col), Value, Me.dtIVA_103.SimulazioneColumn.ColumnName)
             End Set
         End Property
 
@@ -776,51 +776,51 @@ Public Class dsIVA_103
         Public Property Sys_Identity() As Int32
             Get
                 Dim row As DataRow
-                Dim colName As DataColumn
+                Dim col As DataColumn
                 row = Me
-                colName = Me.dtIVA_103.Sys_IdentityColumn
-                Return GetFieldInt(row(colName), Me.dtIVA_103.Sys_IdentityColumn.ColumnName)
+                col = Me.dtIVA_103.Sys_IdentityColumn
+                Return GetFieldInt(row(col), Me.dtIVA_103.Sys_IdentityColumn.ColumnName)
             End Get
             Set(ByVal Value As Int32)
                 Dim row As DataRow
-                Dim colName As DataColumn
+                Dim col As DataColumn
                 row = Me
-                colName = Me.dtIVA_103.Sys_IdentityColumn
-                SetField(row(colName), Value, Me.dtIVA_103.Sys_IdentityColumn.ColumnName)
+                col = Me.dtIVA_103.Sys_IdentityColumn
+                SetField(row(col), Value, Me.dtIVA_103.Sys_IdentityColumn.ColumnName)
             End Set
         End Property
 
         Public Property Sys_ProcessId() As Int32
             Get
                 Dim row As DataRow
-                Dim colName As DataColumn
+                Dim col As DataColumn
                 row = Me
-                colName = Me.dtIVA_103.Sys_ProcessIdColumn
-                Return GetFieldInt(row(colName), Me.dtIVA_103.Sys_ProcessIdColumn.ColumnName)
+                col = Me.dtIVA_103.Sys_ProcessIdColumn
+                Return GetFieldInt(row(col), Me.dtIVA_103.Sys_ProcessIdColumn.ColumnName)
             End Get
             Set(ByVal Value As Int32)
                 Dim row As DataRow
-                Dim colName As DataColumn
+                Dim col As DataColumn
                 row = Me
-                colName = Me.dtIVA_103.Sys_ProcessIdColumn
-                SetField(row(colName), Value, Me.dtIVA_103.Sys_ProcessIdColumn.ColumnName)
+                col = Me.dtIVA_103.Sys_ProcessIdColumn
+                SetField(row(col), Value, Me.dtIVA_103.Sys_ProcessIdColumn.ColumnName)
             End Set
         End Property
 
         Public Property Sys_UserNumber() As Int32
             Get
                 Dim row As DataRow
-                Dim colName As DataColumn
+                Dim col As DataColumn
                 row = Me
-                colName = Me.dtIVA_103.Sys_UserNumberColumn
-                Return GetFieldInt(row(colName), Me.dtIVA_103.Sys_UserNumberColumn.ColumnName)
+                col = Me.dtIVA_103.Sys_UserNumberColumn
+                Return GetFieldInt(row(col), Me.dtIVA_103.Sys_UserNumberColumn.ColumnName)
             End Get
             Set(ByVal Value As Int32)
                 Dim row As DataRow
-                Dim colName As DataColumn
+                Dim col As DataColumn
                 row = Me
-                colName = Me.dtIVA_103.Sys_UserNumberColumn
-                SetField(row(colName), Value, Me.dtIVA_103.Sys_UserNumberColumn.ColumnName)
+                col = Me.dtIVA_103.Sys_UserNumberColumn
+                SetField(row(col), Value, Me.dtIVA_103.Sys_UserNumberColumn.ColumnName)
             End Set
         End Property
 

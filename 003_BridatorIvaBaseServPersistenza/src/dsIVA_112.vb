@@ -89,10 +89,10 @@ Public Class dsIVA_112
     ''' Returns the first match, or Nothing when no table has that type.
     ''' </summary>
     Public Function GetTabellaByType(ByVal objtype As Type) As DataTableBase
-        Dim dr As System.Data.DataTable
-        For Each dr In Me.Tables
-            If Object.Equals(dr.GetType, objtype) Then
-                Return CType(dr, DataTableBase)
+        Dim dt As System.Data.DataTable
+        For Each dt In Me.Tables
+            If Object.Equals(dt.GetType, objtype) Then
+                Return CType(dt, DataTableBase)
             End If
         Next
         Return Nothing
@@ -451,152 +451,96 @@ Public Class dsIVA_112
         Public Property FLAG() As String
             Get
                 ' Each accessor reads the raw value, converts it through the base helper and then
-                ' writes obj back into the column. Whatever obj holds after the helper call is
-                ' stored.
-                Dim obj As Object = Me(dtIVA_112.FLAGColumn)
-                Dim ret As String = GetFieldString(obj, dtIVA_112.FLAGColumn.ColumnName)
-                Me(dtIVA_112.FLAGColumn) = obj
-                Return ret
+                ' writes it back into the column. Whatever the helper call leaves there is stored.
+                Return GetFieldString(Me(dtIVA_112.FLAGColumn), dtIVA_112.FLAGColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 ' The setter passes the current raw value and the new value to SetField, then
-                ' stores obj. The column receives obj, not Value directly.
-                Dim obj As Object = Me(dtIVA_112.FLAGColumn)
-                SetField(obj, Value, dtIVA_112.FLAGColumn.ColumnName)
-                Me(dtIVA_112.FLAGColumn) = obj
+                ' stores what SetField leaves there. The column receives that, not Value directly.
+                SetField(Me(dtIVA_112.FLAGColumn), Value, dtIVA_112.FLAGColumn.ColumnName)
             End Set
         End Property
         Public Property ChiavePadre() As String
             Get
-                Dim obj As Object = Me(dtIVA_112.ChiavePadreColumn)
-                Dim ret As String = GetFieldString(obj, dtIVA_112.ChiavePadreColumn.ColumnName)
-                Me(dtIVA_112.ChiavePadreColumn) = obj
-                Return ret
+                Return GetFieldString(Me(dtIVA_112.ChiavePadreColumn), dtIVA_112.ChiavePadreColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
-                Dim obj As Object = Me(dtIVA_112.ChiavePadreColumn)
-                SetField(obj, Value, dtIVA_112.ChiavePadreColumn.ColumnName)
-                Me(dtIVA_112.ChiavePadreColumn) = obj
+                SetField(Me(dtIVA_112.ChiavePadreColumn), Value, dtIVA_112.ChiavePadreColumn.ColumnName)
             End Set
         End Property
         Public Property ChiaveCustom() As String
             Get
-                Dim obj As Object = Me(dtIVA_112.ChiaveCustomColumn)
-                Dim ret As String = GetFieldString(obj, dtIVA_112.ChiaveCustomColumn.ColumnName)
-                Me(dtIVA_112.ChiaveCustomColumn) = obj
-                Return ret
+                Return GetFieldString(Me(dtIVA_112.ChiaveCustomColumn), dtIVA_112.ChiaveCustomColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
-                Dim obj As Object = Me(dtIVA_112.ChiaveCustomColumn)
-                SetField(obj, Value, dtIVA_112.ChiaveCustomColumn.ColumnName)
-                Me(dtIVA_112.ChiaveCustomColumn) = obj
+                SetField(Me(dtIVA_112.ChiaveCustomColumn), Value, dtIVA_112.ChiaveCustomColumn.ColumnName)
             End Set
         End Property
         Public Property ChiaveMov() As String
             Get
-                Dim obj As Object = Me(dtIVA_112.ChiaveMovColumn)
-                Dim ret As String = GetFieldString(obj, dtIVA_112.ChiaveMovColumn.ColumnName)
-                Me(dtIVA_112.ChiaveMovColumn) = obj
-                Return ret
+                Return GetFieldString(Me(dtIVA_112.ChiaveMovColumn), dtIVA_112.ChiaveMovColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
-                Dim obj As Object = Me(dtIVA_112.ChiaveMovColumn)
-                SetField(obj, Value, dtIVA_112.ChiaveMovColumn.ColumnName)
-                Me(dtIVA_112.ChiaveMovColumn) = obj
+                SetField(Me(dtIVA_112.ChiaveMovColumn), Value, dtIVA_112.ChiaveMovColumn.ColumnName)
             End Set
         End Property
         Public Property CodDich() As String
             Get
-                Dim obj As Object = Me(dtIVA_112.CodDichColumn)
-                Dim ret As String = GetFieldString(obj, dtIVA_112.CodDichColumn.ColumnName)
-                Me(dtIVA_112.CodDichColumn) = obj
-                Return ret
+                Return GetFieldString(Me(dtIVA_112.CodDichColumn), dtIVA_112.CodDichColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
-                Dim obj As Object = Me(dtIVA_112.CodDichColumn)
-                SetField(obj, Value, dtIVA_112.CodDichColumn.ColumnName)
-                Me(dtIVA_112.CodDichColumn) = obj
+                SetField(Me(dtIVA_112.CodDichColumn), Value, dtIVA_112.CodDichColumn.ColumnName)
             End Set
         End Property
         Public Property RagSoc() As String
             Get
-                Dim obj As Object = Me(dtIVA_112.RagSocColumn)
-                Dim ret As String = GetFieldString(obj, dtIVA_112.RagSocColumn.ColumnName)
-                Me(dtIVA_112.RagSocColumn) = obj
-                Return ret
+                Return GetFieldString(Me(dtIVA_112.RagSocColumn), dtIVA_112.RagSocColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
-                Dim obj As Object = Me(dtIVA_112.RagSocColumn)
-                SetField(obj, Value, dtIVA_112.RagSocColumn.ColumnName)
-                Me(dtIVA_112.RagSocColumn) = obj
+                SetField(Me(dtIVA_112.RagSocColumn), Value, dtIVA_112.RagSocColumn.ColumnName)
             End Set
         End Property
         Public Property CodAnag() As String
             Get
-                Dim obj As Object = Me(dtIVA_112.CodAnagColumn)
-                Dim ret As String = GetFieldString(obj, dtIVA_112.CodAnagColumn.ColumnName)
-                Me(dtIVA_112.CodAnagColumn) = obj
-                Return ret
+                Return GetFieldString(Me(dtIVA_112.CodAnagColumn), dtIVA_112.CodAnagColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
-                Dim obj As Object = Me(dtIVA_112.CodAnagColumn)
-                SetField(obj, Value, dtIVA_112.CodAnagColumn.ColumnName)
-                Me(dtIVA_112.CodAnagColumn) = obj
+                SetField(Me(dtIVA_112.CodAnagColumn), Value, dtIVA_112.CodAnagColumn.ColumnName)
             End Set
         End Property
         Public Property CodFis() As String
             Get
-                Dim obj As Object = Me(dtIVA_112.CodFisColumn)
-                Dim ret As String = GetFieldString(obj, dtIVA_112.CodFisColumn.ColumnName)
-                Me(dtIVA_112.CodFisColumn) = obj
-                Return ret
+                Return GetFieldString(Me(dtIVA_112.CodFisColumn), dtIVA_112.CodFisColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
-                Dim obj As Object = Me(dtIVA_112.CodFisColumn)
-                SetField(obj, Value, dtIVA_112.CodFisColumn.ColumnName)
-                Me(dtIVA_112.CodFisColumn) = obj
+                SetField(Me(dtIVA_112.CodFisColumn), Value, dtIVA_112.CodFisColumn.ColumnName)
             End Set
         End Property
         Public Property Regime() As Short
             Get
-                Dim obj As Object = Me(dtIVA_112.RegimeColumn)
                 ' Regime is read through the Short helper to match the Int16 column type.
-                Dim ret As Short = GetFieldShort(obj, dtIVA_112.RegimeColumn.ColumnName)
-                Me(dtIVA_112.RegimeColumn) = obj
-                Return ret
+                Return GetFieldShort(Me(dtIVA_112.RegimeColumn), dtIVA_112.RegimeColumn.ColumnName)
             End Get
             Set(ByVal Value As Short)
-                Dim obj As Object = Me(dtIVA_112.RegimeColumn)
-                SetField(obj, Value, dtIVA_112.RegimeColumn.ColumnName)
-                Me(dtIVA_112.RegimeColumn) = obj
+                SetField(Me(dtIVA_112.RegimeColumn), Value, dtIVA_112.RegimeColumn.ColumnName)
             End Set
         End Property
         Public Property CodAtt() As String
             Get
-                Dim obj As Object = Me(dtIVA_112.CodAttColumn)
-                Dim ret As String = GetFieldString(obj, dtIVA_112.CodAttColumn.ColumnName)
-                Me(dtIVA_112.CodAttColumn) = obj
-                Return ret
+                Return GetFieldString(Me(dtIVA_112.CodAttColumn), dtIVA_112.CodAttColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
-                Dim obj As Object = Me(dtIVA_112.CodAttColumn)
-                SetField(obj, Value, dtIVA_112.CodAttColumn.ColumnName)
-                Me(dtIVA_112.CodAttColumn) = obj
+                SetField(Me(dtIVA_112.CodAttColumn), Value, dtIVA_112.CodAttColumn.ColumnName)
             End Set
         End Property
         Public Property F31_Studi() As Long
             Get
-                Dim obj As Object = Me(dtIVA_112.F31_StudiColumn)
                 ' The plain getter always passes False as the flag. The overload taking
                 ' bolNegative lets the caller choose it.
-                Dim ret As Long = GetFieldlong(obj, dtIVA_112.F31_StudiColumn.ColumnName, False)
-                Me(dtIVA_112.F31_StudiColumn) = obj
-                Return ret
+                Return GetFieldlong(Me(dtIVA_112.F31_StudiColumn), dtIVA_112.F31_StudiColumn.ColumnName, False)
             End Get
             Set(ByVal Value As Long)
-                Dim obj As Object = Me(dtIVA_112.F31_StudiColumn)
-                SetField(obj, Value, dtIVA_112.F31_StudiColumn.ColumnName)
-                Me(dtIVA_112.F31_StudiColumn) = obj
+                SetField(Me(dtIVA_112.F31_StudiColumn), Value, dtIVA_112.F31_StudiColumn.ColumnName)
             End Set
         End Property
         ''' <summary>
@@ -605,23 +549,15 @@ Public Class dsIVA_112
         ''' </summary>
         Public ReadOnly Property F31_Studi(ByVal bolNegative As Boolean) As Long
             Get
-                Dim obj As Object = Me(dtIVA_112.F31_StudiColumn)
-                Dim ret As Long = GetFieldlong(obj, dtIVA_112.F31_StudiColumn.ColumnName, bolNegative)
-                Me(dtIVA_112.F31_StudiColumn) = obj
-                Return ret
+                Return GetFieldlong(Me(dtIVA_112.F31_StudiColumn), dtIVA_112.F31_StudiColumn.ColumnName, bolNegative)
             End Get
         End Property
         Public Property F32_Studi() As Long
             Get
-                Dim obj As Object = Me(dtIVA_112.F32_StudiColumn)
-                Dim ret As Long = GetFieldlong(obj, dtIVA_112.F32_StudiColumn.ColumnName, False)
-                Me(dtIVA_112.F32_StudiColumn) = obj
-                Return ret
+                Return GetFieldlong(Me(dtIVA_112.F32_StudiColumn), dtIVA_112.F32_StudiColumn.ColumnName, False)
             End Get
             Set(ByVal Value As Long)
-                Dim obj As Object = Me(dtIVA_112.F32_StudiColumn)
-                SetField(obj, Value, dtIVA_112.F32_StudiColumn.ColumnName)
-                Me(dtIVA_112.F32_StudiColumn) = obj
+                SetField(Me(dtIVA_112.F32_StudiColumn), Value, dtIVA_112.F32_StudiColumn.ColumnName)
             End Set
         End Property
         ''' <summary>
@@ -630,23 +566,15 @@ Public Class dsIVA_112
         ''' </summary>
         Public ReadOnly Property F32_Studi(ByVal bolNegative As Boolean) As Long
             Get
-                Dim obj As Object = Me(dtIVA_112.F32_StudiColumn)
-                Dim ret As Long = GetFieldlong(obj, dtIVA_112.F32_StudiColumn.ColumnName, bolNegative)
-                Me(dtIVA_112.F32_StudiColumn) = obj
-                Return ret
+                Return GetFieldlong(Me(dtIVA_112.F32_StudiColumn), dtIVA_112.F32_StudiColumn.ColumnName, bolNegative)
             End Get
         End Property
         Public Property F33_Studi() As Long
             Get
-                Dim obj As Object = Me(dtIVA_112.F33_StudiColumn)
-                Dim ret As Long = GetFieldlong(obj, dtIVA_112.F33_StudiColumn.ColumnName, False)
-                Me(dtIVA_112.F33_StudiColumn) = obj
-                Return ret
+                Return GetFieldlong(Me(dtIVA_112.F33_StudiColumn), dtIVA_112.F33_StudiColumn.ColumnName, False)
             End Get
             Set(ByVal Value As Long)
-                Dim obj As Object = Me(dtIVA_112.F33_StudiColumn)
-                SetField(obj, Value, dtIVA_112.F33_StudiColumn.ColumnName)
-                Me(dtIVA_112.F33_StudiColumn) = obj
+                SetField(Me(dtIVA_112.F33_StudiColumn), Value, dtIVA_112.F33_StudiColumn.ColumnName)
             End Set
         End Property
         ''' <summary>
@@ -655,23 +583,15 @@ Public Class dsIVA_112
         ''' </summary>
         Public ReadOnly Property F33_Studi(ByVal bolNegative As Boolean) As Long
             Get
-                Dim obj As Object = Me(dtIVA_112.F33_StudiColumn)
-                Dim ret As Long = GetFieldlong(obj, dtIVA_112.F33_StudiColumn.ColumnName, bolNegative)
-                Me(dtIVA_112.F33_StudiColumn) = obj
-                Return ret
+                Return GetFieldlong(Me(dtIVA_112.F33_StudiColumn), dtIVA_112.F33_StudiColumn.ColumnName, bolNegative)
             End Get
         End Property
         Public Property F35_StudiA() As Long
             Get
-                Dim obj As Object = Me(dtIVA_112.F35_StudiAColumn)
-                Dim ret As Long = GetFieldlong(obj, dtIVA_112.F35_StudiAColumn.ColumnName, False)
-                Me(dtIVA_112.F35_StudiAColumn) = obj
-                Return ret
+                Return GetFieldlong(Me(dtIVA_112.F35_StudiAColumn), dtIVA_112.F35_StudiAColumn.ColumnName, False)
             End Get
             Set(ByVal Value As Long)
-                Dim obj As Object = Me(dtIVA_112.F35_StudiAColumn)
-                SetField(obj, Value, dtIVA_112.F35_StudiAColumn.ColumnName)
-                Me(dtIVA_112.F35_StudiAColumn) = obj
+                SetField(Me(dtIVA_112.F35_StudiAColumn), Value, dtIVA_112.F35_StudiAColumn.ColumnName)
             End Set
         End Property
         ''' <summary>
@@ -680,23 +600,15 @@ Public Class dsIVA_112
         ''' </summary>
         Public ReadOnly Property F35_StudiA(ByVal bolNegative As Boolean) As Long
             Get
-                Dim obj As Object = Me(dtIVA_112.F35_StudiAColumn)
-                Dim ret As Long = GetFieldlong(obj, dtIVA_112.F35_StudiAColumn.ColumnName, bolNegative)
-                Me(dtIVA_112.F35_StudiAColumn) = obj
-                Return ret
+                Return GetFieldlong(Me(dtIVA_112.F35_StudiAColumn), dtIVA_112.F35_StudiAColumn.ColumnName, bolNegative)
             End Get
         End Property
         Public Property F35_StudiB() As Long
             Get
-                Dim obj As Object = Me(dtIVA_112.F35_StudiBColumn)
-                Dim ret As Long = GetFieldlong(obj, dtIVA_112.F35_StudiBColumn.ColumnName, False)
-                Me(dtIVA_112.F35_StudiBColumn) = obj
-                Return ret
+                Return GetFieldlong(Me(dtIVA_112.F35_StudiBColumn), dtIVA_112.F35_StudiBColumn.ColumnName, False)
             End Get
             Set(ByVal Value As Long)
-                Dim obj As Object = Me(dtIVA_112.F35_StudiBColumn)
-                SetField(obj, Value, dtIVA_112.F35_StudiBColumn.ColumnName)
-                Me(dtIVA_112.F35_StudiBColumn) = obj
+                SetField(Me(dtIVA_112.F35_StudiBColumn), Value, dtIVA_112.F35_StudiBColumn.ColumnName)
             End Set
         End Property
         ''' <summary>
@@ -705,49 +617,31 @@ Public Class dsIVA_112
         ''' </summary>
         Public ReadOnly Property F35_StudiB(ByVal bolNegative As Boolean) As Long
             Get
-                Dim obj As Object = Me(dtIVA_112.F35_StudiBColumn)
-                Dim ret As Long = GetFieldlong(obj, dtIVA_112.F35_StudiBColumn.ColumnName, bolNegative)
-                Me(dtIVA_112.F35_StudiBColumn) = obj
-                Return ret
+                Return GetFieldlong(Me(dtIVA_112.F35_StudiBColumn), dtIVA_112.F35_StudiBColumn.ColumnName, bolNegative)
             End Get
         End Property
         Public Property Sys_Identity() As Integer
             Get
-                Dim obj As Object = Me(dtIVA_112.Sys_IdentityColumn)
-                Dim ret As Integer = GetFieldInt(obj, dtIVA_112.Sys_IdentityColumn.ColumnName)
-                Me(dtIVA_112.Sys_IdentityColumn) = obj
-                Return ret
+                Return GetFieldInt(Me(dtIVA_112.Sys_IdentityColumn), dtIVA_112.Sys_IdentityColumn.ColumnName)
             End Get
             Set(ByVal Value As Integer)
-                Dim obj As Object = Me(dtIVA_112.Sys_IdentityColumn)
-                SetField(obj, Value, dtIVA_112.Sys_IdentityColumn.ColumnName)
-                Me(dtIVA_112.Sys_IdentityColumn) = obj
+                SetField(Me(dtIVA_112.Sys_IdentityColumn), Value, dtIVA_112.Sys_IdentityColumn.ColumnName)
             End Set
         End Property
         Public Property Sys_ProcessId() As Integer
             Get
-                Dim obj As Object = Me(dtIVA_112.Sys_ProcessIdColumn)
-                Dim ret As Integer = GetFieldInt(obj, dtIVA_112.Sys_ProcessIdColumn.ColumnName)
-                Me(dtIVA_112.Sys_ProcessIdColumn) = obj
-                Return ret
+                Return GetFieldInt(Me(dtIVA_112.Sys_ProcessIdColumn), dtIVA_112.Sys_ProcessIdColumn.ColumnName)
             End Get
             Set(ByVal Value As Integer)
-                Dim obj As Object = Me(dtIVA_112.Sys_ProcessIdColumn)
-                SetField(obj, Value, dtIVA_112.Sys_ProcessIdColumn.ColumnName)
-                Me(dtIVA_112.Sys_ProcessIdColumn) = obj
+                SetField(Me(dtIVA_112.Sys_ProcessIdColumn), Value, dtIVA_112.Sys_ProcessIdColumn.ColumnName)
             End Set
         End Property
         Public Property Sys_UserNumber() As Integer
             Get
-                Dim obj As Object = Me(dtIVA_112.Sys_UserNumberColumn)
-                Dim ret As Integer = GetFieldInt(obj, dtIVA_112.Sys_UserNumberColumn.ColumnName)
-                Me(dtIVA_112.Sys_UserNumberColumn) = obj
-                Return ret
+                Return GetFieldInt(Me(dtIVA_112.Sys_UserNumberColumn), dtIVA_112.Sys_UserNumberColumn.ColumnName)
             End Get
             Set(ByVal Value As Integer)
-                Dim obj As Object = Me(dtIVA_112.Sys_UserNumberColumn)
-                SetField(obj, Value, dtIVA_112.Sys_UserNumberColumn.ColumnName)
-                Me(dtIVA_112.Sys_UserNumberColumn) = obj
+                SetField(Me(dtIVA_112.Sys_UserNumberColumn), Value, dtIVA_112.Sys_UserNumberColumn.ColumnName)
             End Set
         End Property
 

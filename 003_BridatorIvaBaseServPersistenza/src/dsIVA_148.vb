@@ -129,10 +129,10 @@ Imports Bridator.Framework.Base.Serv_DefBase
    ''' the clone holds, so that the clone's _IVA_148 property returns its own table.
    ''' </summary>
    Public Overrides Function Clone() As DataSet
-     Dim val As dsIVA_148 = DirectCast(MyBase.Clone(), dsIVA_148)
-     val.InitVars()
+     Dim cln As dsIVA_148 = DirectCast(MyBase.Clone(), dsIVA_148)
+     cln.InitVars()
 
-     Return val
+     Return cln
    End Function
 
 
@@ -1086,9 +1086,9 @@ Imports Bridator.Framework.Base.Serv_DefBase
        ''' clone's own columns.
        ''' </summary>
        Public Overrides Function Clone() As DataTable
-         Dim val As _IVA_148DataTable = CType(MyBase.Clone(), _IVA_148DataTable)
-         val.InitVars()
-         Return val
+         Dim cln As _IVA_148DataTable = CType(MyBase.Clone(), _IVA_148DataTable)
+         cln.InitVars()
+         Return cln
        End Function
 
        ''' <summary>

@@ -689,138 +689,98 @@ Public Class dsIVA_163
             Me.dtIVA_163 = CType(Me.Table, _IVA_163DataTable)
         End Sub
         ''' <summary>
-        ''' All accessors follow one pattern. They read the raw value into val, pass it to a helper,
-        ''' then assign val back to the column.
+        ''' All accessors follow one pattern. They pass the raw value ByRef to a helper, and Visual
+        ''' Basic assigns it back to the column.
         ''' </summary>
         Public Property FLAG() As String
             Get
                 Dim d As DataColumn = Me.dtIVA_163.FLAGColumn
                 ' On a row marked Deleted, this read throws DeletedRowInaccessibleException, so
                 ' neither getter nor setter works after Delete.
-                Dim val As Object = Me.Item(d)
-                Dim ret As String = Me.GetFieldString(val, Me.dtIVA_163.FLAGColumn.ColumnName)
                 ' Even a read ends with an assignment to the column. It therefore raises the
                 ' ColumnChanging and ColumnChanged events like a write does.
-                Me.Item(d) = val
-                Return ret
+                Return Me.GetFieldString(Me.Item(d), Me.dtIVA_163.FLAGColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 ' Every setter reads the current value first and passes it to SetField together
                 ' with the new one.
                 Dim d As DataColumn = Me.dtIVA_163.FLAGColumn
-                Dim val As Object = Me.Item(d)
-                ' The stored result is whatever val holds after this call. Only the assignment on
-                ' the next line writes to the row.
-                Me.SetField(val, Value, Me.dtIVA_163.FLAGColumn.ColumnName)
-                ' This assignment applies MaxLength, AllowDBNull and the unique key. It can throw
+                ' The stored result is whatever this call leaves in the cell argument. Only the
+                ' assignment back after the call writes to the row.
+                Me.SetField(Me.Item(d), Value, Me.dtIVA_163.FLAGColumn.ColumnName)
+                ' That assignment applies MaxLength, AllowDBNull and the unique key. It can throw
                 ' for a string that is too long or for a duplicate key on a row already in the
                 ' table.
-                Me.Item(d) = val
             End Set
         End Property
         Public Property DatVar() As String
             Get
                 Dim d As DataColumn = Me.dtIVA_163.DatVarColumn
-                Dim val As Object = Me.Item(d)
-                Dim ret As String = Me.GetFieldString(val, Me.dtIVA_163.DatVarColumn.ColumnName)
-                Me.Item(d) = val
-                Return ret
+                Return Me.GetFieldString(Me.Item(d), Me.dtIVA_163.DatVarColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 Dim d As DataColumn = Me.dtIVA_163.DatVarColumn
-                Dim val As Object = Me.Item(d)
-                Me.SetField(val, Value, Me.dtIVA_163.DatVarColumn.ColumnName)
-                Me.Item(d) = val
+                Me.SetField(Me.Item(d), Value, Me.dtIVA_163.DatVarColumn.ColumnName)
             End Set
         End Property
         Public Property OraVar() As String
             Get
                 Dim d As DataColumn = Me.dtIVA_163.OraVarColumn
-                Dim val As Object = Me.Item(d)
-                Dim ret As String = Me.GetFieldString(val, Me.dtIVA_163.OraVarColumn.ColumnName)
-                Me.Item(d) = val
-                Return ret
+                Return Me.GetFieldString(Me.Item(d), Me.dtIVA_163.OraVarColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 Dim d As DataColumn = Me.dtIVA_163.OraVarColumn
-                Dim val As Object = Me.Item(d)
-                Me.SetField(val, Value, Me.dtIVA_163.OraVarColumn.ColumnName)
-                Me.Item(d) = val
+                Me.SetField(Me.Item(d), Value, Me.dtIVA_163.OraVarColumn.ColumnName)
             End Set
         End Property
         Public Property FlagEdit() As String
             Get
                 Dim d As DataColumn = Me.dtIVA_163.FlagEditColumn
-                Dim val As Object = Me.Item(d)
-                Dim ret As String = Me.GetFieldString(val, Me.dtIVA_163.FlagEditColumn.ColumnName)
-                Me.Item(d) = val
-                Return ret
+                Return Me.GetFieldString(Me.Item(d), Me.dtIVA_163.FlagEditColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 Dim d As DataColumn = Me.dtIVA_163.FlagEditColumn
-                Dim val As Object = Me.Item(d)
-                Me.SetField(val, Value, Me.dtIVA_163.FlagEditColumn.ColumnName)
-                Me.Item(d) = val
+                Me.SetField(Me.Item(d), Value, Me.dtIVA_163.FlagEditColumn.ColumnName)
             End Set
         End Property
         Public Property ChiavePadreDic() As String
             Get
                 Dim d As DataColumn = Me.dtIVA_163.ChiavePadreDicColumn
-                Dim val As Object = Me.Item(d)
-                Dim ret As String = Me.GetFieldString(val, Me.dtIVA_163.ChiavePadreDicColumn.ColumnName)
-                Me.Item(d) = val
-                Return ret
+                Return Me.GetFieldString(Me.Item(d), Me.dtIVA_163.ChiavePadreDicColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 Dim d As DataColumn = Me.dtIVA_163.ChiavePadreDicColumn
-                Dim val As Object = Me.Item(d)
-                Me.SetField(val, Value, Me.dtIVA_163.ChiavePadreDicColumn.ColumnName)
-                Me.Item(d) = val
+                Me.SetField(Me.Item(d), Value, Me.dtIVA_163.ChiavePadreDicColumn.ColumnName)
             End Set
         End Property
         Public Property ChiavePadreCustom() As String
             Get
                 Dim d As DataColumn = Me.dtIVA_163.ChiavePadreCustomColumn
-                Dim val As Object = Me.Item(d)
-                Dim ret As String = Me.GetFieldString(val, Me.dtIVA_163.ChiavePadreCustomColumn.ColumnName)
-                Me.Item(d) = val
-                Return ret
+                Return Me.GetFieldString(Me.Item(d), Me.dtIVA_163.ChiavePadreCustomColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 Dim d As DataColumn = Me.dtIVA_163.ChiavePadreCustomColumn
-                Dim val As Object = Me.Item(d)
-                Me.SetField(val, Value, Me.dtIVA_163.ChiavePadreCustomColumn.ColumnName)
-                Me.Item(d) = val
+                Me.SetField(Me.Item(d), Value, Me.dtIVA_163.ChiavePadreCustomColumn.ColumnName)
             End Set
         End Property
         Public Property ChiaveCustom() As String
             Get
                 Dim d As DataColumn = Me.dtIVA_163.ChiaveCustomColumn
-                Dim val As Object = Me.Item(d)
-                Dim ret As String = Me.GetFieldString(val, Me.dtIVA_163.ChiaveCustomColumn.ColumnName)
-                Me.Item(d) = val
-                Return ret
+                Return Me.GetFieldString(Me.Item(d), Me.dtIVA_163.ChiaveCustomColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 Dim d As DataColumn = Me.dtIVA_163.ChiaveCustomColumn
-                Dim val As Object = Me.Item(d)
-                Me.SetField(val, Value, Me.dtIVA_163.ChiaveCustomColumn.ColumnName)
-                Me.Item(d) = val
+                Me.SetField(Me.Item(d), Value, Me.dtIVA_163.ChiaveCustomColumn.ColumnName)
             End Set
         End Property
         Public Property ChiaveMov() As String
             Get
                 Dim d As DataColumn = Me.dtIVA_163.ChiaveMovColumn
-                Dim val As Object = Me.Item(d)
-                Dim ret As String = Me.GetFieldString(val, Me.dtIVA_163.ChiaveMovColumn.ColumnName)
-                Me.Item(d) = val
-                Return ret
+                Return Me.GetFieldString(Me.Item(d), Me.dtIVA_163.ChiaveMovColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 Dim d As DataColumn = Me.dtIVA_163.ChiaveMovColumn
-                Dim val As Object = Me.Item(d)
-                Me.SetField(val, Value, Me.dtIVA_163.ChiaveMovColumn.ColumnName)
-                Me.Item(d) = val
+                Me.SetField(Me.Item(d), Value, Me.dtIVA_163.ChiaveMovColumn.ColumnName)
             End Set
         End Property
         ''' <summary>
@@ -830,16 +790,11 @@ Public Class dsIVA_163
         Public Property Calcolo() As Int16
             Get
                 Dim d As DataColumn = Me.dtIVA_163.CalcoloColumn
-                Dim val As Object = Me.Item(d)
-                Dim ret As Int16 = Me.GetFieldShort(val, Me.dtIVA_163.CalcoloColumn.ColumnName)
-                Me.Item(d) = val
-                Return ret
+                Return Me.GetFieldShort(Me.Item(d), Me.dtIVA_163.CalcoloColumn.ColumnName)
             End Get
             Set(ByVal Value As Int16)
                 Dim d As DataColumn = Me.dtIVA_163.CalcoloColumn
-                Dim val As Object = Me.Item(d)
-                Me.SetField(val, Value, Me.dtIVA_163.CalcoloColumn.ColumnName)
-                Me.Item(d) = val
+                Me.SetField(Me.Item(d), Value, Me.dtIVA_163.CalcoloColumn.ColumnName)
             End Set
         End Property
         ''' <summary>
@@ -848,10 +803,7 @@ Public Class dsIVA_163
         Public Property Provenienza() As Int16
             Get
                 Dim d As DataColumn = Me.dtIVA_163.ProvenienzaColumn
-                Dim val As Object = Me.Item(d)
-                Dim ret As Int16 = Me.GetFieldShort(val, Me.dtIVA_163.ProvenienzaColumn.ColumnName)
-                Me.Item(d) = val
-                Return ret
+                Return Me.GetFieldShort(Me.Item(d), Me.dtIVA_163.ProvenienzaColumn.ColumnName)
             End Get
             Set(ByVal Value As Int16)
                 ' This is a substring test on "0|1|2". The only Int16 texts it contains are "0",
@@ -865,57 +817,40 @@ Public Class dsIVA_163
                     ' A value that passes the check is stored by the same read, SetField and
                     ' write-back steps as the other columns.
                     Dim d As DataColumn = Me.dtIVA_163.ProvenienzaColumn
-                    Dim val As Object = Me.Item(d)
-                    Me.SetField(val, Value, Me.dtIVA_163.ProvenienzaColumn.ColumnName)
-                    Me.Item(d) = val
+                    Me.SetField(Me.Item(d), Value, Me.dtIVA_163.ProvenienzaColumn.ColumnName)
                 End If
             End Set
         End Property
         Public Property DataInizio() As String
             Get
                 Dim d As DataColumn = Me.dtIVA_163.DataInizioColumn
-                Dim val As Object = Me.Item(d)
-                Dim ret As String = Me.GetFieldString(val, Me.dtIVA_163.DataInizioColumn.ColumnName)
-                Me.Item(d) = val
-                Return ret
+                Return Me.GetFieldString(Me.Item(d), Me.dtIVA_163.DataInizioColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 Dim d As DataColumn = Me.dtIVA_163.DataInizioColumn
-                Dim val As Object = Me.Item(d)
-                Me.SetField(val, Value, Me.dtIVA_163.DataInizioColumn.ColumnName)
-                Me.Item(d) = val
+                Me.SetField(Me.Item(d), Value, Me.dtIVA_163.DataInizioColumn.ColumnName)
             End Set
         End Property
         Public Property DataFine() As String
             Get
                 Dim d As DataColumn = Me.dtIVA_163.DataFineColumn
-                Dim val As Object = Me.Item(d)
-                Dim ret As String = Me.GetFieldString(val, Me.dtIVA_163.DataFineColumn.ColumnName)
-                Me.Item(d) = val
-                Return ret
+                Return Me.GetFieldString(Me.Item(d), Me.dtIVA_163.DataFineColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 Dim d As DataColumn = Me.dtIVA_163.DataFineColumn
-                Dim val As Object = Me.Item(d)
-                Me.SetField(val, Value, Me.dtIVA_163.DataFineColumn.ColumnName)
-                Me.Item(d) = val
+                Me.SetField(Me.Item(d), Value, Me.dtIVA_163.DataFineColumn.ColumnName)
             End Set
         End Property
         Public Property c1_Beni() As Int64
             Get
                 Dim d As DataColumn = Me.dtIVA_163.c1_BeniColumn
-                Dim val As Object = Me.Item(d)
                 ' The parameterless getter always passes False as the third argument of
                 ' GetFieldlong.
-                Dim ret As Int64 = Me.GetFieldlong(val, Me.dtIVA_163.c1_BeniColumn.ColumnName, False)
-                Me.Item(d) = val
-                Return ret
+                Return Me.GetFieldlong(Me.Item(d), Me.dtIVA_163.c1_BeniColumn.ColumnName, False)
             End Get
             Set(ByVal Value As Int64)
                 Dim d As DataColumn = Me.dtIVA_163.c1_BeniColumn
-                Dim val As Object = Me.Item(d)
-                Me.SetField(val, Value, Me.dtIVA_163.c1_BeniColumn.ColumnName)
-                Me.Item(d) = val
+                Me.SetField(Me.Item(d), Value, Me.dtIVA_163.c1_BeniColumn.ColumnName)
             End Set
         End Property
         ''' <summary>
@@ -925,156 +860,105 @@ Public Class dsIVA_163
         Public ReadOnly Property c1_Beni(ByVal bolNegative As Boolean) As Int64
             Get
                 Dim d As DataColumn = Me.dtIVA_163.c1_BeniColumn
-                Dim val As Object = Me.Item(d)
                 ' Reads the same column as the parameterless getter. Only the third argument
                 ' differs.
-                Dim ret As Int64 = Me.GetFieldlong(val, Me.dtIVA_163.c1_BeniColumn.ColumnName, bolNegative)
-                Me.Item(d) = val
-                Return ret
+                Return Me.GetFieldlong(Me.Item(d), Me.dtIVA_163.c1_BeniColumn.ColumnName, bolNegative)
             End Get
         End Property
         Public Property c1_Imm() As Int64
             Get
                 Dim d As DataColumn = Me.dtIVA_163.c1_ImmColumn
-                Dim val As Object = Me.Item(d)
-                Dim ret As Int64 = Me.GetFieldlong(val, Me.dtIVA_163.c1_ImmColumn.ColumnName, False)
-                Me.Item(d) = val
-                Return ret
+                Return Me.GetFieldlong(Me.Item(d), Me.dtIVA_163.c1_ImmColumn.ColumnName, False)
             End Get
             Set(ByVal Value As Int64)
                 Dim d As DataColumn = Me.dtIVA_163.c1_ImmColumn
-                Dim val As Object = Me.Item(d)
-                Me.SetField(val, Value, Me.dtIVA_163.c1_ImmColumn.ColumnName)
-                Me.Item(d) = val
+                Me.SetField(Me.Item(d), Value, Me.dtIVA_163.c1_ImmColumn.ColumnName)
             End Set
         End Property
         Public ReadOnly Property c1_Imm(ByVal bolNegative As Boolean) As Int64
             Get
                 Dim d As DataColumn = Me.dtIVA_163.c1_ImmColumn
-                Dim val As Object = Me.Item(d)
-                Dim ret As Int64 = Me.GetFieldlong(val, Me.dtIVA_163.c1_ImmColumn.ColumnName, bolNegative)
-                Me.Item(d) = val
-                Return ret
+                Return Me.GetFieldlong(Me.Item(d), Me.dtIVA_163.c1_ImmColumn.ColumnName, bolNegative)
             End Get
         End Property
         Public Property c1_ImmA10() As Int64
             Get
                 Dim d As DataColumn = Me.dtIVA_163.c1_ImmA10Column
-                Dim val As Object = Me.Item(d)
-                Dim ret As Int64 = Me.GetFieldlong(val, Me.dtIVA_163.c1_ImmA10Column.ColumnName, False)
-                Me.Item(d) = val
-                Return ret
+                Return Me.GetFieldlong(Me.Item(d), Me.dtIVA_163.c1_ImmA10Column.ColumnName, False)
             End Get
             Set(ByVal Value As Int64)
                 Dim d As DataColumn = Me.dtIVA_163.c1_ImmA10Column
-                Dim val As Object = Me.Item(d)
-                Me.SetField(val, Value, Me.dtIVA_163.c1_ImmA10Column.ColumnName)
-                Me.Item(d) = val
+                Me.SetField(Me.Item(d), Value, Me.dtIVA_163.c1_ImmA10Column.ColumnName)
             End Set
         End Property
         Public ReadOnly Property c1_ImmA10(ByVal bolNegative As Boolean) As Int64
             Get
                 Dim d As DataColumn = Me.dtIVA_163.c1_ImmA10Column
-                Dim val As Object = Me.Item(d)
-                Dim ret As Int64 = Me.GetFieldlong(val, Me.dtIVA_163.c1_ImmA10Column.ColumnName, bolNegative)
-                Me.Item(d) = val
-                Return ret
+                Return Me.GetFieldlong(Me.Item(d), Me.dtIVA_163.c1_ImmA10Column.ColumnName, bolNegative)
             End Get
         End Property
         Public Property c1_ImmAb() As Int64
             Get
                 Dim d As DataColumn = Me.dtIVA_163.c1_ImmAbColumn
-                Dim val As Object = Me.Item(d)
-                Dim ret As Int64 = Me.GetFieldlong(val, Me.dtIVA_163.c1_ImmAbColumn.ColumnName, False)
-                Me.Item(d) = val
-                Return ret
+                Return Me.GetFieldlong(Me.Item(d), Me.dtIVA_163.c1_ImmAbColumn.ColumnName, False)
             End Get
             Set(ByVal Value As Int64)
                 Dim d As DataColumn = Me.dtIVA_163.c1_ImmAbColumn
-                Dim val As Object = Me.Item(d)
-                Me.SetField(val, Value, Me.dtIVA_163.c1_ImmAbColumn.ColumnName)
-                Me.Item(d) = val
+                Me.SetField(Me.Item(d), Value, Me.dtIVA_163.c1_ImmAbColumn.ColumnName)
             End Set
         End Property
         Public ReadOnly Property c1_ImmAb(ByVal bolNegative As Boolean) As Int64
             Get
                 Dim d As DataColumn = Me.dtIVA_163.c1_ImmAbColumn
-                Dim val As Object = Me.Item(d)
-                Dim ret As Int64 = Me.GetFieldlong(val, Me.dtIVA_163.c1_ImmAbColumn.ColumnName, bolNegative)
-                Me.Item(d) = val
-                Return ret
+                Return Me.GetFieldlong(Me.Item(d), Me.dtIVA_163.c1_ImmAbColumn.ColumnName, bolNegative)
             End Get
         End Property
         Public Property c1_Altre() As Int64
             Get
                 Dim d As DataColumn = Me.dtIVA_163.c1_AltreColumn
-                Dim val As Object = Me.Item(d)
-                Dim ret As Int64 = Me.GetFieldlong(val, Me.dtIVA_163.c1_AltreColumn.ColumnName, False)
-                Me.Item(d) = val
-                Return ret
+                Return Me.GetFieldlong(Me.Item(d), Me.dtIVA_163.c1_AltreColumn.ColumnName, False)
             End Get
             Set(ByVal Value As Int64)
                 Dim d As DataColumn = Me.dtIVA_163.c1_AltreColumn
-                Dim val As Object = Me.Item(d)
-                Me.SetField(val, Value, Me.dtIVA_163.c1_AltreColumn.ColumnName)
-                Me.Item(d) = val
+                Me.SetField(Me.Item(d), Value, Me.dtIVA_163.c1_AltreColumn.ColumnName)
             End Set
         End Property
         Public ReadOnly Property c1_Altre(ByVal bolNegative As Boolean) As Int64
             Get
                 Dim d As DataColumn = Me.dtIVA_163.c1_AltreColumn
-                Dim val As Object = Me.Item(d)
-                Dim ret As Int64 = Me.GetFieldlong(val, Me.dtIVA_163.c1_AltreColumn.ColumnName, bolNegative)
-                Me.Item(d) = val
-                Return ret
+                Return Me.GetFieldlong(Me.Item(d), Me.dtIVA_163.c1_AltreColumn.ColumnName, bolNegative)
             End Get
         End Property
         Public Property c1_Comuni() As Int64
             Get
                 Dim d As DataColumn = Me.dtIVA_163.c1_ComuniColumn
-                Dim val As Object = Me.Item(d)
-                Dim ret As Int64 = Me.GetFieldlong(val, Me.dtIVA_163.c1_ComuniColumn.ColumnName, False)
-                Me.Item(d) = val
-                Return ret
+                Return Me.GetFieldlong(Me.Item(d), Me.dtIVA_163.c1_ComuniColumn.ColumnName, False)
             End Get
             Set(ByVal Value As Int64)
                 Dim d As DataColumn = Me.dtIVA_163.c1_ComuniColumn
-                Dim val As Object = Me.Item(d)
-                Me.SetField(val, Value, Me.dtIVA_163.c1_ComuniColumn.ColumnName)
-                Me.Item(d) = val
+                Me.SetField(Me.Item(d), Value, Me.dtIVA_163.c1_ComuniColumn.ColumnName)
             End Set
         End Property
         Public ReadOnly Property c1_Comuni(ByVal bolNegative As Boolean) As Int64
             Get
                 Dim d As DataColumn = Me.dtIVA_163.c1_ComuniColumn
-                Dim val As Object = Me.Item(d)
-                Dim ret As Int64 = Me.GetFieldlong(val, Me.dtIVA_163.c1_ComuniColumn.ColumnName, bolNegative)
-                Me.Item(d) = val
-                Return ret
+                Return Me.GetFieldlong(Me.Item(d), Me.dtIVA_163.c1_ComuniColumn.ColumnName, bolNegative)
             End Get
         End Property
         Public Property c1_IncRim() As Int64
             Get
                 Dim d As DataColumn = Me.dtIVA_163.c1_IncRimColumn
-                Dim val As Object = Me.Item(d)
-                Dim ret As Int64 = Me.GetFieldlong(val, Me.dtIVA_163.c1_IncRimColumn.ColumnName, False)
-                Me.Item(d) = val
-                Return ret
+                Return Me.GetFieldlong(Me.Item(d), Me.dtIVA_163.c1_IncRimColumn.ColumnName, False)
             End Get
             Set(ByVal Value As Int64)
                 Dim d As DataColumn = Me.dtIVA_163.c1_IncRimColumn
-                Dim val As Object = Me.Item(d)
-                Me.SetField(val, Value, Me.dtIVA_163.c1_IncRimColumn.ColumnName)
-                Me.Item(d) = val
+                Me.SetField(Me.Item(d), Value, Me.dtIVA_163.c1_IncRimColumn.ColumnName)
             End Set
         End Property
         Public ReadOnly Property c1_IncRim(ByVal bolNegative As Boolean) As Int64
             Get
                 Dim d As DataColumn = Me.dtIVA_163.c1_IncRimColumn
-                Dim val As Object = Me.Item(d)
-                Dim ret As Int64 = Me.GetFieldlong(val, Me.dtIVA_163.c1_IncRimColumn.ColumnName, bolNegative)
-                Me.Item(d) = val
-                Return ret
+                Return Me.GetFieldlong(Me.Item(d), Me.dtIVA_163.c1_IncRimColumn.ColumnName, bolNegative)
             End Get
         End Property
         ''' <summary>
@@ -1083,349 +967,233 @@ Public Class dsIVA_163
         Public Property c1_GG() As Int16
             Get
                 Dim d As DataColumn = Me.dtIVA_163.c1_GGColumn
-                Dim val As Object = Me.Item(d)
-                Dim ret As Int16 = Me.GetFieldShort(val, Me.dtIVA_163.c1_GGColumn.ColumnName)
-                Me.Item(d) = val
-                Return ret
+                Return Me.GetFieldShort(Me.Item(d), Me.dtIVA_163.c1_GGColumn.ColumnName)
             End Get
             Set(ByVal Value As Int16)
                 Dim d As DataColumn = Me.dtIVA_163.c1_GGColumn
-                Dim val As Object = Me.Item(d)
-                Me.SetField(val, Value, Me.dtIVA_163.c1_GGColumn.ColumnName)
-                Me.Item(d) = val
+                Me.SetField(Me.Item(d), Value, Me.dtIVA_163.c1_GGColumn.ColumnName)
             End Set
         End Property
         Public Property c1_Ricavi() As Int64
             Get
                 Dim d As DataColumn = Me.dtIVA_163.c1_RicaviColumn
-                Dim val As Object = Me.Item(d)
-                Dim ret As Int64 = Me.GetFieldlong(val, Me.dtIVA_163.c1_RicaviColumn.ColumnName, False)
-                Me.Item(d) = val
-                Return ret
+                Return Me.GetFieldlong(Me.Item(d), Me.dtIVA_163.c1_RicaviColumn.ColumnName, False)
             End Get
             Set(ByVal Value As Int64)
                 Dim d As DataColumn = Me.dtIVA_163.c1_RicaviColumn
-                Dim val As Object = Me.Item(d)
-                Me.SetField(val, Value, Me.dtIVA_163.c1_RicaviColumn.ColumnName)
-                Me.Item(d) = val
+                Me.SetField(Me.Item(d), Value, Me.dtIVA_163.c1_RicaviColumn.ColumnName)
             End Set
         End Property
         Public ReadOnly Property c1_Ricavi(ByVal bolNegative As Boolean) As Int64
             Get
                 Dim d As DataColumn = Me.dtIVA_163.c1_RicaviColumn
-                Dim val As Object = Me.Item(d)
-                Dim ret As Int64 = Me.GetFieldlong(val, Me.dtIVA_163.c1_RicaviColumn.ColumnName, bolNegative)
-                Me.Item(d) = val
-                Return ret
+                Return Me.GetFieldlong(Me.Item(d), Me.dtIVA_163.c1_RicaviColumn.ColumnName, bolNegative)
             End Get
         End Property
         Public Property c1_Prov() As Int64
             Get
                 Dim d As DataColumn = Me.dtIVA_163.c1_ProvColumn
-                Dim val As Object = Me.Item(d)
-                Dim ret As Int64 = Me.GetFieldlong(val, Me.dtIVA_163.c1_ProvColumn.ColumnName, False)
-                Me.Item(d) = val
-                Return ret
+                Return Me.GetFieldlong(Me.Item(d), Me.dtIVA_163.c1_ProvColumn.ColumnName, False)
             End Get
             Set(ByVal Value As Int64)
                 Dim d As DataColumn = Me.dtIVA_163.c1_ProvColumn
-                Dim val As Object = Me.Item(d)
-                Me.SetField(val, Value, Me.dtIVA_163.c1_ProvColumn.ColumnName)
-                Me.Item(d) = val
+                Me.SetField(Me.Item(d), Value, Me.dtIVA_163.c1_ProvColumn.ColumnName)
             End Set
         End Property
         Public ReadOnly Property c1_Prov(ByVal bolNegative As Boolean) As Int64
             Get
                 Dim d As DataColumn = Me.dtIVA_163.c1_ProvColumn
-                Dim val As Object = Me.Item(d)
-                Dim ret As Int64 = Me.GetFieldlong(val, Me.dtIVA_163.c1_ProvColumn.ColumnName, bolNegative)
-                Me.Item(d) = val
-                Return ret
+                Return Me.GetFieldlong(Me.Item(d), Me.dtIVA_163.c1_ProvColumn.ColumnName, bolNegative)
             End Get
         End Property
         Public Property c2_Beni() As Int64
             Get
                 Dim d As DataColumn = Me.dtIVA_163.c2_BeniColumn
-                Dim val As Object = Me.Item(d)
-                Dim ret As Int64 = Me.GetFieldlong(val, Me.dtIVA_163.c2_BeniColumn.ColumnName, False)
-                Me.Item(d) = val
-                Return ret
+                Return Me.GetFieldlong(Me.Item(d), Me.dtIVA_163.c2_BeniColumn.ColumnName, False)
             End Get
             Set(ByVal Value As Int64)
                 Dim d As DataColumn = Me.dtIVA_163.c2_BeniColumn
-                Dim val As Object = Me.Item(d)
-                Me.SetField(val, Value, Me.dtIVA_163.c2_BeniColumn.ColumnName)
-                Me.Item(d) = val
+                Me.SetField(Me.Item(d), Value, Me.dtIVA_163.c2_BeniColumn.ColumnName)
             End Set
         End Property
         Public ReadOnly Property c2_Beni(ByVal bolNegative As Boolean) As Int64
             Get
                 Dim d As DataColumn = Me.dtIVA_163.c2_BeniColumn
-                Dim val As Object = Me.Item(d)
-                Dim ret As Int64 = Me.GetFieldlong(val, Me.dtIVA_163.c2_BeniColumn.ColumnName, bolNegative)
-                Me.Item(d) = val
-                Return ret
+                Return Me.GetFieldlong(Me.Item(d), Me.dtIVA_163.c2_BeniColumn.ColumnName, bolNegative)
             End Get
         End Property
         Public Property c2_Imm() As Int64
             Get
                 Dim d As DataColumn = Me.dtIVA_163.c2_ImmColumn
-                Dim val As Object = Me.Item(d)
-                Dim ret As Int64 = Me.GetFieldlong(val, Me.dtIVA_163.c2_ImmColumn.ColumnName, False)
-                Me.Item(d) = val
-                Return ret
+                Return Me.GetFieldlong(Me.Item(d), Me.dtIVA_163.c2_ImmColumn.ColumnName, False)
             End Get
             Set(ByVal Value As Int64)
                 Dim d As DataColumn = Me.dtIVA_163.c2_ImmColumn
-                Dim val As Object = Me.Item(d)
-                Me.SetField(val, Value, Me.dtIVA_163.c2_ImmColumn.ColumnName)
-                Me.Item(d) = val
+                Me.SetField(Me.Item(d), Value, Me.dtIVA_163.c2_ImmColumn.ColumnName)
             End Set
         End Property
         Public ReadOnly Property c2_Imm(ByVal bolNegative As Boolean) As Int64
             Get
                 Dim d As DataColumn = Me.dtIVA_163.c2_ImmColumn
-                Dim val As Object = Me.Item(d)
-                Dim ret As Int64 = Me.GetFieldlong(val, Me.dtIVA_163.c2_ImmColumn.ColumnName, bolNegative)
-                Me.Item(d) = val
-                Return ret
+                Return Me.GetFieldlong(Me.Item(d), Me.dtIVA_163.c2_ImmColumn.ColumnName, bolNegative)
             End Get
         End Property
         Public Property c2_ImmA10() As Int64
             Get
                 Dim d As DataColumn = Me.dtIVA_163.c2_ImmA10Column
-                Dim val As Object = Me.Item(d)
-                Dim ret As Int64 = Me.GetFieldlong(val, Me.dtIVA_163.c2_ImmA10Column.ColumnName, False)
-                Me.Item(d) = val
-                Return ret
+                Return Me.GetFieldlong(Me.Item(d), Me.dtIVA_163.c2_ImmA10Column.ColumnName, False)
             End Get
             Set(ByVal Value As Int64)
                 Dim d As DataColumn = Me.dtIVA_163.c2_ImmA10Column
-                Dim val As Object = Me.Item(d)
-                Me.SetField(val, Value, Me.dtIVA_163.c2_ImmA10Column.ColumnName)
-                Me.Item(d) = val
+                Me.SetField(Me.Item(d), Value, Me.dtIVA_163.c2_ImmA10Column.ColumnName)
             End Set
         End Property
         Public ReadOnly Property c2_ImmA10(ByVal bolNegative As Boolean) As Int64
             Get
                 Dim d As DataColumn = Me.dtIVA_163.c2_ImmA10Column
-                Dim val As Object = Me.Item(d)
-                Dim ret As Int64 = Me.GetFieldlong(val, Me.dtIVA_163.c2_ImmA10Column.ColumnName, bolNegative)
-                Me.Item(d) = val
-                Return ret
+                Return Me.GetFieldlong(Me.Item(d), Me.dtIVA_163.c2_ImmA10Column.ColumnName, bolNegative)
             End Get
         End Property
         Public Property c2_ImmAb() As Int64
             Get
                 Dim d As DataColumn = Me.dtIVA_163.c2_ImmAbColumn
-                Dim val As Object = Me.Item(d)
-                Dim ret As Int64 = Me.GetFieldlong(val, Me.dtIVA_163.c2_ImmAbColumn.ColumnName, False)
-                Me.Item(d) = val
-                Return ret
+                Return Me.GetFieldlong(Me.Item(d), Me.dtIVA_163.c2_ImmAbColumn.ColumnName, False)
             End Get
             Set(ByVal Value As Int64)
                 Dim d As DataColumn = Me.dtIVA_163.c2_ImmAbColumn
-                Dim val As Object = Me.Item(d)
-                Me.SetField(val, Value, Me.dtIVA_163.c2_ImmAbColumn.ColumnName)
-                Me.Item(d) = val
+                Me.SetField(Me.Item(d), Value, Me.dtIVA_163.c2_ImmAbColumn.ColumnName)
             End Set
         End Property
         Public ReadOnly Property c2_ImmAb(ByVal bolNegative As Boolean) As Int64
             Get
                 Dim d As DataColumn = Me.dtIVA_163.c2_ImmAbColumn
-                Dim val As Object = Me.Item(d)
-                Dim ret As Int64 = Me.GetFieldlong(val, Me.dtIVA_163.c2_ImmAbColumn.ColumnName, bolNegative)
-                Me.Item(d) = val
-                Return ret
+                Return Me.GetFieldlong(Me.Item(d), Me.dtIVA_163.c2_ImmAbColumn.ColumnName, bolNegative)
             End Get
         End Property
         Public Property c2_Altre() As Int64
             Get
                 Dim d As DataColumn = Me.dtIVA_163.c2_AltreColumn
-                Dim val As Object = Me.Item(d)
-                Dim ret As Int64 = Me.GetFieldlong(val, Me.dtIVA_163.c2_AltreColumn.ColumnName, False)
-                Me.Item(d) = val
-                Return ret
+                Return Me.GetFieldlong(Me.Item(d), Me.dtIVA_163.c2_AltreColumn.ColumnName, False)
             End Get
             Set(ByVal Value As Int64)
                 Dim d As DataColumn = Me.dtIVA_163.c2_AltreColumn
-                Dim val As Object = Me.Item(d)
-                Me.SetField(val, Value, Me.dtIVA_163.c2_AltreColumn.ColumnName)
-                Me.Item(d) = val
+                Me.SetField(Me.Item(d), Value, Me.dtIVA_163.c2_AltreColumn.ColumnName)
             End Set
         End Property
         Public ReadOnly Property c2_Altre(ByVal bolNegative As Boolean) As Int64
             Get
                 Dim d As DataColumn = Me.dtIVA_163.c2_AltreColumn
-                Dim val As Object = Me.Item(d)
-                Dim ret As Int64 = Me.GetFieldlong(val, Me.dtIVA_163.c2_AltreColumn.ColumnName, bolNegative)
-                Me.Item(d) = val
-                Return ret
+                Return Me.GetFieldlong(Me.Item(d), Me.dtIVA_163.c2_AltreColumn.ColumnName, bolNegative)
             End Get
         End Property
         Public Property c2_Comuni() As Int64
             Get
                 Dim d As DataColumn = Me.dtIVA_163.c2_ComuniColumn
-                Dim val As Object = Me.Item(d)
-                Dim ret As Int64 = Me.GetFieldlong(val, Me.dtIVA_163.c2_ComuniColumn.ColumnName, False)
-                Me.Item(d) = val
-                Return ret
+                Return Me.GetFieldlong(Me.Item(d), Me.dtIVA_163.c2_ComuniColumn.ColumnName, False)
             End Get
             Set(ByVal Value As Int64)
                 Dim d As DataColumn = Me.dtIVA_163.c2_ComuniColumn
-                Dim val As Object = Me.Item(d)
-                Me.SetField(val, Value, Me.dtIVA_163.c2_ComuniColumn.ColumnName)
-                Me.Item(d) = val
+                Me.SetField(Me.Item(d), Value, Me.dtIVA_163.c2_ComuniColumn.ColumnName)
             End Set
         End Property
         Public ReadOnly Property c2_Comuni(ByVal bolNegative As Boolean) As Int64
             Get
                 Dim d As DataColumn = Me.dtIVA_163.c2_ComuniColumn
-                Dim val As Object = Me.Item(d)
-                Dim ret As Int64 = Me.GetFieldlong(val, Me.dtIVA_163.c2_ComuniColumn.ColumnName, bolNegative)
-                Me.Item(d) = val
-                Return ret
+                Return Me.GetFieldlong(Me.Item(d), Me.dtIVA_163.c2_ComuniColumn.ColumnName, bolNegative)
             End Get
         End Property
         Public Property c2_IncRim() As Int64
             Get
                 Dim d As DataColumn = Me.dtIVA_163.c2_IncRimColumn
-                Dim val As Object = Me.Item(d)
-                Dim ret As Int64 = Me.GetFieldlong(val, Me.dtIVA_163.c2_IncRimColumn.ColumnName, False)
-                Me.Item(d) = val
-                Return ret
+                Return Me.GetFieldlong(Me.Item(d), Me.dtIVA_163.c2_IncRimColumn.ColumnName, False)
             End Get
             Set(ByVal Value As Int64)
                 Dim d As DataColumn = Me.dtIVA_163.c2_IncRimColumn
-                Dim val As Object = Me.Item(d)
-                Me.SetField(val, Value, Me.dtIVA_163.c2_IncRimColumn.ColumnName)
-                Me.Item(d) = val
+                Me.SetField(Me.Item(d), Value, Me.dtIVA_163.c2_IncRimColumn.ColumnName)
             End Set
         End Property
         Public ReadOnly Property c2_IncRim(ByVal bolNegative As Boolean) As Int64
             Get
                 Dim d As DataColumn = Me.dtIVA_163.c2_IncRimColumn
-                Dim val As Object = Me.Item(d)
-                Dim ret As Int64 = Me.GetFieldlong(val, Me.dtIVA_163.c2_IncRimColumn.ColumnName, bolNegative)
-                Me.Item(d) = val
-                Return ret
+                Return Me.GetFieldlong(Me.Item(d), Me.dtIVA_163.c2_IncRimColumn.ColumnName, bolNegative)
             End Get
         End Property
         Public Property c2_GG() As Int16
             Get
                 Dim d As DataColumn = Me.dtIVA_163.c2_GGColumn
-                Dim val As Object = Me.Item(d)
-                Dim ret As Int16 = Me.GetFieldShort(val, Me.dtIVA_163.c2_GGColumn.ColumnName)
-                Me.Item(d) = val
-                Return ret
+                Return Me.GetFieldShort(Me.Item(d), Me.dtIVA_163.c2_GGColumn.ColumnName)
             End Get
             Set(ByVal Value As Int16)
                 Dim d As DataColumn = Me.dtIVA_163.c2_GGColumn
-                Dim val As Object = Me.Item(d)
-                Me.SetField(val, Value, Me.dtIVA_163.c2_GGColumn.ColumnName)
-                Me.Item(d) = val
+                Me.SetField(Me.Item(d), Value, Me.dtIVA_163.c2_GGColumn.ColumnName)
             End Set
         End Property
         Public Property c2_Ricavi() As Int64
             Get
                 Dim d As DataColumn = Me.dtIVA_163.c2_RicaviColumn
-                Dim val As Object = Me.Item(d)
-                Dim ret As Int64 = Me.GetFieldlong(val, Me.dtIVA_163.c2_RicaviColumn.ColumnName, False)
-                Me.Item(d) = val
-                Return ret
+                Return Me.GetFieldlong(Me.Item(d), Me.dtIVA_163.c2_RicaviColumn.ColumnName, False)
             End Get
             Set(ByVal Value As Int64)
                 Dim d As DataColumn = Me.dtIVA_163.c2_RicaviColumn
-                Dim val As Object = Me.Item(d)
-                Me.SetField(val, Value, Me.dtIVA_163.c2_RicaviColumn.ColumnName)
-                Me.Item(d) = val
+                Me.SetField(Me.Item(d), Value, Me.dtIVA_163.c2_RicaviColumn.ColumnName)
             End Set
         End Property
         Public ReadOnly Property c2_Ricavi(ByVal bolNegative As Boolean) As Int64
             Get
                 Dim d As DataColumn = Me.dtIVA_163.c2_RicaviColumn
-                Dim val As Object = Me.Item(d)
-                Dim ret As Int64 = Me.GetFieldlong(val, Me.dtIVA_163.c2_RicaviColumn.ColumnName, bolNegative)
-                Me.Item(d) = val
-                Return ret
+                Return Me.GetFieldlong(Me.Item(d), Me.dtIVA_163.c2_RicaviColumn.ColumnName, bolNegative)
             End Get
         End Property
         Public Property c2_Prov() As Int64
             Get
                 Dim d As DataColumn = Me.dtIVA_163.c2_ProvColumn
-                Dim val As Object = Me.Item(d)
-                Dim ret As Int64 = Me.GetFieldlong(val, Me.dtIVA_163.c2_ProvColumn.ColumnName, False)
-                Me.Item(d) = val
-                Return ret
+                Return Me.GetFieldlong(Me.Item(d), Me.dtIVA_163.c2_ProvColumn.ColumnName, False)
             End Get
             Set(ByVal Value As Int64)
                 Dim d As DataColumn = Me.dtIVA_163.c2_ProvColumn
-                Dim val As Object = Me.Item(d)
-                Me.SetField(val, Value, Me.dtIVA_163.c2_ProvColumn.ColumnName)
-                Me.Item(d) = val
+                Me.SetField(Me.Item(d), Value, Me.dtIVA_163.c2_ProvColumn.ColumnName)
             End Set
         End Property
         Public ReadOnly Property c2_Prov(ByVal bolNegative As Boolean) As Int64
             Get
                 Dim d As DataColumn = Me.dtIVA_163.c2_ProvColumn
-                Dim val As Object = Me.Item(d)
-                Dim ret As Int64 = Me.GetFieldlong(val, Me.dtIVA_163.c2_ProvColumn.ColumnName, bolNegative)
-                Me.Item(d) = val
-                Return ret
+                Return Me.GetFieldlong(Me.Item(d), Me.dtIVA_163.c2_ProvColumn.ColumnName, bolNegative)
             End Get
         End Property
         Public Property SoggOp() As String
             Get
                 Dim d As DataColumn = Me.dtIVA_163.SoggOpColumn
-                Dim val As Object = Me.Item(d)
-                Dim ret As String = Me.GetFieldString(val, Me.dtIVA_163.SoggOpColumn.ColumnName)
-                Me.Item(d) = val
-                Return ret
+                Return Me.GetFieldString(Me.Item(d), Me.dtIVA_163.SoggOpColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 Dim d As DataColumn = Me.dtIVA_163.SoggOpColumn
-                Dim val As Object = Me.Item(d)
-                Me.SetField(val, Value, Me.dtIVA_163.SoggOpColumn.ColumnName)
-                Me.Item(d) = val
+                Me.SetField(Me.Item(d), Value, Me.dtIVA_163.SoggOpColumn.ColumnName)
             End Set
         End Property
         Public Property RicaviPresunti() As Int64
             Get
                 Dim d As DataColumn = Me.dtIVA_163.RicaviPresuntiColumn
-                Dim val As Object = Me.Item(d)
-                Dim ret As Int64 = Me.GetFieldlong(val, Me.dtIVA_163.RicaviPresuntiColumn.ColumnName, False)
-                Me.Item(d) = val
-                Return ret
+                Return Me.GetFieldlong(Me.Item(d), Me.dtIVA_163.RicaviPresuntiColumn.ColumnName, False)
             End Get
             Set(ByVal Value As Int64)
                 Dim d As DataColumn = Me.dtIVA_163.RicaviPresuntiColumn
-                Dim val As Object = Me.Item(d)
-                Me.SetField(val, Value, Me.dtIVA_163.RicaviPresuntiColumn.ColumnName)
-                Me.Item(d) = val
+                Me.SetField(Me.Item(d), Value, Me.dtIVA_163.RicaviPresuntiColumn.ColumnName)
             End Set
         End Property
         Public ReadOnly Property RicaviPresunti(ByVal bolNegative As Boolean) As Int64
             Get
                 Dim d As DataColumn = Me.dtIVA_163.RicaviPresuntiColumn
-                Dim val As Object = Me.Item(d)
-                Dim ret As Int64 = Me.GetFieldlong(val, Me.dtIVA_163.RicaviPresuntiColumn.ColumnName, bolNegative)
-                Me.Item(d) = val
-                Return ret
+                Return Me.GetFieldlong(Me.Item(d), Me.dtIVA_163.RicaviPresuntiColumn.ColumnName, bolNegative)
             End Get
         End Property
         Public Property Sys_NumArc() As String
             Get
                 Dim d As DataColumn = Me.dtIVA_163.Sys_NumArcColumn
-                Dim val As Object = Me.Item(d)
-                Dim ret As String = Me.GetFieldString(val, Me.dtIVA_163.Sys_NumArcColumn.ColumnName)
-                Me.Item(d) = val
-                Return ret
+                Return Me.GetFieldString(Me.Item(d), Me.dtIVA_163.Sys_NumArcColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 Dim d As DataColumn = Me.dtIVA_163.Sys_NumArcColumn
-                Dim val As Object = Me.Item(d)
-                Me.SetField(val, Value, Me.dtIVA_163.Sys_NumArcColumn.ColumnName)
-                Me.Item(d) = val
+                Me.SetField(Me.Item(d), Value, Me.dtIVA_163.Sys_NumArcColumn.ColumnName)
             End Set
         End Property
         ''' <summary>
@@ -1435,17 +1203,12 @@ Public Class dsIVA_163
         Public Property Sys_Identity() As Integer
             Get
                 Dim d As DataColumn = Me.dtIVA_163.Sys_IdentityColumn
-                Dim val As Object = Me.Item(d)
-                Dim ret As Integer = Me.GetFieldInt(val, Me.dtIVA_163.Sys_IdentityColumn.ColumnName)
-                Me.Item(d) = val
-                Return ret
+                Return Me.GetFieldInt(Me.Item(d), Me.dtIVA_163.Sys_IdentityColumn.ColumnName)
             End Get
             Set(ByVal Value As Integer)
                 ' Assigning DBNull here is refused, because the column does not allow nulls.
                 Dim d As DataColumn = Me.dtIVA_163.Sys_IdentityColumn
-                Dim val As Object = Me.Item(d)
-                Me.SetField(val, Value, Me.dtIVA_163.Sys_IdentityColumn.ColumnName)
-                Me.Item(d) = val
+                Me.SetField(Me.Item(d), Value, Me.dtIVA_163.Sys_IdentityColumn.ColumnName)
             End Set
         End Property
         ''' <summary>
@@ -1455,16 +1218,11 @@ Public Class dsIVA_163
         Public Property Sys_NumDic() As Integer
             Get
                 Dim d As DataColumn = Me.dtIVA_163.Sys_NumDicColumn
-                Dim val As Object = Me.Item(d)
-                Dim ret As Integer = Me.GetFieldInt(val, Me.dtIVA_163.Sys_NumDicColumn.ColumnName)
-                Me.Item(d) = val
-                Return ret
+                Return Me.GetFieldInt(Me.Item(d), Me.dtIVA_163.Sys_NumDicColumn.ColumnName)
             End Get
             Set(ByVal Value As Integer)
                 Dim d As DataColumn = Me.dtIVA_163.Sys_NumDicColumn
-                Dim val As Object = Me.Item(d)
-                Me.SetField(val, Value, Me.dtIVA_163.Sys_NumDicColumn.ColumnName)
-                Me.Item(d) = val
+                Me.SetField(Me.Item(d), Value, Me.dtIVA_163.Sys_NumDicColumn.ColumnName)
             End Set
         End Property
 

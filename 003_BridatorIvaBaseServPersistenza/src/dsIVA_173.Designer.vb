@@ -387,195 +387,195 @@ Public Class dsIVA_173
         
         Public Property FLAG() As String
             Get
-                Dim val As System.Data.DataColumn = Me.dtIVA_173.FLAGColumn
-                Return Me.GetFieldString(Me(val),Me.dtIVA_173.FLAGColumn.ColumnName)
+                Dim col As System.Data.DataColumn = Me.dtIVA_173.FLAGColumn
+                Return Me.GetFieldString(Me(col),Me.dtIVA_173.FLAGColumn.ColumnName)
             End Get
             Set
-                Dim val As System.Data.DataColumn = Me.dtIVA_173.FLAGColumn
-                Me.SetField(Me(val),value,Me.dtIVA_173.FLAGColumn.ColumnName)
+                Dim col As System.Data.DataColumn = Me.dtIVA_173.FLAGColumn
+                Me.SetField(Me(col),value,Me.dtIVA_173.FLAGColumn.ColumnName)
             End Set
         End Property
         
         Public Property DatVar() As String
             Get
-                Dim val As System.Data.DataColumn = Me.dtIVA_173.DatVarColumn
-                Return Me.GetFieldString(Me(val),Me.dtIVA_173.DatVarColumn.ColumnName)
+                Dim col As System.Data.DataColumn = Me.dtIVA_173.DatVarColumn
+                Return Me.GetFieldString(Me(col),Me.dtIVA_173.DatVarColumn.ColumnName)
             End Get
             Set
-                Dim val As System.Data.DataColumn = Me.dtIVA_173.DatVarColumn
-                Me.SetField(Me(val),value,Me.dtIVA_173.DatVarColumn.ColumnName)
+                Dim col As System.Data.DataColumn = Me.dtIVA_173.DatVarColumn
+                Me.SetField(Me(col),value,Me.dtIVA_173.DatVarColumn.ColumnName)
             End Set
         End Property
         
         Public Property OraVar() As String
             Get
-                Dim val As System.Data.DataColumn = Me.dtIVA_173.OraVarColumn
-                Return Me.GetFieldString(Me(val),Me.dtIVA_173.OraVarColumn.ColumnName)
+                Dim col As System.Data.DataColumn = Me.dtIVA_173.OraVarColumn
+                Return Me.GetFieldString(Me(col),Me.dtIVA_173.OraVarColumn.ColumnName)
             End Get
             Set
-                Dim val As System.Data.DataColumn = Me.dtIVA_173.OraVarColumn
-                Me.SetField(Me(val),value,Me.dtIVA_173.OraVarColumn.ColumnName)
+                Dim col As System.Data.DataColumn = Me.dtIVA_173.OraVarColumn
+                Me.SetField(Me(col),value,Me.dtIVA_173.OraVarColumn.ColumnName)
             End Set
         End Property
         
         Public Property FlagEdit() As String
             Get
-                Dim val As System.Data.DataColumn = Me.dtIVA_173.FlagEditColumn
-                Return Me.GetFieldString(Me(val),Me.dtIVA_173.FlagEditColumn.ColumnName)
+                Dim col As System.Data.DataColumn = Me.dtIVA_173.FlagEditColumn
+                Return Me.GetFieldString(Me(col),Me.dtIVA_173.FlagEditColumn.ColumnName)
             End Get
             Set
-                Dim val As System.Data.DataColumn = Me.dtIVA_173.FlagEditColumn
-                Me.SetField(Me(val),value,Me.dtIVA_173.FlagEditColumn.ColumnName)
+                Dim col As System.Data.DataColumn = Me.dtIVA_173.FlagEditColumn
+                Me.SetField(Me(col),value,Me.dtIVA_173.FlagEditColumn.ColumnName)
             End Set
         End Property
         
         Public Property ChiavePadre() As String
             Get
-                Dim val As System.Data.DataColumn = Me.dtIVA_173.ChiavePadreColumn
-                Return Me.GetFieldString(Me(val),Me.dtIVA_173.ChiavePadreColumn.ColumnName)
+                Dim col As System.Data.DataColumn = Me.dtIVA_173.ChiavePadreColumn
+                Return Me.GetFieldString(Me(col),Me.dtIVA_173.ChiavePadreColumn.ColumnName)
             End Get
             Set
-                Dim val As System.Data.DataColumn = Me.dtIVA_173.ChiavePadreColumn
-                Me.SetField(Me(val),value,Me.dtIVA_173.ChiavePadreColumn.ColumnName)
+                Dim col As System.Data.DataColumn = Me.dtIVA_173.ChiavePadreColumn
+                Me.SetField(Me(col),value,Me.dtIVA_173.ChiavePadreColumn.ColumnName)
             End Set
         End Property
         
         Public Property ChiaveCustom() As String
             Get
-                Dim val As System.Data.DataColumn = Me.dtIVA_173.ChiaveCustomColumn
-                Return Me.GetFieldString(Me(val),Me.dtIVA_173.ChiaveCustomColumn.ColumnName)
+                Dim col As System.Data.DataColumn = Me.dtIVA_173.ChiaveCustomColumn
+                Return Me.GetFieldString(Me(col),Me.dtIVA_173.ChiaveCustomColumn.ColumnName)
             End Get
             Set
-                Dim val As System.Data.DataColumn = Me.dtIVA_173.ChiaveCustomColumn
-                Me.SetField(Me(val),value,Me.dtIVA_173.ChiaveCustomColumn.ColumnName)
+                Dim col As System.Data.DataColumn = Me.dtIVA_173.ChiaveCustomColumn
+                Me.SetField(Me(col),value,Me.dtIVA_173.ChiaveCustomColumn.ColumnName)
             End Set
         End Property
         
         Public Property DataDec() As String
             Get
-                Dim val As System.Data.DataColumn = Me.dtIVA_173.DataDecColumn
-                Return Me.GetFieldString(Me(val),Me.dtIVA_173.DataDecColumn.ColumnName)
+                Dim col As System.Data.DataColumn = Me.dtIVA_173.DataDecColumn
+                Return Me.GetFieldString(Me(col),Me.dtIVA_173.DataDecColumn.ColumnName)
             End Get
             Set
-                Dim val As System.Data.DataColumn = Me.dtIVA_173.DataDecColumn
-                Me.SetField(Me(val),value,Me.dtIVA_173.DataDecColumn.ColumnName)
+                Dim col As System.Data.DataColumn = Me.dtIVA_173.DataDecColumn
+                Me.SetField(Me(col),value,Me.dtIVA_173.DataDecColumn.ColumnName)
             End Set
         End Property
         
         Public Property ParIva() As String
             Get
-                Dim val As System.Data.DataColumn = Me.dtIVA_173.ParIvaColumn
-                Return Me.GetFieldString(Me(val),Me.dtIVA_173.ParIvaColumn.ColumnName)
+                Dim col As System.Data.DataColumn = Me.dtIVA_173.ParIvaColumn
+                Return Me.GetFieldString(Me(col),Me.dtIVA_173.ParIvaColumn.ColumnName)
             End Get
             Set
-                Dim val As System.Data.DataColumn = Me.dtIVA_173.ParIvaColumn
-                Me.SetField(Me(val),value,Me.dtIVA_173.ParIvaColumn.ColumnName)
+                Dim col As System.Data.DataColumn = Me.dtIVA_173.ParIvaColumn
+                Me.SetField(Me(col),value,Me.dtIVA_173.ParIvaColumn.ColumnName)
             End Set
         End Property
         
         Public Property RagSocPartecipante() As String
             Get
-                Dim val As System.Data.DataColumn = Me.dtIVA_173.RagSocPartecipanteColumn
-                Return Me.GetFieldString(Me(val),Me.dtIVA_173.RagSocPartecipanteColumn.ColumnName)
+                Dim col As System.Data.DataColumn = Me.dtIVA_173.RagSocPartecipanteColumn
+                Return Me.GetFieldString(Me(col),Me.dtIVA_173.RagSocPartecipanteColumn.ColumnName)
             End Get
             Set
-                Dim val As System.Data.DataColumn = Me.dtIVA_173.RagSocPartecipanteColumn
-                Me.SetField(Me(val),value,Me.dtIVA_173.RagSocPartecipanteColumn.ColumnName)
+                Dim col As System.Data.DataColumn = Me.dtIVA_173.RagSocPartecipanteColumn
+                Me.SetField(Me(col),value,Me.dtIVA_173.RagSocPartecipanteColumn.ColumnName)
             End Set
         End Property
         
         Public Property ParIvaControllante() As String
             Get
-                Dim val As System.Data.DataColumn = Me.dtIVA_173.ParIvaControllanteColumn
-                Return Me.GetFieldString(Me(val),Me.dtIVA_173.ParIvaControllanteColumn.ColumnName)
+                Dim col As System.Data.DataColumn = Me.dtIVA_173.ParIvaControllanteColumn
+                Return Me.GetFieldString(Me(col),Me.dtIVA_173.ParIvaControllanteColumn.ColumnName)
             End Get
             Set
-                Dim val As System.Data.DataColumn = Me.dtIVA_173.ParIvaControllanteColumn
-                Me.SetField(Me(val),value,Me.dtIVA_173.ParIvaControllanteColumn.ColumnName)
+                Dim col As System.Data.DataColumn = Me.dtIVA_173.ParIvaControllanteColumn
+                Me.SetField(Me(col),value,Me.dtIVA_173.ParIvaControllanteColumn.ColumnName)
             End Set
         End Property
         
         Public Property RagSocControllante() As String
             Get
-                Dim val As System.Data.DataColumn = Me.dtIVA_173.RagSocControllanteColumn
-                Return Me.GetFieldString(Me(val),Me.dtIVA_173.RagSocControllanteColumn.ColumnName)
+                Dim col As System.Data.DataColumn = Me.dtIVA_173.RagSocControllanteColumn
+                Return Me.GetFieldString(Me(col),Me.dtIVA_173.RagSocControllanteColumn.ColumnName)
             End Get
             Set
-                Dim val As System.Data.DataColumn = Me.dtIVA_173.RagSocControllanteColumn
-                Me.SetField(Me(val),value,Me.dtIVA_173.RagSocControllanteColumn.ColumnName)
+                Dim col As System.Data.DataColumn = Me.dtIVA_173.RagSocControllanteColumn
+                Me.SetField(Me(col),value,Me.dtIVA_173.RagSocControllanteColumn.ColumnName)
             End Set
         End Property
         
         Public Property PercPoss() As Decimal
             Get
-                Dim val As System.Data.DataColumn = Me.dtIVA_173.PercPossColumn
-                Return Me.GetFieldDec(Me(val),Me.dtIVA_173.PercPossColumn.ColumnName,False)
+                Dim col As System.Data.DataColumn = Me.dtIVA_173.PercPossColumn
+                Return Me.GetFieldDec(Me(col),Me.dtIVA_173.PercPossColumn.ColumnName,False)
             End Get
             Set
-                Dim val As System.Data.DataColumn = Me.dtIVA_173.PercPossColumn
-                Me.SetField(Me(val),value,Me.dtIVA_173.PercPossColumn.ColumnName)
+                Dim col As System.Data.DataColumn = Me.dtIVA_173.PercPossColumn
+                Me.SetField(Me(col),value,Me.dtIVA_173.PercPossColumn.ColumnName)
             End Set
         End Property
         
         Public ReadOnly Property PercPoss(Byval bolNegative as Boolean) As Decimal
             Get
-                Dim val As System.Data.DataColumn = Me.dtIVA_173.PercPossColumn
-                Return Me.GetFieldDec(Me(val),Me.dtIVA_173.PercPossColumn.ColumnName,bolNegative)
+                Dim col As System.Data.DataColumn = Me.dtIVA_173.PercPossColumn
+                Return Me.GetFieldDec(Me(col),Me.dtIVA_173.PercPossColumn.ColumnName,bolNegative)
             End Get
         End Property
         
         Public Property Rinuncia() As String
             Get
-                Dim val As System.Data.DataColumn = Me.dtIVA_173.RinunciaColumn
-                Return Me.GetFieldString(Me(val),Me.dtIVA_173.RinunciaColumn.ColumnName)
+                Dim col As System.Data.DataColumn = Me.dtIVA_173.RinunciaColumn
+                Return Me.GetFieldString(Me(col),Me.dtIVA_173.RinunciaColumn.ColumnName)
             End Get
             Set
-                Dim val As System.Data.DataColumn = Me.dtIVA_173.RinunciaColumn
-                Me.SetField(Me(val),value,Me.dtIVA_173.RinunciaColumn.ColumnName)
+                Dim col As System.Data.DataColumn = Me.dtIVA_173.RinunciaColumn
+                Me.SetField(Me(col),value,Me.dtIVA_173.RinunciaColumn.ColumnName)
             End Set
         End Property
         
         Public Property SoggEst() As String
             Get
-                Dim val As System.Data.DataColumn = Me.dtIVA_173.SoggEstColumn
-                Return Me.GetFieldString(Me(val),Me.dtIVA_173.SoggEstColumn.ColumnName)
+                Dim col As System.Data.DataColumn = Me.dtIVA_173.SoggEstColumn
+                Return Me.GetFieldString(Me(col),Me.dtIVA_173.SoggEstColumn.ColumnName)
             End Get
             Set
-                Dim val As System.Data.DataColumn = Me.dtIVA_173.SoggEstColumn
-                Me.SetField(Me(val),value,Me.dtIVA_173.SoggEstColumn.ColumnName)
+                Dim col As System.Data.DataColumn = Me.dtIVA_173.SoggEstColumn
+                Me.SetField(Me(col),value,Me.dtIVA_173.SoggEstColumn.ColumnName)
             End Set
         End Property
         
         Public Property Sys_Identity() As Integer
             Get
-                Dim val As System.Data.DataColumn = Me.dtIVA_173.Sys_IdentityColumn
-                Return Me.GetFieldInt(Me(val),Me.dtIVA_173.Sys_IdentityColumn.ColumnName)
+                Dim col As System.Data.DataColumn = Me.dtIVA_173.Sys_IdentityColumn
+                Return Me.GetFieldInt(Me(col),Me.dtIVA_173.Sys_IdentityColumn.ColumnName)
             End Get
             Set
-                Dim val As System.Data.DataColumn = Me.dtIVA_173.Sys_IdentityColumn
-                Me.SetField(Me(val),value,Me.dtIVA_173.Sys_IdentityColumn.ColumnName)
+                Dim col As System.Data.DataColumn = Me.dtIVA_173.Sys_IdentityColumn
+                Me.SetField(Me(col),value,Me.dtIVA_173.Sys_IdentityColumn.ColumnName)
             End Set
         End Property
         
         Public Property Sys_ProcessId() As Integer
             Get
-                Dim val As System.Data.DataColumn = Me.dtIVA_173.Sys_ProcessIdColumn
-                Return Me.GetFieldInt(Me(val),Me.dtIVA_173.Sys_ProcessIdColumn.ColumnName)
+                Dim col As System.Data.DataColumn = Me.dtIVA_173.Sys_ProcessIdColumn
+                Return Me.GetFieldInt(Me(col),Me.dtIVA_173.Sys_ProcessIdColumn.ColumnName)
             End Get
             Set
-                Dim val As System.Data.DataColumn = Me.dtIVA_173.Sys_ProcessIdColumn
-                Me.SetField(Me(val),value,Me.dtIVA_173.Sys_ProcessIdColumn.ColumnName)
+                Dim col As System.Data.DataColumn = Me.dtIVA_173.Sys_ProcessIdColumn
+                Me.SetField(Me(col),value,Me.dtIVA_173.Sys_ProcessIdColumn.ColumnName)
             End Set
         End Property
         
         Public Property Sys_UserNumber() As Integer
             Get
-                Dim val As System.Data.DataColumn = Me.dtIVA_173.Sys_UserNumberColumn
-                Return Me.GetFieldInt(Me(val),Me.dtIVA_173.Sys_UserNumberColumn.ColumnName)
+                Dim col As System.Data.DataColumn = Me.dtIVA_173.Sys_UserNumberColumn
+                Return Me.GetFieldInt(Me(col),Me.dtIVA_173.Sys_UserNumberColumn.ColumnName)
             End Get
             Set
-                Dim val As System.Data.DataColumn = Me.dtIVA_173.Sys_UserNumberColumn
-                Me.SetField(Me(val),value,Me.dtIVA_173.Sys_UserNumberColumn.ColumnName)
+                Dim col As System.Data.DataColumn = Me.dtIVA_173.Sys_UserNumberColumn
+                Me.SetField(Me(col),value,Me.dtIVA_173.Sys_UserNumberColumn.ColumnName)
             End Set
         End Property
         

@@ -98,10 +98,10 @@ Public Class dsIVA_177
    ''' if no table matches.
    ''' </summary>
    Public Function GetTabellaByType(ByVal objtype As System.Type) As DataTableBase
-      Dim objtablename As DataTable
-      For Each objtablename In Me.Tables
-         If objtablename.GetType.Equals(objtype) Then
-            Return CType(objtablename, DataTableBase)
+      Dim objTable As DataTable
+      For Each objTable In Me.Tables
+         If objTable.GetType.Equals(objtype) Then
+            Return CType(objTable, DataTableBase)
          End If
       Next
       Return Nothing

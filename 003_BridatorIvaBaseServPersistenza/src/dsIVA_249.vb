@@ -457,176 +457,121 @@ Public Class dsIVA_249
                 ' raises the column change events and marks the row as modified even when the
                 ' value is the same, so reading a property has side effects. The same pattern
                 ' repeats in every property below.
-                Dim objVal As Object = MyBase.Item(f)
-                Dim retVal As String = MyBase.GetFieldString(objVal, dtIVA_249.FLAGColumn.ColumnName)
-                MyBase.Item(f) = objVal
-                Return retVal
+                Return MyBase.GetFieldString(MyBase.Item(f), dtIVA_249.FLAGColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 Dim f As DataColumn = dtIVA_249.FLAGColumn
-                Dim objVal As Object = MyBase.Item(f)
-                MyBase.SetField(objVal, Value, dtIVA_249.FLAGColumn.ColumnName)
-                MyBase.Item(f) = objVal
+                MyBase.SetField(MyBase.Item(f), Value, dtIVA_249.FLAGColumn.ColumnName)
             End Set
         End Property
 
         Public Property DatVar() As String
             Get
                 Dim f As DataColumn = dtIVA_249.DatVarColumn
-                Dim objVal As Object = MyBase.Item(f)
-                Dim retVal As String = MyBase.GetFieldString(objVal, dtIVA_249.DatVarColumn.ColumnName)
-                MyBase.Item(f) = objVal
-                Return retVal
+                Return MyBase.GetFieldString(MyBase.Item(f), dtIVA_249.DatVarColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 Dim f As DataColumn = dtIVA_249.DatVarColumn
-                Dim objVal As Object = MyBase.Item(f)
-                MyBase.SetField(objVal, Value, dtIVA_249.DatVarColumn.ColumnName)
-                MyBase.Item(f) = objVal
+                MyBase.SetField(MyBase.Item(f), Value, dtIVA_249.DatVarColumn.ColumnName)
             End Set
         End Property
 
         Public Property OraVar() As String
             Get
                 Dim f As DataColumn = dtIVA_249.OraVarColumn
-                Dim objVal As Object = MyBase.Item(f)
-                Dim retVal As String = MyBase.GetFieldString(objVal, dtIVA_249.OraVarColumn.ColumnName)
-                MyBase.Item(f) = objVal
-                Return retVal
+                Return MyBase.GetFieldString(MyBase.Item(f), dtIVA_249.OraVarColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 Dim f As DataColumn = dtIVA_249.OraVarColumn
-                Dim objVal As Object = MyBase.Item(f)
-                MyBase.SetField(objVal, Value, dtIVA_249.OraVarColumn.ColumnName)
-                MyBase.Item(f) = objVal
+                MyBase.SetField(MyBase.Item(f), Value, dtIVA_249.OraVarColumn.ColumnName)
             End Set
         End Property
 
         Public Property KeyPrg() As String
             Get
                 Dim f As DataColumn = dtIVA_249.KeyPrgColumn
-                Dim objVal As Object = MyBase.Item(f)
-                Dim retVal As String = MyBase.GetFieldString(objVal, dtIVA_249.KeyPrgColumn.ColumnName)
-                MyBase.Item(f) = objVal
-                Return retVal
+                Return MyBase.GetFieldString(MyBase.Item(f), dtIVA_249.KeyPrgColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 Dim f As DataColumn = dtIVA_249.KeyPrgColumn
-                Dim objVal As Object = MyBase.Item(f)
-                MyBase.SetField(objVal, Value, dtIVA_249.KeyPrgColumn.ColumnName)
-                MyBase.Item(f) = objVal
+                MyBase.SetField(MyBase.Item(f), Value, dtIVA_249.KeyPrgColumn.ColumnName)
             End Set
         End Property
 
         Public Property Descr() As String
             Get
                 Dim f As DataColumn = dtIVA_249.DescrColumn
-                Dim objVal As Object = MyBase.Item(f)
-                Dim retVal As String = MyBase.GetFieldString(objVal, dtIVA_249.DescrColumn.ColumnName)
-                MyBase.Item(f) = objVal
-                Return retVal
+                Return MyBase.GetFieldString(MyBase.Item(f), dtIVA_249.DescrColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 Dim f As DataColumn = dtIVA_249.DescrColumn
-                Dim objVal As Object = MyBase.Item(f)
-                MyBase.SetField(objVal, Value, dtIVA_249.DescrColumn.ColumnName)
-                MyBase.Item(f) = objVal
+                MyBase.SetField(MyBase.Item(f), Value, dtIVA_249.DescrColumn.ColumnName)
             End Set
         End Property
 
         Public Property DataProd() As String
             Get
                 Dim f As DataColumn = dtIVA_249.DataProdColumn
-                Dim objVal As Object = MyBase.Item(f)
-                Dim retVal As String = MyBase.GetFieldString(objVal, dtIVA_249.DataProdColumn.ColumnName)
-                MyBase.Item(f) = objVal
-                Return retVal
+                Return MyBase.GetFieldString(MyBase.Item(f), dtIVA_249.DataProdColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 Dim f As DataColumn = dtIVA_249.DataProdColumn
-                Dim objVal As Object = MyBase.Item(f)
-                MyBase.SetField(objVal, Value, dtIVA_249.DataProdColumn.ColumnName)
-                MyBase.Item(f) = objVal
+                MyBase.SetField(MyBase.Item(f), Value, dtIVA_249.DataProdColumn.ColumnName)
             End Set
         End Property
 
         Public Property Diretta() As String
             Get
                 Dim f As DataColumn = dtIVA_249.DirettaColumn
-                Dim objVal As Object = MyBase.Item(f)
-                Dim retVal As String = MyBase.GetFieldString(objVal, dtIVA_249.DirettaColumn.ColumnName)
-                MyBase.Item(f) = objVal
-                Return retVal
+                Return MyBase.GetFieldString(MyBase.Item(f), dtIVA_249.DirettaColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 Dim f As DataColumn = dtIVA_249.DirettaColumn
-                Dim objVal As Object = MyBase.Item(f)
-                MyBase.SetField(objVal, Value, dtIVA_249.DirettaColumn.ColumnName)
-                MyBase.Item(f) = objVal
+                MyBase.SetField(MyBase.Item(f), Value, dtIVA_249.DirettaColumn.ColumnName)
             End Set
         End Property
 
         Public Property ConDir() As String
             Get
                 Dim f As DataColumn = dtIVA_249.ConDirColumn
-                Dim objVal As Object = MyBase.Item(f)
-                Dim retVal As String = MyBase.GetFieldString(objVal, dtIVA_249.ConDirColumn.ColumnName)
-                MyBase.Item(f) = objVal
-                Return retVal
+                Return MyBase.GetFieldString(MyBase.Item(f), dtIVA_249.ConDirColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 Dim f As DataColumn = dtIVA_249.ConDirColumn
-                Dim objVal As Object = MyBase.Item(f)
-                MyBase.SetField(objVal, Value, dtIVA_249.ConDirColumn.ColumnName)
-                MyBase.Item(f) = objVal
+                MyBase.SetField(MyBase.Item(f), Value, dtIVA_249.ConDirColumn.ColumnName)
             End Set
         End Property
 
         Public Property KEYCAF() As String
             Get
                 Dim f As DataColumn = dtIVA_249.KEYCAFColumn
-                Dim objVal As Object = MyBase.Item(f)
-                Dim retVal As String = MyBase.GetFieldString(objVal, dtIVA_249.KEYCAFColumn.ColumnName)
-                MyBase.Item(f) = objVal
-                Return retVal
+                Return MyBase.GetFieldString(MyBase.Item(f), dtIVA_249.KEYCAFColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 Dim f As DataColumn = dtIVA_249.KEYCAFColumn
-                Dim objVal As Object = MyBase.Item(f)
-                MyBase.SetField(objVal, Value, dtIVA_249.KEYCAFColumn.ColumnName)
-                MyBase.Item(f) = objVal
+                MyBase.SetField(MyBase.Item(f), Value, dtIVA_249.KEYCAFColumn.ColumnName)
             End Set
         End Property
 
         Public Property SocOrd() As String
             Get
                 Dim f As DataColumn = dtIVA_249.SocOrdColumn
-                Dim objVal As Object = MyBase.Item(f)
-                Dim retVal As String = MyBase.GetFieldString(objVal, dtIVA_249.SocOrdColumn.ColumnName)
-                MyBase.Item(f) = objVal
-                Return retVal
+                Return MyBase.GetFieldString(MyBase.Item(f), dtIVA_249.SocOrdColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 Dim f As DataColumn = dtIVA_249.SocOrdColumn
-                Dim objVal As Object = MyBase.Item(f)
-                MyBase.SetField(objVal, Value, dtIVA_249.SocOrdColumn.ColumnName)
-                MyBase.Item(f) = objVal
+                MyBase.SetField(MyBase.Item(f), Value, dtIVA_249.SocOrdColumn.ColumnName)
             End Set
         End Property
 
         Public Property CodSoc() As String
             Get
                 Dim f As DataColumn = dtIVA_249.CodSocColumn
-                Dim objVal As Object = MyBase.Item(f)
-                Dim retVal As String = MyBase.GetFieldString(objVal, dtIVA_249.CodSocColumn.ColumnName)
-                MyBase.Item(f) = objVal
-                Return retVal
+                Return MyBase.GetFieldString(MyBase.Item(f), dtIVA_249.CodSocColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 Dim f As DataColumn = dtIVA_249.CodSocColumn
-                Dim objVal As Object = MyBase.Item(f)
-                MyBase.SetField(objVal, Value, dtIVA_249.CodSocColumn.ColumnName)
-                MyBase.Item(f) = objVal
+                MyBase.SetField(MyBase.Item(f), Value, dtIVA_249.CodSocColumn.ColumnName)
             End Set
         End Property
 
@@ -637,10 +582,7 @@ Public Class dsIVA_249
         Public Property Ordinam() As Short
             Get
                 Dim f As DataColumn = dtIVA_249.OrdinamColumn
-                Dim objVal As Object = MyBase.Item(f)
-                Dim retVal As Short = MyBase.GetFieldShort(objVal, dtIVA_249.OrdinamColumn.ColumnName)
-                MyBase.Item(f) = objVal
-                Return retVal
+                Return MyBase.GetFieldShort(MyBase.Item(f), dtIVA_249.OrdinamColumn.ColumnName)
             End Get
             Set(ByVal Value As Short)
                 ' The check is a substring test on the text of the value, and it lets only 0,
@@ -651,9 +593,7 @@ Public Class dsIVA_249
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Ordinam della tabella IVA_249", Value.ToString))
                 Else
                     Dim f As DataColumn = dtIVA_249.OrdinamColumn
-                    Dim objVal As Object = MyBase.Item(f)
-                    MyBase.SetField(objVal, Value, dtIVA_249.OrdinamColumn.ColumnName)
-                    MyBase.Item(f) = objVal
+                    MyBase.SetField(MyBase.Item(f), Value, dtIVA_249.OrdinamColumn.ColumnName)
                 End If
             End Set
         End Property
@@ -661,64 +601,44 @@ Public Class dsIVA_249
         Public Property MultiDiretto() As Short
             Get
                 Dim f As DataColumn = dtIVA_249.MultiDirettoColumn
-                Dim objVal As Object = MyBase.Item(f)
-                Dim retVal As Short = MyBase.GetFieldShort(objVal, dtIVA_249.MultiDirettoColumn.ColumnName)
-                MyBase.Item(f) = objVal
-                Return retVal
+                Return MyBase.GetFieldShort(MyBase.Item(f), dtIVA_249.MultiDirettoColumn.ColumnName)
             End Get
             Set(ByVal Value As Short)
                 Dim f As DataColumn = dtIVA_249.MultiDirettoColumn
-                Dim objVal As Object = MyBase.Item(f)
-                MyBase.SetField(objVal, Value, dtIVA_249.MultiDirettoColumn.ColumnName)
-                MyBase.Item(f) = objVal
+                MyBase.SetField(MyBase.Item(f), Value, dtIVA_249.MultiDirettoColumn.ColumnName)
             End Set
         End Property
 
         Public Property Accolta() As String
             Get
                 Dim f As DataColumn = dtIVA_249.AccoltaColumn
-                Dim objVal As Object = MyBase.Item(f)
-                Dim retVal As String = MyBase.GetFieldString(objVal, dtIVA_249.AccoltaColumn.ColumnName)
-                MyBase.Item(f) = objVal
-                Return retVal
+                Return MyBase.GetFieldString(MyBase.Item(f), dtIVA_249.AccoltaColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 Dim f As DataColumn = dtIVA_249.AccoltaColumn
-                Dim objVal As Object = MyBase.Item(f)
-                MyBase.SetField(objVal, Value, dtIVA_249.AccoltaColumn.ColumnName)
-                MyBase.Item(f) = objVal
+                MyBase.SetField(MyBase.Item(f), Value, dtIVA_249.AccoltaColumn.ColumnName)
             End Set
         End Property
 
         Public Property Sys_NumArc() As String
             Get
                 Dim f As DataColumn = dtIVA_249.Sys_NumArcColumn
-                Dim objVal As Object = MyBase.Item(f)
-                Dim retVal As String = MyBase.GetFieldString(objVal, dtIVA_249.Sys_NumArcColumn.ColumnName)
-                MyBase.Item(f) = objVal
-                Return retVal
+                Return MyBase.GetFieldString(MyBase.Item(f), dtIVA_249.Sys_NumArcColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
                 Dim f As DataColumn = dtIVA_249.Sys_NumArcColumn
-                Dim objVal As Object = MyBase.Item(f)
-                MyBase.SetField(objVal, Value, dtIVA_249.Sys_NumArcColumn.ColumnName)
-                MyBase.Item(f) = objVal
+                MyBase.SetField(MyBase.Item(f), Value, dtIVA_249.Sys_NumArcColumn.ColumnName)
             End Set
         End Property
 
         Public Property Sys_Identity() As Integer
             Get
                 Dim f As DataColumn = dtIVA_249.Sys_IdentityColumn
-                Dim objVal As Object = MyBase.Item(f)
-                Dim retVal As Integer = MyBase.GetFieldInt(objVal, dtIVA_249.Sys_IdentityColumn.ColumnName)
-                MyBase.Item(f) = objVal
-                Return retVal
+                Return MyBase.GetFieldInt(MyBase.Item(f), dtIVA_249.Sys_IdentityColumn.ColumnName)
             End Get
             Set(ByVal Value As Integer)
                 Dim f As DataColumn = dtIVA_249.Sys_IdentityColumn
-                Dim objVal As Object = MyBase.Item(f)
-                MyBase.SetField(objVal, Value, dtIVA_249.Sys_IdentityColumn.ColumnName)
-                MyBase.Item(f) = objVal
+                MyBase.SetField(MyBase.Item(f), Value, dtIVA_249.Sys_IdentityColumn.ColumnName)
             End Set
         End Property
 
