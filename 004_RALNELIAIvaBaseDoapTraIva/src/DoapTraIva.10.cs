@@ -283,17 +283,17 @@ namespace RALNELIA.Iva.Base.Doap_TraIva
                 if (iSorgenteTmp == 3)
                 {
                     if (_bolContabilita)
-                        _Message("", (short)9, " ", new string(' ', 17), 0, "");
+                        _Message("", 9, " ", new string(' ', 17), 0, "");
                     if (_bolAntiElusione)
-                        _Message("", (short)109, " ", new string(' ', 17), 0, "");
+                        _Message("", 109, " ", new string(' ', 17), 0, "");
                 }
 
                 if (iSorgenteTmp == 2)
                 {
                     if (_bolContabilita)
-                        _Message("", (short)8, " ", new string(' ', 17), 0, "");
+                        _Message("", 8, " ", new string(' ', 17), 0, "");
                     if (_bolAntiElusione)
-                        _Message("", (short)108, " ", new string(' ', 17), 0, "");
+                        _Message("", 108, " ", new string(' ', 17), 0, "");
                 }
 
                 //gestione della RET070

@@ -34,10 +34,10 @@ namespace RALNELIA.Iva.Base.Doap_TraIva
                     // file holds only whole records. With a record length of 100, a 1000-byte file
                     // leaves 0 and passes, while a 1001-byte file leaves 1 and has its last byte
                     // checked.
-                    long lngNumRecord = lngFileLen%lngLenRec;
-                    if (lngNumRecord != 0)
+                    long lngResto = lngFileLen%lngLenRec;
+                    if (lngResto != 0)
                     {
-                        if (lngNumRecord == 1)
+                        if (lngResto == 1)
                         {
                             byte[] byteBuffer = new byte[1];
                             // Character 26 (Ctrl-Z) is the DOS end-of-file marker. A single
@@ -100,7 +100,7 @@ namespace RALNELIA.Iva.Base.Doap_TraIva
             if (out_bolRetVal)
             {
                 // When FLAGCONV.TXT is present in the archive folder, conversion may not start.
-                if (File.Exists(((string)(((dynamic)_objProgram).ArchiveDrive + CommonLibrary.Path.Tab + "\\FLAGCONV.TXT")).Replace('\\', Path.DirectorySeparatorChar)))
+                if (File.Exists(((string)(_objProgram.ArchiveDrive + CommonLibrary.Path.Tab + "\\FLAGCONV.TXT")).Replace('\\', Path.DirectorySeparatorChar)))
                 {
                     out_bolRetVal = false;
                 }

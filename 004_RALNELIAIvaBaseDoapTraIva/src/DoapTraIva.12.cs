@@ -171,7 +171,7 @@ namespace RALNELIA.Iva.Base.Doap_TraIva
             objConditions = new Conditions();
             objConditions.AddNewCondition("", strTableName, "ChiavePadre", " = ", _drAnagragraficaIva.KeyDic);
             objConditions.AddNewCondition("AND", strTableName, "Sys_NumArc", " = ", _drAnagragraficaIva.Sys_NumArc);
-            strQuery4Ds = string.Format("ChiavePadre='{0}' AND Sys_NumArc='{1}'", (object)_drAnagragraficaIva.KeyDic, (object)_drAnagragraficaIva.Sys_NumArc);
+            strQuery4Ds = string.Format("ChiavePadre='{0}' AND Sys_NumArc='{1}'", _drAnagragraficaIva.KeyDic, _drAnagragraficaIva.Sys_NumArc);
         }
 
         /// <summary>
@@ -186,7 +186,7 @@ namespace RALNELIA.Iva.Base.Doap_TraIva
             objConditions = new Conditions();
             objConditions.AddNewCondition("", strTableName, "ChiavePadreDic", " = ", _drAnagragraficaIva.KeyDic);
             objConditions.AddNewCondition("AND", strTableName, "Sys_NumArc", " = ", _drAnagragraficaIva.Sys_NumArc);
-            strQuery4Ds = string.Format("ChiavePadreDic='{0}' AND Sys_NumArc='{1}'", (object)_drAnagragraficaIva.KeyDic, (object)_drAnagragraficaIva.Sys_NumArc);
+            strQuery4Ds = string.Format("ChiavePadreDic='{0}' AND Sys_NumArc='{1}'", _drAnagragraficaIva.KeyDic, _drAnagragraficaIva.Sys_NumArc);
         }
 
         /// <summary>
@@ -308,7 +308,7 @@ namespace RALNELIA.Iva.Base.Doap_TraIva
                         // If a stored value exists, Value is added to it; otherwise Value is used.
                         // For example, stored 10 and Value 5 gives 15, and no stored value with
                         // Value 5 gives 5.
-                        dr[strNomeCampo] = ((((DataRow)dr)[strNomeCampo] != DBNull.Value) ? (decimal)((DataRow)dr)[strNomeCampo] : decimal.Zero) + (decimal)Value;
+                        dr[strNomeCampo] = ((dr[strNomeCampo] != DBNull.Value) ? (decimal)dr[strNomeCampo] : decimal.Zero) + (decimal)Value;
                     }
                     else
                     {
@@ -321,7 +321,7 @@ namespace RALNELIA.Iva.Base.Doap_TraIva
 
                     if (bolSomma)
                     {
-                        dr[strNomeCampo] = (short)((((DataRow)dr)[strNomeCampo] != DBNull.Value ? (short)((DataRow)dr)[strNomeCampo] : (short)0) + (short)Value);
+                        dr[strNomeCampo] = (short)((dr[strNomeCampo] != DBNull.Value ? (short)dr[strNomeCampo] : (short)0) + (short)Value);
                     }
                     else
                     {
@@ -334,7 +334,7 @@ namespace RALNELIA.Iva.Base.Doap_TraIva
 
                     if (bolSomma)
                     {
-                        dr[strNomeCampo] = (((DataRow)dr)[strNomeCampo] != DBNull.Value ? (int)((DataRow)dr)[strNomeCampo] : 0) + (int)Value;
+                        dr[strNomeCampo] = (dr[strNomeCampo] != DBNull.Value ? (int)dr[strNomeCampo] : 0) + (int)Value;
                     }
                     else
                     {
@@ -347,7 +347,7 @@ namespace RALNELIA.Iva.Base.Doap_TraIva
 
                     if (bolSomma)
                     {
-                        dr[strNomeCampo] = (((DataRow)dr)[strNomeCampo] != DBNull.Value ? (long)((DataRow)dr)[strNomeCampo] : 0L) + (long)Value;
+                        dr[strNomeCampo] = (dr[strNomeCampo] != DBNull.Value ? (long)dr[strNomeCampo] : 0L) + (long)Value;
                     }
                     else
                     {
@@ -377,80 +377,80 @@ namespace RALNELIA.Iva.Base.Doap_TraIva
         /// </summary>
         private void _VA (string strQuater, short shrNumInterc, dsTmpTraIva.X802DatRow dr802)
         {
-            var ds802 = _dsTmpTraIva.X802Dat;
+            var dt802 = _dsTmpTraIva.X802Dat;
 
             var dsIVA_011 = new dsIVA_011();
-            dsIVA_011._IVA_011Row dr1 = null;
+            dsIVA_011._IVA_011Row dr011 = null;
 
-            Conditions conditions1;
-            string query4Ds1;
-            _PrepareCondition(dsIVA_011._IVA_011.TableName, out conditions1, out query4Ds1, shrNumInterc);
+            Conditions objConditions;
+            string strFilter;
+            _PrepareCondition(dsIVA_011._IVA_011.TableName, out objConditions, out strFilter, shrNumInterc);
             // Table 011 is loaded for the whole record, so the row for this interim number is then
             // found by ChiaveCustom "011" plus the number padded to four digits. For example,
             // interim 3 gives "0110003".
-            dsIVA_011 = (dsIVA_011)_objDsContanier.Load(dsIVA_011, dsIVA_011._IVA_011.TableName, conditions1, query4Ds1, out var rows, true);
+            dsIVA_011 = (dsIVA_011)_objDsContanier.Load(dsIVA_011, dsIVA_011._IVA_011.TableName, objConditions, strFilter, out var rows, true);
             string strChiaveCustom = "011" + shrNumInterc.ToString().PadLeft(4, '0');
 
-            if (rows?.Length > 0) dr1 = (dsIVA_011._IVA_011Row)rows.ToList().Find(x => x[dsIVA_011._IVA_011.ChiaveCustomColumn.ColumnName].ToString() == strChiaveCustom);
+            if (rows?.Length > 0) dr011 = (dsIVA_011._IVA_011Row)rows.ToList().Find(x => x[dsIVA_011._IVA_011.ChiaveCustomColumn.ColumnName].ToString() == strChiaveCustom);
 
-            if (dr1 == null)
+            if (dr011 == null)
             {
-                dr1 = dsIVA_011._IVA_011.New_IVA_011Row();
-                dr1.ChiavePadre = _drAnagragraficaIva.KeyDic;
-                dr1.ChiaveCustom = strChiaveCustom;
-                dr1.Sys_NumArc = _drAnagragraficaIva.Sys_NumArc;
+                dr011 = dsIVA_011._IVA_011.New_IVA_011Row();
+                dr011.ChiavePadre = _drAnagragraficaIva.KeyDic;
+                dr011.ChiaveCustom = strChiaveCustom;
+                dr011.Sys_NumArc = _drAnagragraficaIva.Sys_NumArc;
                 // ChiavePadre must be a numeric string here; otherwise int.Parse throws.
-                dr1.Sys_NumDic = int.Parse(dr1.ChiavePadre);
-                dr1.AreaUpd = false;
+                dr011.Sys_NumDic = int.Parse(dr011.ChiavePadre);
+                dr011.AreaUpd = false;
             }
             // ADD
-            _objTrasferimentiEventHandler.ColorId.AddEventHandler(dr1);
+            _objTrasferimentiEventHandler.ColorId.AddEventHandler(dr011);
             // The shadow holds the row state from before this transfer, so it can be restored at
             // the end if the section turns out not to be writable.
             _objTrasferimentiEventHandler.ColorId.CreateShadow();
             // Registry data is copied only for a new row, or when the source says to overwrite it.
-            if (dr802.X802_BarAna || dr1.RowState == DataRowState.Detached)
+            if (dr802.X802_BarAna || dr011.RowState == DataRowState.Detached)
             {
-                dr1.A1ParIva = OkCampoString(dr802, ds802.X802_A1ParIvaColumn);
-                dr1.DataFus = OkCampoString(dr802, ds802.X802_DataFusColumn);
-                dr1.A1Bar = OkCampoString(dr802, ds802.X802_A1BarColumn);
-                dr1.A1Bar2 = OkCampoString(dr802, ds802.X802_A1Bar2Column);
-                XmlCampoNoZero(dr1, dsIVA_011._IVA_011.A1CredColumn.ColumnName, OkCampoLong(dr802, ds802.X802_A1CredColumn), false);
-                dr1.A1ParIva2 = OkCampoString(dr802, ds802.X802_A1ParIva2Column);
+                dr011.A1ParIva = OkCampoString(dr802, dt802.X802_A1ParIvaColumn);
+                dr011.DataFus = OkCampoString(dr802, dt802.X802_DataFusColumn);
+                dr011.A1Bar = OkCampoString(dr802, dt802.X802_A1BarColumn);
+                dr011.A1Bar2 = OkCampoString(dr802, dt802.X802_A1Bar2Column);
+                XmlCampoNoZero(dr011, dsIVA_011._IVA_011.A1CredColumn.ColumnName, OkCampoLong(dr802, dt802.X802_A1CredColumn), false);
+                dr011.A1ParIva2 = OkCampoString(dr802, dt802.X802_A1ParIva2Column);
             }
             // The activity code and description are kept when the source leaves them blank,
             // instead of being overwritten with blanks.
-            if (!string.IsNullOrEmpty(dr802.X802_A2Codifica.Trim())) dr1.A2Codifica = OkCampoString(dr802, ds802.X802_A2CodificaColumn);
-            if (!string.IsNullOrEmpty(dr802.X802_A2DesAtt.Trim())) dr1.A2DesAtt = OkCampoString(dr802, ds802.X802_A2DesAttColumn);
-            dr1.A3 = OkCampoString(dr802, ds802.X802_A3Column);
-            dr1.A4c1 = OkCampoString(dr802, ds802.X802_A4c1Column);
-            dr1.A4c2 = OkCampoString(dr802, ds802.X802_A4c2Column);
-            dr1.A4ParIva = OkCampoString(dr802, ds802.X802_A4ParIvaColumn);
-            dr1.A5Acqc1 = OkCampoLong(dr802, ds802.X802_A5Acqc1Column);
-            dr1.A5Acqc2 = OkCampoLong(dr802, ds802.X802_A5Acqc2Column);
-            dr1.A5Serc1 = OkCampoLong(dr802, ds802.X802_A5Serc1Column);
-            dr1.A5Serc2 = OkCampoLong(dr802, ds802.X802_A5Serc2Column);
-            XmlCampoNoZero(dr1, dsIVA_011._IVA_011.A10Column.ColumnName, OkCampoShort(dr802, ds802.X802_A10Column), false);
-            dr1.A11 = OkCampoString(dr802, ds802.X802_A11Column);
+            if (!string.IsNullOrEmpty(dr802.X802_A2Codifica.Trim())) dr011.A2Codifica = OkCampoString(dr802, dt802.X802_A2CodificaColumn);
+            if (!string.IsNullOrEmpty(dr802.X802_A2DesAtt.Trim())) dr011.A2DesAtt = OkCampoString(dr802, dt802.X802_A2DesAttColumn);
+            dr011.A3 = OkCampoString(dr802, dt802.X802_A3Column);
+            dr011.A4c1 = OkCampoString(dr802, dt802.X802_A4c1Column);
+            dr011.A4c2 = OkCampoString(dr802, dt802.X802_A4c2Column);
+            dr011.A4ParIva = OkCampoString(dr802, dt802.X802_A4ParIvaColumn);
+            dr011.A5Acqc1 = OkCampoLong(dr802, dt802.X802_A5Acqc1Column);
+            dr011.A5Acqc2 = OkCampoLong(dr802, dt802.X802_A5Acqc2Column);
+            dr011.A5Serc1 = OkCampoLong(dr802, dt802.X802_A5Serc1Column);
+            dr011.A5Serc2 = OkCampoLong(dr802, dt802.X802_A5Serc2Column);
+            XmlCampoNoZero(dr011, dsIVA_011._IVA_011.A10Column.ColumnName, OkCampoShort(dr802, dt802.X802_A10Column), false);
+            dr011.A11 = OkCampoString(dr802, dt802.X802_A11Column);
             // Variazione su questi campi
-            XmlCampoNoZero(dr1, dsIVA_011._IVA_011.A12AnnoColumn.ColumnName, OkCampoString(dr802, ds802.X802_A12AnnoColumn), false);
-            XmlCampoNoZero(dr1, dsIVA_011._IVA_011.A12ImpColumn.ColumnName, OkCampoLong(dr802, ds802.X802_A12ImpColumn), false);
+            XmlCampoNoZero(dr011, dsIVA_011._IVA_011.A12AnnoColumn.ColumnName, OkCampoString(dr802, dt802.X802_A12AnnoColumn), false);
+            XmlCampoNoZero(dr011, dsIVA_011._IVA_011.A12ImpColumn.ColumnName, OkCampoLong(dr802, dt802.X802_A12ImpColumn), false);
             // Quarterly mode adds this amount to the stored A13 value; any other mode replaces it.
             if (Calcoli.ValShort(strQuater) == 1)
-                dr1.A13 = dr1.A13 + OkCampoLong(dr802, ds802.X802_A13Column);
+                dr011.A13 = dr011.A13 + OkCampoLong(dr802, dt802.X802_A13Column);
             else
-                dr1.A13 = OkCampoLong(dr802, ds802.X802_A13Column);
-            dr1.A14Bar = OkCampoString(dr802, ds802.X802_A14BarColumn);
-            dr1.AttPrev = OkCampoString(dr802, ds802.X802_AttPrevColumn);
-            dr1.F24_Studi = OkCampoLong(dr802, ds802.X802_F24_StudiColumn);
-            dr1.F32_Studi = OkCampoLong(dr802, ds802.X802_F32_StudiColumn);
-            dr1.F25_Studi_c1 = OkCampoLong(dr802, ds802.X802_F25_Studi_c1Column);
-            dr1.F25_Studi_c2 = OkCampoLong(dr802, ds802.X802_F25_Studi_c2Column);
-            dr1.F25_Studi_c3 = OkCampoLong(dr802, ds802.X802_F25_Studi_c3Column);
-            dr1.F26_Studi = OkCampoLong(dr802, ds802.X802_F26_StudiColumn);
-            dr1.F27_Studi = OkCampoLong(dr802, ds802.X802_F27_StudiColumn);
-            dr1.F35_StudiA = OkCampoLong(dr802, ds802.X802_F35_StudiAColumn);
-            dr1.BarNoVG = OkCampoString(dr802, ds802.X802_BarNoVGColumn);
+                dr011.A13 = OkCampoLong(dr802, dt802.X802_A13Column);
+            dr011.A14Bar = OkCampoString(dr802, dt802.X802_A14BarColumn);
+            dr011.AttPrev = OkCampoString(dr802, dt802.X802_AttPrevColumn);
+            dr011.F24_Studi = OkCampoLong(dr802, dt802.X802_F24_StudiColumn);
+            dr011.F32_Studi = OkCampoLong(dr802, dt802.X802_F32_StudiColumn);
+            dr011.F25_Studi_c1 = OkCampoLong(dr802, dt802.X802_F25_Studi_c1Column);
+            dr011.F25_Studi_c2 = OkCampoLong(dr802, dt802.X802_F25_Studi_c2Column);
+            dr011.F25_Studi_c3 = OkCampoLong(dr802, dt802.X802_F25_Studi_c3Column);
+            dr011.F26_Studi = OkCampoLong(dr802, dt802.X802_F26_StudiColumn);
+            dr011.F27_Studi = OkCampoLong(dr802, dt802.X802_F27_StudiColumn);
+            dr011.F35_StudiA = OkCampoLong(dr802, dt802.X802_F35_StudiAColumn);
+            dr011.BarNoVG = OkCampoString(dr802, dt802.X802_BarNoVGColumn);
 
             // The A3 block is only handled when FisDiv is non-zero. Any transfer type or A3 amount
             // that is non-zero counts as "blocked", and then A15 is not set.
@@ -475,8 +475,8 @@ namespace RALNELIA.Iva.Base.Doap_TraIva
                     // Se siamo bloccati non scrivo il flag ma imposto A15
                     if (Calcoli.ValShort(dr802.X802_A15.ToString()) != 0)
                     {
-                        dr1.CalcA15 = 1;
-                        XmlCampoNoZero(dr1, dsIVA_011._IVA_011.A15Column.ColumnName, OkCampoShort(dr802, ds802.X802_A15Column), false);
+                        dr011.CalcA15 = 1;
+                        XmlCampoNoZero(dr011, dsIVA_011._IVA_011.A15Column.ColumnName, OkCampoShort(dr802, dt802.X802_A15Column), false);
                     }
                 }
 
@@ -487,30 +487,30 @@ namespace RALNELIA.Iva.Base.Doap_TraIva
                     {
                         if (Calcoli.ValShort(dr802.X802_A_TipoTras) == 1)
                         {
-                            dr1.Ac3_GG = OkCampoShort(dr802, ds802.X802_Ac3_GGColumn);
+                            dr011.Ac3_GG = OkCampoShort(dr802, dt802.X802_Ac3_GGColumn);
                             if (Calcoli.ValShort(strQuater) == 1)
                             {
-                                dr1.Ac3_Beni = dr1.Ac3_Beni + OkCampoLong(dr802, ds802.X802_Ac3_BeniColumn);
-                                dr1.Ac3_Imm = dr1.Ac3_Imm + OkCampoLong(dr802, ds802.X802_Ac3_ImmColumn);
-                                dr1.Ac3_ImmA10 = dr1.Ac3_ImmA10 + OkCampoLong(dr802, ds802.X802_Ac3_ImmA10Column);
-                                dr1.Ac3_ImmAb = dr1.Ac3_ImmAb + OkCampoLong(dr802, ds802.X802_Ac3_ImmAbColumn);
-                                dr1.Ac3_Altre = dr1.Ac3_Altre + OkCampoLong(dr802, ds802.X802_Ac3_AltreColumn);
-                                dr1.Ac3_Comuni = dr1.Ac3_Comuni + OkCampoLong(dr802, ds802.X802_Ac3_ComuniColumn);
-                                dr1.Ac3_Ricavi = dr1.Ac3_Ricavi + OkCampoLong(dr802, ds802.X802_Ac3_RicaviColumn);
-                                dr1.Ac3_IncRim = dr1.Ac3_IncRim + OkCampoLong(dr802, ds802.X802_Ac3_IncRimColumn);
-                                dr1.Ac3_Prov = dr1.Ac3_Prov + OkCampoLong(dr802, ds802.X802_Ac3_ProvColumn);
+                                dr011.Ac3_Beni = dr011.Ac3_Beni + OkCampoLong(dr802, dt802.X802_Ac3_BeniColumn);
+                                dr011.Ac3_Imm = dr011.Ac3_Imm + OkCampoLong(dr802, dt802.X802_Ac3_ImmColumn);
+                                dr011.Ac3_ImmA10 = dr011.Ac3_ImmA10 + OkCampoLong(dr802, dt802.X802_Ac3_ImmA10Column);
+                                dr011.Ac3_ImmAb = dr011.Ac3_ImmAb + OkCampoLong(dr802, dt802.X802_Ac3_ImmAbColumn);
+                                dr011.Ac3_Altre = dr011.Ac3_Altre + OkCampoLong(dr802, dt802.X802_Ac3_AltreColumn);
+                                dr011.Ac3_Comuni = dr011.Ac3_Comuni + OkCampoLong(dr802, dt802.X802_Ac3_ComuniColumn);
+                                dr011.Ac3_Ricavi = dr011.Ac3_Ricavi + OkCampoLong(dr802, dt802.X802_Ac3_RicaviColumn);
+                                dr011.Ac3_IncRim = dr011.Ac3_IncRim + OkCampoLong(dr802, dt802.X802_Ac3_IncRimColumn);
+                                dr011.Ac3_Prov = dr011.Ac3_Prov + OkCampoLong(dr802, dt802.X802_Ac3_ProvColumn);
                             }
                             else
                             {
-                                dr1.Ac3_Beni = OkCampoLong(dr802, ds802.X802_Ac3_BeniColumn);
-                                dr1.Ac3_Imm = OkCampoLong(dr802, ds802.X802_Ac3_ImmColumn);
-                                dr1.Ac3_ImmA10 = OkCampoLong(dr802, ds802.X802_Ac3_ImmA10Column);
-                                dr1.Ac3_ImmAb = OkCampoLong(dr802, ds802.X802_Ac3_ImmAbColumn);
-                                dr1.Ac3_Altre = OkCampoLong(dr802, ds802.X802_Ac3_AltreColumn);
-                                dr1.Ac3_Comuni = OkCampoLong(dr802, ds802.X802_Ac3_ComuniColumn);
-                                dr1.Ac3_Ricavi = OkCampoLong(dr802, ds802.X802_Ac3_RicaviColumn);
-                                dr1.Ac3_IncRim = OkCampoLong(dr802, ds802.X802_Ac3_IncRimColumn);
-                                dr1.Ac3_Prov = OkCampoLong(dr802, ds802.X802_Ac3_ProvColumn);
+                                dr011.Ac3_Beni = OkCampoLong(dr802, dt802.X802_Ac3_BeniColumn);
+                                dr011.Ac3_Imm = OkCampoLong(dr802, dt802.X802_Ac3_ImmColumn);
+                                dr011.Ac3_ImmA10 = OkCampoLong(dr802, dt802.X802_Ac3_ImmA10Column);
+                                dr011.Ac3_ImmAb = OkCampoLong(dr802, dt802.X802_Ac3_ImmAbColumn);
+                                dr011.Ac3_Altre = OkCampoLong(dr802, dt802.X802_Ac3_AltreColumn);
+                                dr011.Ac3_Comuni = OkCampoLong(dr802, dt802.X802_Ac3_ComuniColumn);
+                                dr011.Ac3_Ricavi = OkCampoLong(dr802, dt802.X802_Ac3_RicaviColumn);
+                                dr011.Ac3_IncRim = OkCampoLong(dr802, dt802.X802_Ac3_IncRimColumn);
+                                dr011.Ac3_Prov = OkCampoLong(dr802, dt802.X802_Ac3_ProvColumn);
                             }
                         }
                     }
@@ -518,26 +518,26 @@ namespace RALNELIA.Iva.Base.Doap_TraIva
             }
 
             //transferimenti di IVA
-            if (dr1.AreaUpd && _bolWriteQua)
+            if (dr011.AreaUpd && _bolWriteQua)
             {
-                if (dr1.RowState == DataRowState.Detached)
-                    dsIVA_011._IVA_011.Add_IVA_011Row(dr1);
+                if (dr011.RowState == DataRowState.Detached)
+                    dsIVA_011._IVA_011.Add_IVA_011Row(dr011);
 
-                _objTrasferimentiEventHandler.ColorId.ControllaForzaturaQuadro(dr1.ForzaDati, dsIVA_011);
+                _objTrasferimentiEventHandler.ColorId.ControllaForzaturaQuadro(dr011.ForzaDati, dsIVA_011);
                 _drQuadriCompilatiIva.RichA = "X";
             }
 
             // A section with any field not valid is rolled back: the edits to an existing row are
             // rejected and the shadow state is restored. A new row that is never added stays
             // detached.
-            if (!_bolWriteQua && dr1.RowState == DataRowState.Modified)
-                dr1.RejectChanges();
+            if (!_bolWriteQua && dr011.RowState == DataRowState.Modified)
+                dr011.RejectChanges();
 
             if (!_bolWriteQua)
                 _objTrasferimentiEventHandler.ColorId.RestoreShadow();
             //REMOVE
             _objTrasferimentiEventHandler.ColorId.CloseShadow();
-            _objTrasferimentiEventHandler.ColorId.RemoveEventHandler(dr1);
+            _objTrasferimentiEventHandler.ColorId.RemoveEventHandler(dr011);
         }
     }
 }

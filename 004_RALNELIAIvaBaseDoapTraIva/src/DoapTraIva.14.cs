@@ -109,214 +109,214 @@ namespace RALNELIA.Iva.Base.Doap_TraIva {
                 // The month's debits and credits are netted into a single signed balance, debits
                 // minus credits, and only one of the two columns keeps it. For example, debits 100
                 // and credits 30 give 70, stored as debits 70 and credits 0.
-                decimal dirigente = dr024.Gen_Debiti - dr024.Gen_Crediti;
-                if (dirigente > Decimal.Zero )
+                decimal decSaldoGen = dr024.Gen_Debiti - dr024.Gen_Crediti;
+                if (decSaldoGen > Decimal.Zero )
                 {
                     dr024.Gen_Crediti = 0;
-                    dr024.Gen_Debiti = dirigente;
+                    dr024.Gen_Debiti = decSaldoGen;
                 }
                 else
                 {
                     // When credits exceed debits the balance is stored as a negative credit. For
                     // example, debits 30 and credits 100 give credits -70 and debits 0. A zero
                     // balance also lands here and leaves both columns at 0.
-                    dr024.Gen_Crediti = dirigente;
+                    dr024.Gen_Crediti = decSaldoGen;
                     dr024.Gen_Debiti = Decimal.Zero;
                 }
                 dr024.Feb_Crediti += OkCampoDecimal(dr802, dt802.X802_Feb_CreditiColumn);
                 dr024.Feb_Debiti += OkCampoDecimal(dr802, dt802.X802_Feb_DebitiColumn);
-                decimal ufficio = dr024.Feb_Debiti - dr024.Feb_Crediti;
-                if (ufficio > Decimal.Zero)
+                decimal decSaldoFeb = dr024.Feb_Debiti - dr024.Feb_Crediti;
+                if (decSaldoFeb > Decimal.Zero)
                 {
                     dr024.Feb_Crediti = 0;
-                    dr024.Feb_Debiti = ufficio;
+                    dr024.Feb_Debiti = decSaldoFeb;
                 }
                 else
                 {
-                    dr024.Feb_Crediti = ufficio;
+                    dr024.Feb_Crediti = decSaldoFeb;
                     dr024.Feb_Debiti = Decimal.Zero;
                 }
                 dr024.Mar_Crediti += OkCampoDecimal(dr802, dt802.X802_Mar_CreditiColumn);
                 dr024.Mar_Debiti += OkCampoDecimal(dr802, dt802.X802_Mar_DebitiColumn);
-                decimal primo = dr024.Mar_Debiti - dr024.Mar_Crediti;
-                if (primo > Decimal.Zero)
+                decimal decSaldoMar = dr024.Mar_Debiti - dr024.Mar_Crediti;
+                if (decSaldoMar > Decimal.Zero)
                 {
                     dr024.Mar_Crediti = 0;
-                    dr024.Mar_Debiti = primo;
+                    dr024.Mar_Debiti = decSaldoMar;
                 }
                 else
                 {
-                    dr024.Mar_Crediti = primo;
+                    dr024.Mar_Crediti = decSaldoMar;
                     dr024.Mar_Debiti = Decimal.Zero;
                 }
                 dr024.Apr_Crediti += OkCampoDecimal(dr802, dt802.X802_Apr_CreditiColumn);
                 dr024.Apr_Debiti += OkCampoDecimal(dr802, dt802.X802_Apr_DebitiColumn);
-                decimal secondo = dr024.Apr_Debiti - dr024.Apr_Crediti;
-                if (secondo > Decimal.Zero)
+                decimal decSaldoApr = dr024.Apr_Debiti - dr024.Apr_Crediti;
+                if (decSaldoApr > Decimal.Zero)
                 {
                     dr024.Apr_Crediti = 0;
-                    dr024.Apr_Debiti = secondo;
+                    dr024.Apr_Debiti = decSaldoApr;
                 }
                 else
                 {
-                    dr024.Apr_Crediti = secondo;
+                    dr024.Apr_Crediti = decSaldoApr;
                     dr024.Apr_Debiti = Decimal.Zero;
                 }
 
                 dr024.Mag_Crediti += OkCampoDecimal(dr802, dt802.X802_Mag_CreditiColumn);
                 dr024.Mag_Debiti += OkCampoDecimal(dr802, dt802.X802_Mag_DebitiColumn);
-                decimal terzo = dr024.Mag_Debiti - dr024.Mag_Crediti;
-                if (terzo > Decimal.Zero)
+                decimal decSaldoMag = dr024.Mag_Debiti - dr024.Mag_Crediti;
+                if (decSaldoMag > Decimal.Zero)
                 {
                     dr024.Mag_Crediti = 0;
-                    dr024.Mag_Debiti = terzo;
+                    dr024.Mag_Debiti = decSaldoMag;
                 }
                 else
                 {
-                    dr024.Mag_Crediti = terzo;
+                    dr024.Mag_Crediti = decSaldoMag;
                     dr024.Mag_Debiti = Decimal.Zero;
                 }
                 dr024.Giu_Crediti += OkCampoDecimal(dr802, dt802.X802_Giu_CreditiColumn);
                 dr024.Giu_Debiti += OkCampoDecimal(dr802, dt802.X802_Giu_DebitiColumn);
-                decimal supplemento = dr024.Giu_Debiti - dr024.Giu_Crediti;
-                if (supplemento > Decimal.Zero)
+                decimal decSaldoGiu = dr024.Giu_Debiti - dr024.Giu_Crediti;
+                if (decSaldoGiu > Decimal.Zero)
                 {
                     dr024.Giu_Crediti = 0;
-                    dr024.Giu_Debiti = supplemento;
+                    dr024.Giu_Debiti = decSaldoGiu;
                 }
                 else
                 {
-                    dr024.Giu_Crediti = supplemento;
+                    dr024.Giu_Crediti = decSaldoGiu;
                     dr024.Giu_Debiti = Decimal.Zero;
                 }
                 dr024.Lug_Crediti += OkCampoDecimal(dr802, dt802.X802_Lug_CreditiColumn);
                 dr024.Lug_Debiti += OkCampoDecimal(dr802, dt802.X802_Lug_DebitiColumn);
-                decimal correttivo = dr024.Lug_Debiti - dr024.Lug_Crediti;
-                if (correttivo > Decimal.Zero)
+                decimal decSaldoLug = dr024.Lug_Debiti - dr024.Lug_Crediti;
+                if (decSaldoLug > Decimal.Zero)
                 {
                     dr024.Lug_Crediti = 0;
-                    dr024.Lug_Debiti = correttivo;
+                    dr024.Lug_Debiti = decSaldoLug;
                 }
                 else
                 {
-                    dr024.Lug_Crediti = correttivo;
+                    dr024.Lug_Crediti = decSaldoLug;
                     dr024.Lug_Debiti = Decimal.Zero;
                 }
                 dr024.Ago_Crediti += OkCampoDecimal(dr802, dt802.X802_Ago_CreditiColumn);
                 dr024.Ago_Debiti += OkCampoDecimal(dr802, dt802.X802_Ago_DebitiColumn);
-                decimal art2 = dr024.Ago_Debiti - dr024.Ago_Crediti;
-                if (art2 > Decimal.Zero)
+                decimal decSaldoAgo = dr024.Ago_Debiti - dr024.Ago_Crediti;
+                if (decSaldoAgo > Decimal.Zero)
                 {
                     dr024.Ago_Crediti = 0;
-                    dr024.Ago_Debiti =  art2;
+                    dr024.Ago_Debiti =  decSaldoAgo;
                 }
                 else
                 {
-                    dr024.Ago_Crediti = art2;
+                    dr024.Ago_Crediti = decSaldoAgo;
                     dr024.Ago_Debiti = Decimal.Zero;
                 }
                 dr024.Set_Crediti += OkCampoDecimal(dr802, dt802.X802_Set_CreditiColumn);
                 dr024.Set_Debiti += OkCampoDecimal(dr802, dt802.X802_Set_DebitiColumn);
-                decimal annuo = dr024.Set_Debiti - dr024.Set_Crediti;
-                if (annuo > Decimal.Zero)
+                decimal decSaldoSet = dr024.Set_Debiti - dr024.Set_Crediti;
+                if (decSaldoSet > Decimal.Zero)
                 {
                     dr024.Set_Crediti = 0;
-                    dr024.Set_Debiti = annuo;
+                    dr024.Set_Debiti = decSaldoSet;
                 }
                 else
                 {
-                    dr024.Set_Crediti = annuo;
+                    dr024.Set_Crediti = decSaldoSet;
                     dr024.Set_Debiti = Decimal.Zero;
                 }
                 dr024.Ott_Crediti += OkCampoDecimal(dr802, dt802.X802_Ott_CreditiColumn);
                 dr024.Ott_Debiti += OkCampoDecimal(dr802, dt802.X802_Ott_DebitiColumn);
-                decimal generale = dr024.Ott_Debiti - dr024.Ott_Crediti;
-                if (generale > Decimal.Zero)
+                decimal decSaldoOtt = dr024.Ott_Debiti - dr024.Ott_Crediti;
+                if (decSaldoOtt > Decimal.Zero)
                 {
                     dr024.Ott_Crediti = 0;
-                    dr024.Ott_Debiti = generale;
+                    dr024.Ott_Debiti = decSaldoOtt;
                 }
                 else
                 {
-                    dr024.Ott_Crediti = generale;
+                    dr024.Ott_Crediti = decSaldoOtt;
                     dr024.Ott_Debiti = Decimal.Zero;
                 }
                 dr024.Nov_Crediti += OkCampoDecimal(dr802, dt802.X802_Nov_CreditiColumn);
                 dr024.Nov_Debiti += OkCampoDecimal(dr802, dt802.X802_Nov_DebitiColumn);
-                decimal presidente = dr024.Nov_Debiti - dr024.Nov_Crediti;
-                if (presidente > Decimal.Zero)
+                decimal decSaldoNov = dr024.Nov_Debiti - dr024.Nov_Crediti;
+                if (decSaldoNov > Decimal.Zero)
                 {
                     dr024.Nov_Crediti = 0;
-                    dr024.Nov_Debiti = presidente;
+                    dr024.Nov_Debiti = decSaldoNov;
                 }
                 else
                 {
-                    dr024.Nov_Crediti = presidente;
+                    dr024.Nov_Crediti = decSaldoNov;
                     dr024.Nov_Debiti = Decimal.Zero;
                 }
                 dr024.Dic_Crediti += OkCampoDecimal(dr802, dt802.X802_Dic_CreditiColumn);
                 dr024.Dic_Debiti += OkCampoDecimal(dr802, dt802.X802_Dic_DebitiColumn);
-                decimal deterministico = dr024.Dic_Debiti - dr024.Dic_Crediti;
-                if (deterministico > Decimal.Zero)
+                decimal decSaldoDic = dr024.Dic_Debiti - dr024.Dic_Crediti;
+                if (decSaldoDic > Decimal.Zero)
                 {
                     dr024.Dic_Crediti = 0;
-                    dr024.Dic_Debiti = deterministico;
+                    dr024.Dic_Debiti = decSaldoDic;
                 }
                 else
                 {
-                    dr024.Dic_Crediti = deterministico;
+                    dr024.Dic_Crediti = decSaldoDic;
                     dr024.Dic_Debiti = Decimal.Zero;
                 }
                 dr024.I_Crediti += OkCampoDecimal(dr802, dt802.X802_I_CreditiColumn);
                 dr024.I_Debiti += OkCampoDecimal(dr802, dt802.X802_I_DebitiColumn);
-                decimal responsabileRevisione = dr024.I_Debiti - dr024.I_Crediti;
-                if (responsabileRevisione > Decimal.Zero)
+                decimal decSaldoI = dr024.I_Debiti - dr024.I_Crediti;
+                if (decSaldoI > Decimal.Zero)
                 {
                     dr024.I_Crediti = 0;
-                    dr024.I_Debiti = responsabileRevisione;
+                    dr024.I_Debiti = decSaldoI;
                 }
                 else
                 {
-                    dr024.I_Crediti = responsabileRevisione;
+                    dr024.I_Crediti = decSaldoI;
                     dr024.I_Debiti = Decimal.Zero;
                 }
                 dr024.II_Crediti += OkCampoDecimal(dr802, dt802.X802_II_CreditiColumn);
                 dr024.II_Debiti += OkCampoDecimal(dr802, dt802.X802_II_DebitiColumn);
-                decimal control = dr024.II_Debiti - dr024.II_Crediti;
-                if (control > Decimal.Zero)
+                decimal decSaldoII = dr024.II_Debiti - dr024.II_Crediti;
+                if (decSaldoII > Decimal.Zero)
                 {
                     dr024.II_Crediti = 0;
-                    dr024.II_Debiti = control;
+                    dr024.II_Debiti = decSaldoII;
                 }
                 else
                 {
-                    dr024.II_Crediti = control;
+                    dr024.II_Crediti = decSaldoII;
                     dr024.II_Debiti = Decimal.Zero;
                 }
                 dr024.III_Crediti += OkCampoDecimal(dr802, dt802.X802_III_CreditiColumn);
                 dr024.III_Debiti += OkCampoDecimal(dr802, dt802.X802_III_DebitiColumn);
-                decimal del = dr024.III_Debiti - dr024.III_Crediti;
-                if (del > Decimal.Zero)
+                decimal decSaldoIII = dr024.III_Debiti - dr024.III_Crediti;
+                if (decSaldoIII > Decimal.Zero)
                 {
                     dr024.III_Crediti = 0;
-                    dr024.III_Debiti = del;
+                    dr024.III_Debiti = decSaldoIII;
                 }
                 else
                 {
-                    dr024.III_Crediti = del;
+                    dr024.III_Crediti = decSaldoIII;
                     dr024.III_Debiti = Decimal.Zero;
                 }
                 dr024.IV_Crediti += OkCampoDecimal(dr802, dt802.X802_IV_CreditiColumn);
                 dr024.IV_Debiti += OkCampoDecimal(dr802, dt802.X802_IV_DebitiColumn);
-                decimal delControllo = dr024.IV_Debiti - dr024.IV_Crediti;
-                if (delControllo > Decimal.Zero)
+                decimal decSaldoIV = dr024.IV_Debiti - dr024.IV_Crediti;
+                if (decSaldoIV > Decimal.Zero)
                 {
                     dr024.IV_Crediti = 0;
-                    dr024.IV_Debiti = delControllo;
+                    dr024.IV_Debiti = decSaldoIV;
                 }
                 else
                 {
-                    dr024.IV_Crediti = delControllo;
+                    dr024.IV_Crediti = decSaldoIV;
                     dr024.IV_Debiti = Decimal.Zero;
                 }
             }

@@ -27,15 +27,15 @@ namespace RALNELIA.Iva.Base.Doap_TraIva
         private void _VO(short shrNumInterc, dsTmpTraIva.X802DatRow dr802)
         {
             Conditions condition;
-            string chiaveCustom;
+            string strFilter;
             dsTmpTraIva.X802DatDataTable dt802 = _dsTmpTraIva.X802Dat;
 
             dsIVA_010 objdsIVA_010 = new dsIVA_010();
             dsIVA_010._IVA_010Row dr010 = null;
-            _PrepareCondition(objdsIVA_010._IVA_010.TableName, out condition, out chiaveCustom, shrNumInterc);
+            _PrepareCondition(objdsIVA_010._IVA_010.TableName, out condition, out strFilter, shrNumInterc);
             // The last argument is true here but false for the child table in _VP; the two loads
             // differ only in that flag.
-            objdsIVA_010 = (dsIVA_010)_objDsContanier.Load(objdsIVA_010, objdsIVA_010._IVA_010.TableName, condition, chiaveCustom, out DataRow[] dr, true);
+            objdsIVA_010 = (dsIVA_010)_objDsContanier.Load(objdsIVA_010, objdsIVA_010._IVA_010.TableName, condition, strFilter, out DataRow[] dr, true);
             // The row key is the table code plus the return number padded to four digits, e.g.
             // return 7 gives "0100007". PadLeft never truncates, so 12345 gives "01012345".
             string strChiaveCustom = "010" + shrNumInterc.ToString().PadLeft(4, '0');
@@ -254,13 +254,13 @@ namespace RALNELIA.Iva.Base.Doap_TraIva
         private void _VP(short shrNumInterc, dsTmpTraIva.X807VPRow dr807, string strCodFis)
         {
             Conditions condition;
-            string chiaveCustom;
+            string strFilter;
             dsTmpTraIva.X807VPDataTable dt807 = _dsTmpTraIva.X807VP;
 
             dsIVA_018 objdsIVA_018 = new dsIVA_018();
             dsIVA_018._IVA_018Row dr018 = null;
-            _PrepareCondition(objdsIVA_018._IVA_018.TableName, out condition, out chiaveCustom, shrNumInterc);
-            objdsIVA_018 = (dsIVA_018)_objDsContanier.Load(objdsIVA_018, objdsIVA_018._IVA_018.TableName, condition, chiaveCustom, out DataRow[] dr, true);
+            _PrepareCondition(objdsIVA_018._IVA_018.TableName, out condition, out strFilter, shrNumInterc);
+            objdsIVA_018 = (dsIVA_018)_objDsContanier.Load(objdsIVA_018, objdsIVA_018._IVA_018.TableName, condition, strFilter, out DataRow[] dr, true);
             // Same key format as in _VO with code "018", e.g. return 7 gives "0180007".
             string strChiaveCustom = "018" + shrNumInterc.ToString().PadLeft(4, '0');
             if (dr != null) dr018 = (dsIVA_018._IVA_018Row)dr.ToList().Find(x => x[objdsIVA_018._IVA_018.ChiaveCustomColumn.ColumnName].ToString() == strChiaveCustom);
@@ -279,8 +279,8 @@ namespace RALNELIA.Iva.Base.Doap_TraIva
             dsIVA_053._IVA_053Row dr053 = null;
             // The child condition is built from both the child and parent table names, so the load
             // is limited to rows under this parent.
-            _PrepareConditionSon(dsIVA_053._IVA_053.TableName, objdsIVA_018._IVA_018.TableName, out condition, out chiaveCustom, shrNumInterc);
-            dsIVA_053 = (dsIVA_053)_objDsContanier.Load(dsIVA_053, dsIVA_053._IVA_053.TableName, condition, chiaveCustom, out DataRow[] dr3, false);
+            _PrepareConditionSon(dsIVA_053._IVA_053.TableName, objdsIVA_018._IVA_018.TableName, out condition, out strFilter, shrNumInterc);
+            dsIVA_053 = (dsIVA_053)_objDsContanier.Load(dsIVA_053, dsIVA_053._IVA_053.TableName, condition, strFilter, out DataRow[] dr3, false);
             // The child key is the section code "053" alone (the column holds three characters),
             // the key that _AzzeraQua("P") deletes before the rows are written again.
             strChiaveCustom = "053";

@@ -35,13 +35,13 @@ namespace RALNELIA.Iva.Base.Doap_TraIva
         private void _VT(string strQuater, short shrNumInterc, dsTmpTraIva.X802DatRow dr802)
         {
 	        Conditions conditions;
-	        string title;
+	        string strFilter;
 	        dsTmpTraIva.X802DatDataTable tableX802 = _dsTmpTraIva.X802Dat;
 	        dsIVA_015 ds015 = new dsIVA_015();
 	        dsIVA_015._IVA_015Row iva_015Row = null;
 	        DataRow[] rows;
-	        _PrepareCondition(ds015._IVA_015.TableName, out conditions, out title, shrNumInterc);
-	        ds015 = (dsIVA_015) _objDsContanier.Load(ds015, ds015._IVA_015.TableName, conditions, title, out rows, true);
+	        _PrepareCondition(ds015._IVA_015.TableName, out conditions, out strFilter, shrNumInterc);
+	        ds015 = (dsIVA_015) _objDsContanier.Load(ds015, ds015._IVA_015.TableName, conditions, strFilter, out rows, true);
 	        // The custom key is "015" followed by the intercalary number padded to four digits,
 	        // e.g. 7 gives "0150007"; it identifies which stored row among those loaded belongs to
 	        // this intercalary.

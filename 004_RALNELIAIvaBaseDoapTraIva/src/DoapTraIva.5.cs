@@ -720,10 +720,9 @@ namespace RALNELIA.Iva.Base.Doap_TraIva
                 // The flag is set before _Message writes the header. If this order is changed, a
                 // header path that calls back here would open the file again.
                 _bolOpenCont = true;
-                System.IO.StreamWriter swFileLogCont = new System.IO.StreamWriter(
+                _swFileLogCont = new System.IO.StreamWriter(
                     Utils.CreateFullNameFile(FileTypeForCreate.TEXT, "IMPOR", ".TXT", false, null),
                                                         false, System.Text.Encoding.Default);
-                _swFileLogCont = swFileLogCont;
                 // The header is chosen from _bolContabilitaVL when the file is opened. Changing
                 // the flag later in the run does not change the header already written.
                 if (!_bolContabilitaVL)
@@ -743,10 +742,9 @@ namespace RALNELIA.Iva.Base.Doap_TraIva
             if (!_bolOpenContDich)
             {
                 _bolOpenContDich = true;
-                System.IO.StreamWriter swFileLogContDich = new System.IO.StreamWriter(
+                _swFileLogContDich = new System.IO.StreamWriter(
                     Utils.PathArchivi(_strNumArcIva) + "\\IMPOR" + _strCurrDichIva + ".TXT",
                                                         false, System.Text.Encoding.Default);
-                _swFileLogContDich = swFileLogContDich;
                 if (!_bolContabilitaVL)
                     _Message("", 300, "", "", 0, "");
                 else
@@ -763,10 +761,9 @@ namespace RALNELIA.Iva.Base.Doap_TraIva
             if (!_bolOpenAnti)
             {
                 _bolOpenAnti = true;
-                System.IO.StreamWriter swFileLogAnti = new System.IO.StreamWriter(
+                _swFileLogAnti = new System.IO.StreamWriter(
                     Utils.CreateFullNameFile(FileTypeForCreate.TEXT, "IMPANT", ".TXT", false, null),
                                                         false, System.Text.Encoding.Default);
-                _swFileLogAnti = swFileLogAnti;
                 _Message("", 100, "", "", 0, "");
             }
         }
@@ -780,10 +777,9 @@ namespace RALNELIA.Iva.Base.Doap_TraIva
             if (!_bolOpenAntiDich)
             {
                 _bolOpenAntiDich = true;
-                System.IO.StreamWriter swFileLogAntiDich = new System.IO.StreamWriter(
+                _swFileLogAntiDich = new System.IO.StreamWriter(
                     Utils.PathArchivi(_strNumArcIva) + "\\IMPANT" + _strCurrDichIva + ".TXT",
                     false, System.Text.Encoding.Default);
-                _swFileLogAntiDich = swFileLogAntiDich;
                 _Message("", 302, "", "", 0, "");
             }
         }

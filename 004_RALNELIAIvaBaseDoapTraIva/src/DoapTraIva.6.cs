@@ -19,7 +19,7 @@ namespace RALNELIA.Iva.Base.Doap_TraIva
             {
                 bool funcReturn = false;
                 try {
-                    string FileName = ((string)(((dynamic)this._objProgram).ArchiveDrive + @"\EVOL-STD\IMPORT_JALTEVIA\")).Replace('\\', Path.DirectorySeparatorChar);
+                    string FileName = ((string)(this._objProgram.ArchiveDrive + @"\EVOL-STD\IMPORT_JALTEVIA\")).Replace('\\', Path.DirectorySeparatorChar);
                     if (!Directory.Exists(FileName)) {
                         Directory.CreateDirectory(FileName);
                     }

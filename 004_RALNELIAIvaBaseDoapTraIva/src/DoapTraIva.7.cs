@@ -56,8 +56,7 @@ namespace RALNELIA.Iva.Base.Doap_TraIva
             {
                 // A program that is shown, not at the path root and not external passes. An
                 // external one passes only when more than two forms are counted.
-                bool bTest = (sesProg.Show && !sesProg.PathRoot && !sesProg.External) || (sesProg.External && _shrFormCount > 2);
-                bResult = bTest;
+                bResult = (sesProg.Show && !sesProg.PathRoot && !sesProg.External) || (sesProg.External && _shrFormCount > 2);
 
                 PrintLog_Jaltevia("ExtCercaDichCTB - Procedura presente 1 " + (bResult ? "OK" : "FALLITO"));
             }

@@ -27,7 +27,7 @@ namespace RALNELIA.Iva.Base.Doap_TraIva
 			string strSQL;
 			bool bolOk = true;
 
-			// bug#8541 modifica per controllare i primi 16 gg e 1 sub size
+			// modifica per controllare i primi 16 gg e 1 sub size
 			var strCodiceFiscale = _drAnagragraficaIva.KeyCodFis.PadRight(17);//Nuova formattazione codice fiscale
 
 			// Azienda
@@ -162,7 +162,7 @@ namespace RALNELIA.Iva.Base.Doap_TraIva
 		void _VF1(short shrNumInterc, dsTmpTraIva.X802DatRow dr802, string strPar3, bool bolFlagconversione)
 		{
 			Bridator.Framework.Base.Serv_DefBase.Conditions objCondition;
-			string strOderBy;
+			string strFilter;
 
 			dsTmpTraIva.X802DatDataTable dt802 = _dsTmpTraIva.X802Dat;
 
@@ -172,8 +172,8 @@ namespace RALNELIA.Iva.Base.Doap_TraIva
 
 			System.Data.DataRow[] foundRows;
 			var dt022 = dsIVA_022._IVA_022;
-			_PrepareCondition(dsIVA_022._IVA_022.TableName, out objCondition, out strOderBy, shrNumInterc);
-			dsIVA_022 = (dsIVA_022)_objDsContanier.Load(dsIVA_022, dsIVA_022._IVA_022.TableName, objCondition, strOderBy, out foundRows, true);
+			_PrepareCondition(dsIVA_022._IVA_022.TableName, out objCondition, out strFilter, shrNumInterc);
+			dsIVA_022 = (dsIVA_022)_objDsContanier.Load(dsIVA_022, dsIVA_022._IVA_022.TableName, objCondition, strFilter, out foundRows, true);
 			// The custom key is the section code followed by the number padded to four digits. For
 			// example, 7 gives "0220007".
 			string strChiaveCustom = "022" + shrNumInterc.ToString().PadLeft(4, '0');
@@ -248,7 +248,7 @@ namespace RALNELIA.Iva.Base.Doap_TraIva
 		void _VF2(short shrNumInterc, dsTmpTraIva.X802DatRow dr802, string strPar3, bool bolFlagconversione)
 		{
 			Bridator.Framework.Base.Serv_DefBase.Conditions objCondition;
-			string strOderBy;
+			string strFilter;
 			dsTmpTraIva.X802DatDataTable dt802 = _dsTmpTraIva.X802Dat;
 			// Cerca dati in iva_025
 			var dsIVA_025 = new dsIVA_025();
@@ -256,8 +256,8 @@ namespace RALNELIA.Iva.Base.Doap_TraIva
 
 			System.Data.DataRow[] foundRows;
 			var dt025 = dsIVA_025._IVA_025;
-			_PrepareCondition(dsIVA_025._IVA_025.TableName, out objCondition, out strOderBy, shrNumInterc);
-			dsIVA_025 = (dsIVA_025)_objDsContanier.Load(dsIVA_025, dsIVA_025._IVA_025.TableName, objCondition, strOderBy, out foundRows, true);
+			_PrepareCondition(dsIVA_025._IVA_025.TableName, out objCondition, out strFilter, shrNumInterc);
+			dsIVA_025 = (dsIVA_025)_objDsContanier.Load(dsIVA_025, dsIVA_025._IVA_025.TableName, objCondition, strFilter, out foundRows, true);
 			string strChiaveCustom = "025" + shrNumInterc.ToString().PadLeft(4, '0');
 			if (foundRows != null)
 				// SUCCESSIVA
@@ -352,7 +352,7 @@ namespace RALNELIA.Iva.Base.Doap_TraIva
 		void _VF2_D(short shrNumInterc, dsTmpTraIva.X802DatRow dr802)
 		{
 			Bridator.Framework.Base.Serv_DefBase.Conditions objCondition;
-			string strOderBy;
+			string strFilter;
 			dsTmpTraIva.X802DatDataTable dt802 = _dsTmpTraIva.X802Dat;
 			// Cerca dati in iva_025
 			var dsIVA_025 = new dsIVA_025();
@@ -360,8 +360,8 @@ namespace RALNELIA.Iva.Base.Doap_TraIva
 
 			System.Data.DataRow[] foundRows;
 			var dt025 = dsIVA_025._IVA_025;
-			_PrepareCondition(dsIVA_025._IVA_025.TableName, out objCondition, out strOderBy, shrNumInterc);
-			dsIVA_025 = (dsIVA_025)_objDsContanier.Load(dsIVA_025, dsIVA_025._IVA_025.TableName, objCondition, strOderBy, out foundRows, true);
+			_PrepareCondition(dsIVA_025._IVA_025.TableName, out objCondition, out strFilter, shrNumInterc);
+			dsIVA_025 = (dsIVA_025)_objDsContanier.Load(dsIVA_025, dsIVA_025._IVA_025.TableName, objCondition, strFilter, out foundRows, true);
 			string strChiaveCustom = "025" + shrNumInterc.ToString().PadLeft(4, '0');
 			if (foundRows != null)
 				// SUCCESSIVA

@@ -30,13 +30,13 @@ namespace RALNELIA.Iva.Base.Doap_TraIva
 							objConditions,
 							strCondition, out drFound028, true);
 			// ricerco il quadro
-			string sKey028 = "028" + shrNumInterc.ToString().PadLeft(4, '0');
+			string strChiaveCustom = "028" + shrNumInterc.ToString().PadLeft(4, '0');
 			// The loaded rows are matched on ChiaveCustom, not taken first-come. The key is "028"
 			// plus the intercalary number padded to four digits; for example, 7 gives "0280007".
 			// With no match, a new row is built below.
 			if (drFound028 != null)
 				dr028 =
- (dsIVA_028._IVA_028Row)(object)drFound028.ToList().Find(x => x[objDocF6_028._IVA_028.ChiaveCustomColumn.ColumnName].ToString() == sKey028);
+ (dsIVA_028._IVA_028Row)drFound028.ToList().Find(x => x[objDocF6_028._IVA_028.ChiaveCustomColumn.ColumnName].ToString() == strChiaveCustom);
 			// creo il quadro se non presente
 			if (dr028 == null)
 			{
@@ -45,7 +45,7 @@ namespace RALNELIA.Iva.Base.Doap_TraIva
 				// the tracked changes.
 				dr028 = objDocF6_028._IVA_028.New_IVA_028Row();
 				dr028.ChiavePadre = this._drAnagragraficaIva.KeyDic;
-				dr028.ChiaveCustom = sKey028;
+				dr028.ChiaveCustom = strChiaveCustom;
 				dr028.Sys_NumArc = this._drAnagragraficaIva.Sys_NumArc;
 				// Sys_NumDic is parsed from the parent key, so KeyDic must hold an integer. Any
 				// other value throws a FormatException here, before anything is written.
@@ -248,12 +248,12 @@ namespace RALNELIA.Iva.Base.Doap_TraIva
 							objConditions,
 							strCondition, out drFound043, true);
 			// ricerco il quadro
-			string sKey043 = "043" + shrNumInterc.ToString().PadLeft(4, '0');
+			string strChiaveCustom = "043" + shrNumInterc.ToString().PadLeft(4, '0');
 			// The section key is "043" plus the intercalary number padded to four digits; for
 			// example, 12 gives "0430012". Rows loaded with another ChiaveCustom are ignored.
 			if (drFound043 != null)
 				dr043 =
- (dsIVA_043._IVA_043Row)(object)drFound043.ToList().Find(x => x[objDocA3_043._IVA_043.ChiaveCustomColumn.ColumnName].ToString() == sKey043);
+ (dsIVA_043._IVA_043Row)drFound043.ToList().Find(x => x[objDocA3_043._IVA_043.ChiaveCustomColumn.ColumnName].ToString() == strChiaveCustom);
 			// creo il quadro se non presente
 			if (dr043 == null)
 			{
@@ -261,7 +261,7 @@ namespace RALNELIA.Iva.Base.Doap_TraIva
 				// was changed and writing is on.
 				dr043 = objDocA3_043._IVA_043.New_IVA_043Row();
 				dr043.ChiavePadre = this._drAnagragraficaIva.KeyDic;
-				dr043.ChiaveCustom = sKey043;
+				dr043.ChiaveCustom = strChiaveCustom;
 				dr043.Sys_NumArc = this._drAnagragraficaIva.Sys_NumArc;
 				// KeyDic must parse as an int, or this line throws before any tracking starts.
 				dr043.Sys_NumDic = int.Parse(dr043.ChiavePadre);

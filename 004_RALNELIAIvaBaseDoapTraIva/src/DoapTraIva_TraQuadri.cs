@@ -32,8 +32,8 @@ namespace RALNELIA.Iva.Base.Doap_TraIva
                 var strTipoRecord = "";
                 var strCodFisKeyDic = "";
                 short shrTipoDich = 0;
-                var bolSimulazione = false;
-                var bolLockAucun = false;
+                var bolDivPront = false;
+                var bolTrovato = false;
                 DoapTraIva.Modalita modalita;
                 var bolPronSta = false;
                 var xKey = "";
@@ -106,10 +106,10 @@ namespace RALNELIA.Iva.Base.Doap_TraIva
                 var bolContinue = false;
                 // Finds the return for this key and type. It reports whether a new return would be
                 // needed (Inserimento) or an existing one is being updated (Variazione), and
-                // whether it may be locked and whether it is a simulation. When the lookup fails,
-                // this record gets no message here.
-                if (_RecuperoDichiarazione(strCodFisKeyDic, strTipoRecord, shrTipoDich, out modalita, ref bolLockAucun,
-                    ref bolSimulazione))
+                // whether it was found (bolTrovato) and the PronSta check flag (bolDivPront). When
+                // the lookup fails, this record gets no message here.
+                if (_RecuperoDichiarazione(strCodFisKeyDic, strTipoRecord, shrTipoDich, out modalita, ref bolTrovato,
+                    ref bolDivPront))
                 {
                     switch (modalita)
                     {
@@ -136,9 +136,9 @@ namespace RALNELIA.Iva.Base.Doap_TraIva
                             _shrTipoDichiarazione = _drAnagragraficaIva.TipoDich;
                             _objDsContanier.DichCorr = _strCurrDichIva;
 
-                            // bolLockAucun comes from the lookup. When it is false, nothing is
+                            // bolTrovato comes from the lookup. When it is false, nothing is
                             // written and code 13 or 113 is reported.
-                            if (bolLockAucun)
+                            if (bolTrovato)
                             {
                                 // Starts true so that when bolLockUpdate is off the update runs
                                 // without taking a lock.
@@ -394,9 +394,9 @@ namespace RALNELIA.Iva.Base.Doap_TraIva
                                                                 // already used by the other interim type is refused
                                                                 // with code 6. For example, type 3 needs InterQua 1,
                                                                 // and type 4 needs InterQua 2.
-                                                                var drRow55 = _GetQuaCompIntercalari(shrPrgInt);
-                                                                if (drRow55.RowState == DataRowState.Added ||
-                                                                    drRow55.InterQua == shrTipoAtt - 2)
+                                                                var dr055 = _GetQuaCompIntercalari(shrPrgInt);
+                                                                if (dr055.RowState == DataRowState.Added ||
+                                                                    dr055.InterQua == shrTipoAtt - 2)
                                                                 {
                                                                     // Activity type 3 sets InterQua 1 and type 4 sets
                                                                     // InterQua 2. This keeps the match test above in
@@ -404,10 +404,10 @@ namespace RALNELIA.Iva.Base.Doap_TraIva
                                                                     switch (drX802.X802_TipoAtt)
                                                                     {
                                                                         case 3:
-                                                                            drRow55.InterQua = (short)1;
+                                                                            dr055.InterQua = 1;
                                                                             break;
                                                                         case 4:
-                                                                            drRow55.InterQua = (short)2;
+                                                                            dr055.InterQua = 2;
                                                                             break;
                                                                         default:
                                                                             break;
@@ -435,7 +435,7 @@ namespace RALNELIA.Iva.Base.Doap_TraIva
                                                                     _VA3A(shrPrgInt, drX802); if (!_bolWriteQua) { if (strMessageA.Contains("Prosp")) strMessageA += "Acq "; else strMessageA += "Prosp:Acq "; }
 
                                                                     // Marks the interim row as changed by this transfer.
-                                                                    drRow55.RichL = "X";
+                                                                    dr055.RichL = "X";
 
                                                                     // For interim returns the outcome is reported here,
                                                                     // inside the branch. The shared block below only
@@ -467,17 +467,17 @@ namespace RALNELIA.Iva.Base.Doap_TraIva
                                                                 bolAggiornato = true;
                                                                 // Same steps as for activity type 3, without
                                                                 // sections Prosp:A and Prosp:C.
-                                                                var drRow55 = _GetQuaCompIntercalari(shrPrgInt);
-                                                                if (drRow55.RowState == DataRowState.Added ||
-                                                                    drRow55.InterQua == shrTipoAtt - 2)
+                                                                var dr055 = _GetQuaCompIntercalari(shrPrgInt);
+                                                                if (dr055.RowState == DataRowState.Added ||
+                                                                    dr055.InterQua == shrTipoAtt - 2)
                                                                 {
                                                                     switch (drX802.X802_TipoAtt)
                                                                     {
                                                                         case 3:
-                                                                            drRow55.InterQua = (short)1;
+                                                                            dr055.InterQua = 1;
                                                                             break;
                                                                         case 4:
-                                                                            drRow55.InterQua = (short)2;
+                                                                            dr055.InterQua = 2;
                                                                             break;
                                                                         default:
                                                                             break;
@@ -500,7 +500,7 @@ namespace RALNELIA.Iva.Base.Doap_TraIva
                                                                     _bolWriteQua = true;
                                                                     _VA3A(shrPrgInt, drX802); if (!_bolWriteQua) { if (strMessageA.Contains("Prosp")) strMessageA += "Acq "; else strMessageA += "Prosp:Acq "; }
 
-                                                                    drRow55.RichL = "X";
+                                                                    dr055.RichL = "X";
 
                                                                     if (strMessageA.Trim() != "")
                                                                         _Message(_strCurrDichIva, 2, strTipoRecord, strCodFisKeyDic, 0, strMessageA);
@@ -652,10 +652,10 @@ namespace RALNELIA.Iva.Base.Doap_TraIva
                                                         // instead of wiping the ones already loaded.
                                                         // _lstDichDelete keeps track of which returns have
                                                         // been cleared.
-                                                        var xKey17 = _strCurrDichIva + strTipoRecord;
-                                                        if (!_lstDichDelete.Contains(xKey17))
+                                                        var strKeyDichDelete = _strCurrDichIva + strTipoRecord;
+                                                        if (!_lstDichDelete.Contains(strKeyDichDelete))
                                                         {
-                                                            _lstDichDelete.Add(xKey17);
+                                                            _lstDichDelete.Add(strKeyDichDelete);
                                                             _AzzeraQua(strTipoRecord);
                                                         }
                                                         // No outcome message is written here for a
@@ -762,15 +762,15 @@ namespace RALNELIA.Iva.Base.Doap_TraIva
                     case "Q":
                         if (bolContinue)
                         {
-                            var strFileName8 = strCodFisKeyDic + ".XML";
-                            strFileName8 = strFileName8.Replace(' ', '_');
+                            var strNomeFileXml = strCodFisKeyDic + ".XML";
+                            strNomeFileXml = strNomeFileXml.Replace(' ', '_');
 
-                            var strFileName9 = (_strDCon + ":" + _strPCon + @"\" + strFileName8).Replace('\\', Path.DirectorySeparatorChar);
+                            var strFileXmlOrigine = (_strDCon + ":" + _strPCon + @"\" + strNomeFileXml).Replace('\\', Path.DirectorySeparatorChar);
 
-                            var strFileName10 = (Utils.PathArchivi(_strNumArcIva) + @"\" + strFileName8).Replace('\\', Path.DirectorySeparatorChar);
+                            var strFileXmlArchivio = (Utils.PathArchivi(_strNumArcIva) + @"\" + strNomeFileXml).Replace('\\', Path.DirectorySeparatorChar);
 
-                            if (System.IO.File.Exists(strFileName9))
-                                System.IO.File.Copy(strFileName9, strFileName10, true);
+                            if (System.IO.File.Exists(strFileXmlOrigine))
+                                System.IO.File.Copy(strFileXmlOrigine, strFileXmlArchivio, true);
                         }
                         break;
                     default:
