@@ -2,7 +2,7 @@ Public Class Iva070Tests
 
     ' The import reads the parameters row 070 through its properties, which hand the column (not
     ' the cell) to the field helpers, and copies F24SoloVers into every new return
-    ' (DoapTraIva.5.cs:243).
+    ' (DoapTraIva.ScriviDatiMessage.cs, _InsDatiDefaultCheckList).
     <Fact>
     Public Sub Row070ReturnsTheValuesStoredInItsTable()
         Dim ds As New Bridator.Iva.Base.Serv_Persistenza.dsIVA_070()
