@@ -214,8 +214,9 @@ namespace CsTests
         {
             string file = Path.Combine(dir, "D:", "EXPORT", strFile);
             int pos = t.Columns.Cast<DataColumn>().TakeWhile(c => c.ColumnName != strColonna).Sum(c => Convert.ToInt32(c.ExtendedProperties["ExtLenCampoOrg"]));
-            string s = File.ReadAllText(file, Encoding.GetEncoding(1252));
-            File.WriteAllText(file, s.Substring(0, pos) + strValore + s.Substring(pos + strValore.Length), Encoding.GetEncoding(1252));
+            Encoding enc = Encoding.GetEncoding(1252);
+            string s = File.ReadAllText(file, enc);
+            File.WriteAllText(file, s.Substring(0, pos) + strValore + s.Substring(pos + strValore.Length), enc);
         }
 
         [Fact]
@@ -253,11 +254,7 @@ namespace CsTests
         [Fact]
         public void WrongTaxCodeIsLoggedWithMessage10()
         {
-            string dir = Ambiente.Prepara();
-            string anagra = Path.Combine(dir, "D:", "EXPORT", "ANAGRA");
-            Encoding enc = Encoding.GetEncoding(1252);
-            string s = File.ReadAllText(anagra, enc);
-            File.WriteAllText(anagra, s.Substring(0, 3) + "0456789015      " + s.Substring(19), enc);
+            Sovrascrivi(Ambiente.Prepara(), "ANAGRA", new dsTmpTraIva().X801Anagra, "X801_CodFis", "0456789015      ");
             Assert.Empty(Importa(Sample));
             Assert.Contains(Righe(Testo("ARCHIVI/LOG/IMPOR001.TXT")), r => r.StartsWith("| ---- |0456789015       |") && r.Contains("|A  |Codice fiscale errato"));
             Assert.Equal("VIA MANZONI 1", Leggi("001", "0001")["IndFis"]);
