@@ -84,8 +84,9 @@ Partial Public Class dsIVA_056
                 Return MyBase.GetFieldString(Me(Me.dtIVA_056.SessoColumn), Me.dtIVA_056.SessoColumn.ColumnName)
             End Get
             Set(ByVal value As String)
-                ' The allowed codes are a single space, M and F, matched against the text " |M|F".
-                If Not (" |M|F").Contains(value.ToString) Then
+                ' The allowed codes are a single space, M and F, matched against the entries of " |M|F";
+                ' Nothing and "" leave the field blank.
+                If value <> "" AndAlso Array.IndexOf((" |M|F").Split("|"c), value) < 0 Then
                     ' Rejection works as for CodCar: a message box is shown, nothing is stored and
                     ' no exception is raised.
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Sesso della tabella IVA_056", value.ToString))
