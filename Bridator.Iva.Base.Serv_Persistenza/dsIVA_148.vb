@@ -1266,11 +1266,10 @@ Imports Bridator.Framework.Base.Serv_DefBase
            Return Me.GetFieldString(Me(dtIVA_148.TipoSogColumn), dtIVA_148.TipoSogColumn.ColumnName)
          End Get
          Set(ByVal Value As System.String)
-           ' Value.ToString runs before the check, so assigning Nothing throws a
-           ' NullReferenceException instead of showing the message. The check runs before
-           ' SetField, so a rejected code never reaches the column. Every listed code is two
-           ' characters long, which matches the column's MaxLength of 2.
-           If Not "10|05|03|09|11|12|13".Contains(Value.ToString) Then
+           ' Nothing clears the field. The check runs before SetField, so a rejected code never
+           ' reaches the column. Every listed code is two characters long, which matches the
+           ' column's MaxLength of 2.
+           If Value IsNot Nothing AndAlso Array.IndexOf("10|05|03|09|11|12|13".Split("|"c), Value) < 0 Then
              MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna TipoSog della tabella IVA_148", Value.ToString))
              Exit Property
            End If
@@ -1329,9 +1328,9 @@ Imports Bridator.Framework.Base.Serv_DefBase
          End Get
          Set(ByVal Value As System.String)
            ' Besides 0 and 1, the list holds a single space, so a blank sex field is an accepted
-           ' choice. Assigning Nothing throws at Value.ToString before any message is shown. A
-           ' rejected value leaves the field unchanged after the message box closes.
-           If Not " |0|1".Contains(Value.ToString) Then
+           ' choice, as are Nothing and "". A rejected value leaves the field unchanged after the
+           ' message box closes.
+           If Value <> "" AndAlso Array.IndexOf(" |0|1".Split("|"c), Value) < 0 Then
              MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna SessoFor della tabella IVA_148", Value.ToString))
              Exit Property
            End If
@@ -1434,9 +1433,8 @@ Imports Bridator.Framework.Base.Serv_DefBase
            Return Me.GetFieldString(Me(dtIVA_148.SessoAssColumn), dtIVA_148.SessoAssColumn.ColumnName)
          End Get
          Set(ByVal Value As System.String)
-           ' Same rule as SessoFor: a single space, 0 or 1. Nothing throws before the check, and
-           ' a rejection leaves the old value in place.
-           If Not " |0|1".Contains(Value.ToString) Then
+           ' Same rule as SessoFor: a blank, 0 or 1, and a rejection leaves the old value in place.
+           If Value <> "" AndAlso Array.IndexOf(" |0|1".Split("|"c), Value) < 0 Then
              MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna SessoAss della tabella IVA_148", Value.ToString))
              Exit Property
            End If
@@ -1789,9 +1787,9 @@ Imports Bridator.Framework.Base.Serv_DefBase
            Return Me.GetFieldString(Me(dtIVA_148.SessoDirColumn), dtIVA_148.SessoDirColumn.ColumnName)
          End Get
          Set(ByVal Value As System.String)
-           ' Same rule as SessoFor and SessoAss: a single space, 0 or 1. Nothing throws before
-           ' the check, and a rejection leaves the old value in place.
-           If Not " |0|1".Contains(Value.ToString) Then
+           ' Same rule as SessoFor and SessoAss: a blank, 0 or 1, and a rejection leaves the old
+           ' value in place.
+           If Value <> "" AndAlso Array.IndexOf(" |0|1".Split("|"c), Value) < 0 Then
              MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna SessoDir della tabella IVA_148", Value.ToString))
              Exit Property
            End If
