@@ -473,12 +473,10 @@ Public Class dsIVA_036
                 Return MyBase.GetFieldString(Me(dtIVA_036.AnnoColumn), dtIVA_036.AnnoColumn.ColumnName)
             End Get
             Set(ByVal Value As String)
-                ' The check is a substring test against the whole list string, not a match per
-                ' item. Four blanks or any of the listed years is accepted. A rejected value
-                ' only shows a message box and leaves the field unchanged; no exception
-                ' reaches the caller. Value must not be Nothing, because ToString is called on
-                ' it before the test.
-                If Not "    |2019|2020|2021|2022".Contains(Value.ToString) Then
+                ' The check matches each item of the list. Four blanks, Nothing, "" or any of the
+                ' listed years is accepted. A rejected value only shows a message box and leaves
+                ' the field unchanged; no exception reaches the caller.
+                If Value <> "" AndAlso Array.IndexOf("    |2019|2020|2021|2022".Split("|"c), Value) < 0 Then
                     MsgBox(String.Format("Il valore {0} non e' un valore ammesso nel combo associato alla colonna Anno della tabella IVA_036", Value.ToString))
                 Else
                     MyBase.SetField(Me(dtIVA_036.AnnoColumn), Value, dtIVA_036.AnnoColumn.ColumnName)
